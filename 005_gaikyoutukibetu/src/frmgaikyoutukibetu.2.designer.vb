@@ -1,0 +1,57 @@
+Partial Class frmgaikyoutukibetu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents karakamokunyu1 As CsmCtl.textex
+    Friend WithEvents karasekamokumei1 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu2 As CsmCtl.textex
+    Friend WithEvents karasekamokumei2 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu3 As CsmCtl.textex
+    Friend WithEvents karasekamokumei3 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu1 As CsmCtl.textex
+    Friend WithEvents madesekamokumei1 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu2 As CsmCtl.textex
+    Friend WithEvents madesekamokumei2 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu3 As CsmCtl.textex
+    Friend WithEvents madesekamokumei3 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu4 As CsmCtl.textex
+    Friend WithEvents karasekamokumei4 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu5 As CsmCtl.textex
+    Friend WithEvents karasekamokumei5 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu6 As CsmCtl.textex
+    Friend WithEvents karasekamokumei6 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu4 As CsmCtl.textex
+    Friend WithEvents madesekamokumei4 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu5 As CsmCtl.textex
+    Friend WithEvents madesekamokumei5 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu6 As CsmCtl.textex
+    Friend WithEvents madesekamokumei6 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu7 As CsmCtl.textex
+    Friend WithEvents karasekamokumei7 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu8 As CsmCtl.textex
+    Friend WithEvents karasekamokumei8 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu9 As CsmCtl.textex
+    Friend WithEvents karasekamokumei9 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu7 As CsmCtl.textex
+    Friend WithEvents madesekamokumei7 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu8 As CsmCtl.textex
+    Friend WithEvents kamokuhyou As System.Windows.Forms.Panel
+    Friend WithEvents lblkirikae As System.Windows.Forms.Label
+    Public WithEvents lblkamo As System.Windows.Forms.Label
+    Friend WithEvents lblupdn As System.Windows.Forms.Label
+End Class

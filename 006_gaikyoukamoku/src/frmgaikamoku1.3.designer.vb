@@ -1,0 +1,56 @@
+Partial Class frmgaikamoku1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents madekamokunyu14 As CsmCtl.textex
+    Friend WithEvents madesekamokumei14 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu15 As CsmCtl.textex
+    Friend WithEvents madesekamokumei15 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu16 As CsmCtl.textex
+    Friend WithEvents karasekamokumei16 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu17 As CsmCtl.textex
+    Friend WithEvents FlowLayoutPanel3 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents karasekamokumei17 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu18 As CsmCtl.textex
+    Friend WithEvents karasekamokumei18 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu16 As CsmCtl.textex
+    Friend WithEvents madesekamokumei16 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu17 As CsmCtl.textex
+    Friend WithEvents madesekamokumei17 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu18 As CsmCtl.textex
+    Friend WithEvents madesekamokumei18 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu19 As CsmCtl.textex
+    Friend WithEvents karasekamokumei19 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu20 As CsmCtl.textex
+    Friend WithEvents karasekamokumei20 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu21 As CsmCtl.textex
+    Friend WithEvents karasekamokumei21 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu19 As CsmCtl.textex
+    Friend WithEvents madesekamokumei19 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu20 As CsmCtl.textex
+    Friend WithEvents madesekamokumei20 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu21 As CsmCtl.textex
+    Friend WithEvents madesekamokumei21 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu22 As CsmCtl.textex
+    Friend WithEvents karasekamokumei22 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu23 As CsmCtl.textex
+    Friend WithEvents karasekamokumei23 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu24 As CsmCtl.textex
+    Friend WithEvents karasekamokumei24 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmgaikamoku2
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmgaikamoku3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents karakamokunyu12 As CsmCtl.textex
+    Friend WithEvents karasekamokumei12 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu10 As CsmCtl.textex
+    Friend WithEvents madesekamokumei10 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu11 As CsmCtl.textex
+    Friend WithEvents madesekamokumei11 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu20 As CsmCtl.textex
+    Friend WithEvents karasekamokumei20 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu21 As CsmCtl.textex
+    Friend WithEvents karasekamokumei21 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu19 As CsmCtl.textex
+    Friend WithEvents madesekamokumei19 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu20 As CsmCtl.textex
+    Friend WithEvents madesekamokumei20 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu21 As CsmCtl.textex
+    Friend WithEvents madesekamokumei21 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu22 As CsmCtl.textex
+    Friend WithEvents karasekamokumei22 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu23 As CsmCtl.textex
+    Friend WithEvents karasekamokumei23 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu24 As CsmCtl.textex
+    Friend WithEvents karasekamokumei24 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu22 As CsmCtl.textex
+    Friend WithEvents madesekamokumei22 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu23 As CsmCtl.textex
+    Friend WithEvents madesekamokumei23 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu24 As CsmCtl.textex
+    Friend WithEvents madesekamokumei24 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu25 As CsmCtl.textex
+    Friend WithEvents karasekamokumei25 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu26 As CsmCtl.textex
+    Friend WithEvents karasekamokumei26 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu27 As CsmCtl.textex
+    Friend WithEvents karasekamokumei27 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+End Class

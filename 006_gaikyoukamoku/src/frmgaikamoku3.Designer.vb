@@ -1,0 +1,57 @@
+Partial Class frmgaikamoku3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents madekamokunyu12 As CsmCtl.textex
+    Friend WithEvents madesekamokumei12 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu13 As CsmCtl.textex
+    Friend WithEvents karasekamokumei13 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu14 As CsmCtl.textex
+    Friend WithEvents karasekamokumei14 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu15 As CsmCtl.textex
+    Friend WithEvents karasekamokumei15 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu13 As CsmCtl.textex
+    Friend WithEvents madesekamokumei13 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu14 As CsmCtl.textex
+    Friend WithEvents madesekamokumei14 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu15 As CsmCtl.textex
+    Friend WithEvents madesekamokumei15 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu16 As CsmCtl.textex
+    Friend WithEvents karasekamokumei16 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu17 As CsmCtl.textex
+    Friend WithEvents karasekamokumei17 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu18 As CsmCtl.textex
+    Friend WithEvents karasekamokumei18 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu16 As CsmCtl.textex
+    Friend WithEvents madesekamokumei16 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu17 As CsmCtl.textex
+    Friend WithEvents madesekamokumei17 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents madekamokunyu18 As CsmCtl.textex
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu19 As CsmCtl.textex
+    Friend WithEvents madesekamokumei18 As System.Windows.Forms.Label
+    Friend WithEvents karasekamokumei19 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents FlowLayoutPanel3 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents karakamokunyu1 As CsmCtl.textex
+    Friend WithEvents karasekamokumei1 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu2 As CsmCtl.textex
+    Friend WithEvents karasekamokumei2 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents karakamokunyu3 As CsmCtl.textex
+End Class

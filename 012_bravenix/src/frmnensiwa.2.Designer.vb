@@ -1,0 +1,4 @@
+Partial Class frmnensiwa
+    Inherits System.Windows.Forms.Form
+
+End Class

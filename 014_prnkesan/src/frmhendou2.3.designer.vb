@@ -1,0 +1,4 @@
+Partial Class frmhendou2
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmsiwakenyu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lablsuihy2 As System.Windows.Forms.Label
+    Friend WithEvents lablsuihy1 As System.Windows.Forms.Label
+    Friend WithEvents lablsuihy3 As System.Windows.Forms.Label
+    Friend WithEvents lblsuihy6 As System.Windows.Forms.Label
+    Friend WithEvents lblsuihy5 As System.Windows.Forms.Label
+    Friend WithEvents lablsuihy4 As System.Windows.Forms.Label
+    Public WithEvents tekiyoumei4 As CsmCtl.textmoji
+    Public WithEvents aitesakimei4 As CsmCtl.textmoji
+    Public WithEvents kasihojomei4 As System.Windows.Forms.Label
+    Public WithEvents kasishoumei4 As System.Windows.Forms.Label
+    Public WithEvents kasihojo4 As CsmCtl.textex
+    Public WithEvents kasishou4 As CsmCtl.textex
+    Public WithEvents kasikamomei4 As System.Windows.Forms.Label
+    Public WithEvents kasikamoku4 As CsmCtl.textex
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Public WithEvents hinyu4 As CsmCtl.textex
+    Public WithEvents karishoumei4 As System.Windows.Forms.Label
+    Public WithEvents karishou4 As CsmCtl.textex
+    Public WithEvents kasikingaku4 As CsmCtl.textex
+    Public WithEvents karikingaku4 As CsmCtl.textex
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Public WithEvents tekiyouban4 As CsmCtl.textex
+    Public WithEvents aitesakiban4 As CsmCtl.textex
+    Public WithEvents karihojo4 As CsmCtl.textex
+    Public WithEvents karikamoku4 As CsmCtl.textex
+    Public WithEvents karikamomei4 As System.Windows.Forms.Label
+    Public WithEvents karihojomei4 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Public WithEvents Label56 As System.Windows.Forms.Label
+    Public WithEvents tekiyoumei5 As CsmCtl.textmoji
+    Public WithEvents aitesakimei5 As CsmCtl.textmoji
+    Public WithEvents kasihojomei5 As System.Windows.Forms.Label
+    Public WithEvents kasishoumei5 As System.Windows.Forms.Label
+    Public WithEvents kasihojo5 As CsmCtl.textex
+    Public WithEvents kasishou5 As CsmCtl.textex
+    Public WithEvents kasikamomei5 As System.Windows.Forms.Label
+    Public WithEvents kasikamoku5 As CsmCtl.textex
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Public WithEvents hinyu5 As CsmCtl.textex
+    Public WithEvents karishoumei5 As System.Windows.Forms.Label
+    Public WithEvents karishou5 As CsmCtl.textex
+    Public WithEvents kasikingaku5 As CsmCtl.textex
+    Public WithEvents karikingaku5 As CsmCtl.textex
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+End Class

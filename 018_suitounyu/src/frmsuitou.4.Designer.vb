@@ -1,0 +1,4 @@
+Partial Class frmsuitou
+    Inherits System.Windows.Forms.Form
+
+End Class
