@@ -438,7 +438,7 @@ Module DataTeigi
         ' The drive is fixed to C, and the settings path below is built from it.
         DriveRoot = "c:"
         str = DriveRoot & "\" & "Ginkeiri\kedatabasho.txt"
-        If System.IO.File.Exists(str) = True Then
+        If System.IO.File.Exists(IO.Path.GetFullPath(str)) = True Then
             FileOpen(FNn, str, OpenMode.Input)
             ' Input reads only the first field, which ends at a comma or the end of the line. A
             ' path containing a comma must be quoted in the file.
@@ -461,7 +461,7 @@ Module DataTeigi
     ''' control 100 wide becomes 150. xwidth and xheight must not be zero. Sizes are read from the
     ''' controls as they stand, so each call multiplies on top of any earlier scaling.
     ''' </summary>
-    Public Sub kakudai(ByVal hparent As System.Windows.Forms.Control, ByVal xwidth As Integer, ByVal xheight As Integer, ByVal ywidth As Integer, ByVal yheight As Integer, ByVal textsize As Single)
+    Public Sub kakudai(ByVal hparent As System.Windows.Forms.Control, ByVal xwidth As Integer, ByVal xheight As Integer, ByVal ywidth As Integer, ByVal yheight As Integer, Optional ByVal textsize As Single = 0)
         Dim k As System.Windows.Forms.Control
         Dim kht As Single
         For Each k In hparent.Controls

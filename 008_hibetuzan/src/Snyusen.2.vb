@@ -6,7 +6,7 @@ Partial Module Snyusen
     ''' 8, 9 and 10 do nothing. Scratch files end in .dum, and the copies in the working and backup
     ''' folders keep their working names.
     ''' </summary>
-    Public Sub datanyusen(ByVal a As Integer, ByVal b As Integer)
+    Public Sub datanyusen(ByVal a As Integer, Optional ByVal b As Integer = 0)
         Dim f2 As String
         Dim f4 As String
         Dim fs As System.IO.StreamReader = Nothing
@@ -26,7 +26,7 @@ Partial Module Snyusen
         Select Case a
             Case 0
 
-                MkDir(Sname)
+                MkDir(IO.Path.GetFullPath(Sname))
                 FileCopy(Fname & "\" & "kshogo.kei", Sname & "\" & "kshogo.dum")
                 FileCopy(Fname & "\" & "kamoku.kei", Sname & "\" & "kamoku.dum")
 
@@ -295,16 +295,16 @@ Partial Module Snyusen
                 FileOpen(2, f4, OpenMode.Random, , , Len(DescriptionBuffer))
                 ' The same compaction is applied to descriptions, keyed on tekiyouno.
                 cnt3 = 0
-                For cnt = 1 To kaidata.maxtekiyou
+                For cnt = 1 To kaidata.DescriptionCount
                     datashoki(4)
                     FileGet(1, DescriptionBuffer, cnt)
                     If DescriptionBuffer.kakunin = 1 Then
                         cnt3 = cnt3 + 1
-                        DescriptionBuffer.tekiyouno = cnt3
+                        DescriptionBuffer.DescriptionNumber = cnt3
                         FilePut(2, DescriptionBuffer, cnt3)
                     End If
                 Next
-                kaidata.maxtekiyou = cnt3
+                kaidata.DescriptionCount = cnt3
                 FileClose(1)
                 FileClose(2)
                 f2 = Sname & "\" & "hojo.dum"

@@ -88,6 +88,12 @@ Partial Module Snyusen
                     FilePut(2, dummyhojozan, AuxiliaryBuffer.hojono)
                     FileClose(2)
                 End If
+            Case 3
+                If b >= 1 Then
+                    AuxiliaryBuffer = hojo(b)
+                Else
+                    datashoki(2)
+                End If
             Case 31  '全補助に０データ入
                 sfilname = Sname & "\touhozan0.dum"
                 FileOpen(1, sfilname, OpenMode.Random, , , Len(dummyhojozan))

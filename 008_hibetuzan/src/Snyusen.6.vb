@@ -17,12 +17,12 @@ Partial Module Snyusen
                     direct = Sname & "\sortdum.dum"
                     FileOpen(2, direct, OpenMode.Random, , , Len(DescriptionBuffer))
                     cnt = 0
-                    For ix = 1 To kaidata.maxtekiyou Step 1
+                    For ix = 1 To kaidata.DescriptionCount Step 1
                         Call datashoki(4)
                         FileGet(1, DescriptionBuffer, ix)
                         ' The slot number is kept in the record so case 2 writes an edited entry
                         ' back to the same place in tekiyou.dum.
-                        DescriptionBuffer.tekiyouno = ix
+                        DescriptionBuffer.DescriptionNumber = ix
                         If DescriptionBuffer.kamokucode = b And DescriptionBuffer.kakunin = 1 Then
                             ' Codes 177 to 221 are the half-width katakana ｱ to ﾝ under the
                             ' Japanese ANSI code page. Any other first character is forced to ﾝ so
@@ -67,7 +67,7 @@ Partial Module Snyusen
                     FileOpen(1, direct, OpenMode.Random, , , Len(DescriptionBuffer))
                     ' Writes to the slot held in tekiyouno, which case 1 set when it read the
                     ' record.
-                    FilePut(1, DescriptionBuffer, DescriptionBuffer.tekiyouno)
+                    FilePut(1, DescriptionBuffer, DescriptionBuffer.DescriptionNumber)
                     FileClose(1)
                 Case 3
                     ' Case 3 reads by sort position b. A b below 1 gives a reset buffer instead of
@@ -172,15 +172,15 @@ HIRO:
                         End Select
                 End Select
                 ArchiveFolder = Trim(Mid(zen, 1, 4))
-                MkDir(DriveRoot & "\taihi")
-                MkDir(DriveRoot & "\taihi\" & ArchiveFolder)
+                MkDir(IO.Path.GetFullPath(DriveRoot & "\taihi"))
+                MkDir(IO.Path.GetFullPath(DriveRoot & "\taihi\" & ArchiveFolder))
                 dna1 = Trim(Mid(zen, 1, 4))
                 dna2 = Trim(Mid(zen, 6, 2))
                 dnasai = dna1 & dna2
                 ' For zen "ABCDEFGH" the path becomes taihi\ABCD\ABCDFG, with the fifth character
                 ' skipped.
                 ArchiveFolder = ArchiveFolder & "\" & dnasai
-                MkDir(DriveRoot & "\taihi\" & ArchiveFolder)
+                MkDir(IO.Path.GetFullPath(DriveRoot & "\taihi\" & ArchiveFolder))
         End Select
     End Sub
     Public Sub shouhikubunsentaku(ByVal a As Integer)

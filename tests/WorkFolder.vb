@@ -1,0 +1,50 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Base of every test: a fresh temporary working folder with its own c: folder, holding the data
+''' files that run.sh puts beside the programs (*.csv, *.bmp of the output folder).
+''' </summary>
+Public MustInherit Class WorkFolder
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String
+    Private ReadOnly before As String = Environment.CurrentDirectory
+
+    Protected Sub New()
+        Folder = Path.Combine(Path.GetTempPath(), "kkt" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Folder, "c:", "kosumodum"))
+        Directory.CreateDirectory(Path.Combine(Folder, "c:", "Ginkeiri"))
+        Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
+        For Each f As String In Directory.GetFiles(bin, "*.csv").Concat(Directory.GetFiles(bin, "*.bmp"))
+            File.Copy(f, Path.Combine(Folder, Path.GetFileName(f)))
+        Next
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    ''' <summary>A file under the working folder, given as the programs name it (c:\kosumodum\x).</summary>
+    Protected Function C(ByVal windowsPath As String) As String
+        Return Path.Combine(Folder, windowsPath.Replace("\", "/"))
+    End Function
+
+    ''' <summary>Raises a key on a control as a user's key press does (its protected OnKeyDown).</summary>
+    Protected Shared Function Press(ByVal ctl As Control, ByVal key As Keys) As KeyEventArgs
+        Dim e As New KeyEventArgs(key)
+        ctl.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
+        Application.DoEvents()
+        Return e
+    End Function
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Environment.CurrentDirectory = before
+        Try
+            Directory.Delete(Folder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+End Class
