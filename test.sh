@@ -3,7 +3,8 @@
 # PARTS=017* ./test.sh builds and tests those parts only; extra arguments go to the xunit runner.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build kantankeiri.sln -nologo -v:q -clp:ErrorsOnly ${PARTS:+-p:Parts=$PARTS}
+if [ -n "${PARTS:-}" ]; then proj=tests/Tests.vbproj; else proj=kantankeiri.sln; fi
+dotnet build "$proj" -nologo -v:q -clp:ErrorsOnly ${PARTS:+-p:Parts=$PARTS}
 . stubs/env.sh
 out="${SuiteOut:-$PWD/}bin"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
