@@ -499,6 +499,13 @@ Public Class frmzansentaku
 
     End Sub
 
+    Private Sub suihojonyu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles suihojonyu.KeyDown
+        Select Case e.KeyCode
+            Case Keys.PageDown, Keys.PageUp
+                Call hyousentaku(0, e.KeyCode)
+        End Select
+    End Sub
+
     Private Sub suihojonyu_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles suihojonyu.LostFocus
         Dim w_code As String
 
