@@ -100,13 +100,13 @@ Public Class frmkisyuzan
                     If DataTeigi.tekiyouno + x > DataTeigi.tekiyoumax Then
                         DataTeigi.dummyhyouji(x).mei = Space(10)
                     Else
-                        ' The row is read from dummytekiyou right after this call, so the call has
+                        ' The row is read from DescriptionBuffer right after this call, so the call has
                         ' to come before the read.
                         Snyusen.tekiyounyusen(3, DataTeigi.tekiyouno + x, 0)
-                        hyouzi = Mid(DataTeigi.dummytekiyou.mei, 1, 10)
+                        hyouzi = Mid(DataTeigi.DescriptionBuffer.mei, 1, 10)
                         DataTeigi.dummyhyouji(x).iro = 1
                         DataTeigi.dummyhyouji(x).mei = Str(DataTeigi.tekiyouno + x) & "(" & _
-                        DataTeigi.dummytekiyou.senkana & "):" & hyouzi
+                        DataTeigi.DescriptionBuffer.senkana & "):" & hyouzi
                     End If
                 Next
 
@@ -426,13 +426,13 @@ Public Class frmkisyuzan
                 hojokarinyu.Text = 0
                 hojokasinyu.Text = 0
             Case 2
-                DataTeigi.dummyhojo.kakunin = 0
-                DataTeigi.dummyhojo.hojono = 0
-                DataTeigi.dummyhojo.hojo = 0
-                DataTeigi.dummyhojo.kamokuno = 0
-                DataTeigi.dummyhojo.kamokucode = 0
-                DataTeigi.dummyhojo.senkana = Space(1)
-                DataTeigi.dummyhojo.mei = Space(24)
+                DataTeigi.AuxiliaryBuffer.kakunin = 0
+                DataTeigi.AuxiliaryBuffer.hojono = 0
+                DataTeigi.AuxiliaryBuffer.hojo = 0
+                DataTeigi.AuxiliaryBuffer.kamokuno = 0
+                DataTeigi.AuxiliaryBuffer.kamokucode = 0
+                DataTeigi.AuxiliaryBuffer.senkana = Space(1)
+                DataTeigi.AuxiliaryBuffer.mei = Space(24)
             Case 3
                 DataTeigi.dummyaitesaki.kakunin = 0
                 DataTeigi.dummyaitesaki.aitesakino = 0
@@ -441,12 +441,12 @@ Public Class frmkisyuzan
                 DataTeigi.dummyaitesaki.senkana = Space(1)
                 DataTeigi.dummyaitesaki.mei = Space(24)
             Case 4
-                DataTeigi.dummytekiyou.kakunin = 0
-                DataTeigi.dummytekiyou.tekiyouno = 0
-                DataTeigi.dummytekiyou.kamokuno = 0
-                DataTeigi.dummytekiyou.kamokucode = 0
-                DataTeigi.dummytekiyou.senkana = Space(1)
-                DataTeigi.dummytekiyou.mei = Space(32)
+                DataTeigi.DescriptionBuffer.kakunin = 0
+                DataTeigi.DescriptionBuffer.DescriptionNumber = 0
+                DataTeigi.DescriptionBuffer.kamokuno = 0
+                DataTeigi.DescriptionBuffer.kamokucode = 0
+                DataTeigi.DescriptionBuffer.senkana = Space(1)
+                DataTeigi.DescriptionBuffer.mei = Space(32)
         End Select
     End Sub
     Private Sub kamokunyu_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles kamokunyu.GotFocus
@@ -619,9 +619,7 @@ Public Class frmkisyuzan
                 Snyusen.kamokunyusen(1, 0, 0)
                 DataTeigi.kamokuno = 1
                 hyousentaku(3, 0)
-            ' hyousentaku pages only on PageDown and PageUp, so these keys redraw the current
-            ' page.
-            Case Keys.Left, Keys.Right
+            Case Keys.PageUp, Keys.PageDown
                 hyousentaku(3, e.KeyCode)
 
             Case Keys.Enter, Keys.Down

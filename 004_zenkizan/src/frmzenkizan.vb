@@ -182,11 +182,11 @@ Public Class frmzenkizan
                     If tekiyouno + c > tekiyoumax Then
                         dummyhyouji(c).mei = Space(10)
                     Else
-                        ' This call loads dummytekiyou, so it must run before the name is read on
+                        ' This call loads DescriptionBuffer, so it must run before the name is read on
                         ' the next line.
                         tekiyounyusen(3, tekiyouno + c, 0)
-                        tanmei = Mid$(dummytekiyou.mei, 1, 10)
-                        dummyhyouji(c).mei = Str(tekiyouno + c) & "(" & dummytekiyou.senkana & "):" & tanmei
+                        tanmei = Mid$(DescriptionBuffer.mei, 1, 10)
+                        dummyhyouji(c).mei = Str(tekiyouno + c) & "(" & DescriptionBuffer.senkana & "):" & tanmei
                     End If
                 Next c
 
@@ -534,7 +534,7 @@ Public Class frmzenkizan
         Dim mokunyu As String
         mokunyu = suihojonyu.Text
         If Val(mokunyu) >= 1 Then
-            hojonyusen(9, dummykarihojono(0), dummyhojo.hojo)
+            hojonyusen(9, dummykarihojono(0), AuxiliaryBuffer.hojo)
         End If
 
     End Sub

@@ -4,15 +4,15 @@
 ''' </summary>
 Module zenzanteigi
     '表示残高
-    Public hyouzan(14) As TGkamokuzan
+    Public hyouzan(14) As AccountBalanceRecord
     '前月以前試算表残高
     '当月以前試算表残高
-    Public toutukizan(216) As TGkamokuzan
+    Public toutukizan(216) As AccountBalanceRecord
     ''' <summary>
     ''' Indexes 1 to 216 match record numbers 1 to 216 in each balance file. Index 0 is never filled
     ''' by the routines here.
     ''' </summary>
-    Public maetukizan(216) As TGkamokuzan
+    Public maetukizan(216) As AccountBalanceRecord
 
 
     ''' <summary>
@@ -30,8 +30,8 @@ Module zenzanteigi
 
         ' Every routine resets the working folder itself, so none depends on a caller having set
         ' it.
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
 
         Select Case b
 
@@ -124,8 +124,8 @@ Module zenzanteigi
     ''' </summary>
     Public Sub zenzankakikomi(ByVal b As Integer)
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
 
         Select Case b
             Case 0
@@ -207,8 +207,8 @@ Module zenzanteigi
     ''' </summary>
     Public Sub zenzankousin(ByVal b As Integer)
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
 
         ' When kata is 3, the work goes to kozenzankousin instead.
         If kata = 3 Then
@@ -382,8 +382,8 @@ Module zenzanteigi
     ''' </summary>
     Public Sub kozenzankousin(ByVal b As Integer)
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         Dim i As Integer
         Dim fn As String
         Dim ii As Integer
@@ -541,8 +541,8 @@ Module zenzanteigi
     Public Sub zankeisan()
 
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         Dim fn As String
         Dim tl As Integer
 
@@ -575,8 +575,8 @@ Module zenzanteigi
     Public Sub hozanyomikomi()
 
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         Dim fn As String
         Dim hk As Integer
         Dim tk As Integer
@@ -636,8 +636,8 @@ Module zenzanteigi
     Public Sub hozankakikomi()
 
 
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         Dim fn As String
         Dim i As Integer
         Dim j As Integer

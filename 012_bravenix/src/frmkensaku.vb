@@ -335,11 +335,11 @@ Public Class frmkensaku
                     If tekiyouno + i > tekiyoumax Then
                         dummyhyouji(i).mei = Space(10)
                     Else
-                        ' Same per-row load as the counterparty list, into dummytekiyou.
+                        ' Same per-row load as the counterparty list, into DescriptionBuffer.
                         Call tekiyounyusen(3, tekiyouno + i, 0)
-                        mojiretu = Mid(dummytekiyou.mei, 1, 10)
+                        mojiretu = Mid(DescriptionBuffer.mei, 1, 10)
                         dummyhyouji(i).iro = 1
-                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & dummytekiyou.senkana & "):" & mojiretu
+                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & DescriptionBuffer.senkana & "):" & mojiretu
                     End If
 
                 Next
@@ -524,10 +524,10 @@ Public Class frmkensaku
                 ' Only 1 to hojomax index hyouhojo. An out-of-range number clears the name label
                 ' but leaves the hojo and hojono already in senkarikamoku.
                 If Val(moji) >= 1 And Val(moji) <= hojomax Then
-                    dummyhojo = hyouhojo(Val(moji))
-                    kskarihojomei.Text = dummyhojo.hyouhomei
+                    AuxiliaryBuffer = hyouhojo(Val(moji))
+                    kskarihojomei.Text = AuxiliaryBuffer.hyouhomei
                     senkarikamoku.hojo = kskarihojo.Value
-                    senkarikamoku.hojono = dummyhojo.hojono
+                    senkarikamoku.hojono = AuxiliaryBuffer.hojono
                 Else
                     kskarihojomei.Text = ""
                 End If
@@ -634,7 +634,7 @@ Public Class frmkensaku
                 Call hyousentaku(2, 0)
             Case Keys.Enter
                 Call tekiyounyusen(3, kstekiyouban.Value, 0)
-                kstekiyoumei.Text = Trim(dummytekiyou.mei)
+                kstekiyoumei.Text = Trim(DescriptionBuffer.mei)
                 kstekiyoumei.Focus()
         End Select
     End Sub
@@ -750,10 +750,10 @@ Public Class frmkensaku
                 ' Same rule as the debit side: an out-of-range number clears only the name label,
                 ' and the earlier hojo and hojono stay in senkasikamoku.
                 If Val(moji) >= 1 And Val(moji) <= hojomax Then
-                    dummyhojo = hyouhojo(Val(moji))
-                    kskasihojomei.Text = dummyhojo.hyouhomei
+                    AuxiliaryBuffer = hyouhojo(Val(moji))
+                    kskasihojomei.Text = AuxiliaryBuffer.hyouhomei
                     senkasikamoku.hojo = kskasihojo.Value
-                    senkasikamoku.hojono = dummyhojo.hojono
+                    senkasikamoku.hojono = AuxiliaryBuffer.hojono
                 Else
                     kskasihojomei.Text = ""
                 End If

@@ -100,18 +100,18 @@ Partial Public Class frmnensiwa
                 ' an empty field, where Val gives 0. So the row always ends up with a sub-account.
                 ' Example: with hojomax 5, typing 7 selects entry 1.
                 If Val(kamokumei) >= 1 And Val(kamokumei) <= hojomax Then
-                    dummyhojo = hyouhojo(Val(kamokumei))
+                    AuxiliaryBuffer = hyouhojo(Val(kamokumei))
                     Call okikaehojo(2, 2, Val(idx))
-                    senkasikamoku.hojo = dummyhojo.hojo
-                    senkasikamoku.hojono = dummyhojo.hojono
-                    dummykasihojono(Val(idx)) = dummyhojo.hojono
+                    senkasikamoku.hojo = AuxiliaryBuffer.hojo
+                    senkasikamoku.hojono = AuxiliaryBuffer.hojono
+                    dummykasihojono(Val(idx)) = AuxiliaryBuffer.hojono
                 Else
                     kamokumei = "1"
-                    dummyhojo = hyouhojo(Val(kamokumei))
+                    AuxiliaryBuffer = hyouhojo(Val(kamokumei))
                     Call okikaehojo(2, 2, Val(idx))
-                    senkasikamoku.hojo = dummyhojo.hojo
-                    senkasikamoku.hojono = dummyhojo.hojono
-                    dummykasihojono(Val(idx)) = dummyhojo.hojono
+                    senkasikamoku.hojo = AuxiliaryBuffer.hojo
+                    senkasikamoku.hojono = AuxiliaryBuffer.hojono
+                    dummykasihojono(Val(idx)) = AuxiliaryBuffer.hojono
                 End If
 
                 ' The next field is chosen by the debit account's kakunin. A value of 9 moves to
@@ -376,12 +376,12 @@ Partial Public Class frmnensiwa
                 Else
                     datashoki(4)
                     If aitesakinonyu.Value >= tekiyoumax + 1 Then
-                        dummytekiyou.kakunin = 0
+                        DescriptionBuffer.kakunin = 0
                         aitesakinonyu.Value = tekiyoumax + 1
                     Else
                         tekiyounyusen(3, aitesakinonyu.Value, 0)
-                        aitesakikananyu.Text = dummytekiyou.senkana
-                        aitesakimeinyu.Text = Trim(dummytekiyou.mei)
+                        aitesakikananyu.Text = DescriptionBuffer.senkana
+                        aitesakimeinyu.Text = Trim(DescriptionBuffer.mei)
                     End If
 
                 End If
@@ -412,16 +412,16 @@ Partial Public Class frmnensiwa
                     datanyusen(3, 0)
                     aitesakinyusen(2, 0, 0)
                 Else
-                    If dummytekiyou.kakunin = 0 Then
-                        kaidata.maxtekiyou = kaidata.maxtekiyou + 1
-                        dummytekiyou.kakunin = 1
-                        dummytekiyou.tekiyouno = kaidata.maxtekiyou
+                    If DescriptionBuffer.kakunin = 0 Then
+                        kaidata.DescriptionCount = kaidata.DescriptionCount + 1
+                        DescriptionBuffer.kakunin = 1
+                        DescriptionBuffer.DescriptionNumber = kaidata.DescriptionCount
                     End If
 
-                    dummytekiyou.senkana = aitesakikananyu.Text
-                    dummytekiyou.kamokuno = senkarikamoku.kamokuno
-                    dummytekiyou.kamokucode = senkarikamoku.kamokucode
-                    dummytekiyou.mei = aitesakimeinyu.Text
+                    DescriptionBuffer.senkana = aitesakikananyu.Text
+                    DescriptionBuffer.kamokuno = senkarikamoku.kamokuno
+                    DescriptionBuffer.kamokucode = senkarikamoku.kamokucode
+                    DescriptionBuffer.mei = aitesakimeinyu.Text
                     datanyusen(3, 0)
                     tekiyounyusen(2, 0, 0)
 
@@ -440,15 +440,15 @@ Partial Public Class frmnensiwa
                     datanyusen(3, 0)
                     aitesakinyusen(2, 0, 0)
                 Else
-                    If dummytekiyou.kakunin = 0 Then
-                        kaidata.maxtekiyou = kaidata.maxtekiyou + 1
-                        dummytekiyou.kakunin = 1
-                        dummytekiyou.tekiyouno = kaidata.maxtekiyou
+                    If DescriptionBuffer.kakunin = 0 Then
+                        kaidata.DescriptionCount = kaidata.DescriptionCount + 1
+                        DescriptionBuffer.kakunin = 1
+                        DescriptionBuffer.DescriptionNumber = kaidata.DescriptionCount
                     End If
-                    dummytekiyou.kamokuno = senkasikamoku.kamokuno
-                    dummytekiyou.kamokucode = senkasikamoku.kamokucode
-                    dummytekiyou.senkana = aitesakikananyu.Text
-                    dummytekiyou.mei = aitesakimeinyu.Text
+                    DescriptionBuffer.kamokuno = senkasikamoku.kamokuno
+                    DescriptionBuffer.kamokucode = senkasikamoku.kamokucode
+                    DescriptionBuffer.senkana = aitesakikananyu.Text
+                    DescriptionBuffer.mei = aitesakimeinyu.Text
                     datanyusen(3, 0)
                     tekiyounyusen(2, 0, 0)
                 End If
@@ -460,8 +460,8 @@ Partial Public Class frmnensiwa
                     End If
 
                 Else
-                    If dummytekiyou.kakunin = 1 Then
-                        dummytekiyou.kakunin = 9
+                    If DescriptionBuffer.kakunin = 1 Then
+                        DescriptionBuffer.kakunin = 9
                         tekiyounyusen(2, 0, 0)
                     End If
                 End If

@@ -80,25 +80,25 @@ Partial Public Class frmnensiwa
                 Select Case c
                     Case 1
                         ' The lookup must run before the next line, because the name is read from
-                        ' dummytekiyou, which this call is expected to fill. If the order is
-                        ' swapped, the row gets whatever dummytekiyou held from an earlier lookup.
+                        ' DescriptionBuffer, which this call is expected to fill. If the order is
+                        ' swapped, the row gets whatever DescriptionBuffer held from an earlier lookup.
                         Call tekiyounyusen(3, tekiyouban1.Value, 0)
-                        Me.tekiyoumei1.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei1.Text = Trim(DescriptionBuffer.mei)
                     Case 2
                         Call tekiyounyusen(3, tekiyouban2.Value, 0)
-                        Me.tekiyoumei2.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei2.Text = Trim(DescriptionBuffer.mei)
                     Case 3
                         Call tekiyounyusen(3, tekiyouban3.Value, 0)
-                        Me.tekiyoumei3.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei3.Text = Trim(DescriptionBuffer.mei)
                     Case 4
                         Call tekiyounyusen(3, tekiyouban4.Value, 0)
-                        Me.tekiyoumei4.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei4.Text = Trim(DescriptionBuffer.mei)
                     Case 5
                         Call tekiyounyusen(3, tekiyouban5.Value, 0)
-                        Me.tekiyoumei5.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei5.Text = Trim(DescriptionBuffer.mei)
                     Case 6
                         Call tekiyounyusen(3, tekiyouban6.Value, 0)
-                        Me.tekiyoumei6.Text = Trim(dummytekiyou.mei)
+                        Me.tekiyoumei6.Text = Trim(DescriptionBuffer.mei)
                 End Select
             ' Only the code is cleared; tekiyoumei keeps its text.
             Case 9

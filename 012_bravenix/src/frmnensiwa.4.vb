@@ -129,58 +129,58 @@ Partial Public Class frmnensiwa
                         Call hojonyusen(1, DataTeigi.siwake.karicode, 0)
                         Dim i As Integer
                         ' The scan covers entries 1 to hojomax and stops at the first hojono equal
-                        ' to karihojono. When no entry matches, this loop leaves dummyhojo as it
+                        ' to karihojono. When no entry matches, this loop leaves AuxiliaryBuffer as it
                         ' was, and the row is filled from whatever it already held.
                         For i = 1 To DataTeigi.hojomax
                             If DataTeigi.hyouhojo(i).hojono = DataTeigi.siwake.karihojono Then
-                                DataTeigi.dummyhojo = DataTeigi.hyouhojo(i)
+                                DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(i)
                                 Exit For
                             End If
                         Next
                         ' Both the sub-account name and its sortno go into row c.
                         Select Case c
                             Case 1
-                                karihojomei1.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo1.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei1.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo1.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 2
-                                karihojomei2.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo2.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei2.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo2.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 3
-                                karihojomei3.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo3.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei3.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo3.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 4
-                                karihojomei4.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo4.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei4.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo4.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 5
-                                karihojomei5.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo5.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei5.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo5.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 6
-                                karihojomei6.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo6.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei6.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo6.Text = DataTeigi.AuxiliaryBuffer.sortno
                         End Select
 
-                    ' No lookup happens here. The row is filled from dummyhojo as it stands, so
+                    ' No lookup happens here. The row is filled from AuxiliaryBuffer as it stands, so
                     ' the caller must have set it beforehand.
                     Case 2
                         Select Case c
                             Case 1
-                                karihojomei1.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo1.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei1.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo1.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 2
-                                karihojomei2.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo2.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei2.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo2.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 3
-                                karihojomei3.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo3.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei3.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo3.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 4
-                                karihojomei4.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo4.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei4.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo4.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 5
-                                karihojomei5.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo5.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei5.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo5.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 6
-                                karihojomei6.Text = DataTeigi.dummyhojo.hyouhomei
-                                karihojo6.Text = DataTeigi.dummyhojo.sortno
+                                karihojomei6.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                karihojo6.Text = DataTeigi.AuxiliaryBuffer.sortno
                         End Select
                     ' Copies only the sub-account code from the row above; the name field of the
                     ' target row is left unchanged. For example, c=4 copies karihojo3 into
@@ -247,52 +247,52 @@ Partial Public Class frmnensiwa
                         Dim i As Integer
                         For i = 1 To DataTeigi.hojomax
                             If DataTeigi.hyouhojo(i).hojono = DataTeigi.siwake.kasihojono Then
-                                DataTeigi.dummyhojo = DataTeigi.hyouhojo(i)
+                                DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(i)
                                 Exit For
                             End If
                         Next
                         Select Case c
                             Case 1
-                                kasihojomei1.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo1.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei1.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo1.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 2
-                                kasihojomei2.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo2.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei2.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo2.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 3
-                                kasihojomei3.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo3.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei3.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo3.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 4
-                                kasihojomei4.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo4.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei4.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo4.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 5
-                                kasihojomei5.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo5.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei5.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo5.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 6
-                                kasihojomei6.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo6.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei6.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo6.Text = DataTeigi.AuxiliaryBuffer.sortno
                         End Select
-                    ' As on the debit side, the row is filled straight from dummyhojo with no
+                    ' As on the debit side, the row is filled straight from AuxiliaryBuffer with no
                     ' lookup.
                     Case 2
                         Select Case c
                             Case 1
-                                kasihojomei1.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo1.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei1.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo1.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 2
-                                kasihojomei2.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo2.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei2.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo2.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 3
-                                kasihojomei3.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo3.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei3.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo3.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 4
-                                kasihojomei4.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo4.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei4.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo4.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 5
-                                kasihojomei5.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo5.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei5.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo5.Text = DataTeigi.AuxiliaryBuffer.sortno
                             Case 6
-                                kasihojomei6.Text = DataTeigi.dummyhojo.hyouhomei
-                                kasihojo6.Text = DataTeigi.dummyhojo.sortno
+                                kasihojomei6.Text = DataTeigi.AuxiliaryBuffer.hyouhomei
+                                kasihojo6.Text = DataTeigi.AuxiliaryBuffer.sortno
                         End Select
 
                     Case 9

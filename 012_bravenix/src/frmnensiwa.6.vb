@@ -191,22 +191,22 @@ Partial Public Class frmnensiwa
                 siwake.kasikingaku = 0
                 siwake.aitesakino = 0
                 ' The width 24 here equals dummyaitesaki.mei in mode 3, and siwake.tekiyou at 32
-                ' equals dummytekiyou.mei in mode 4.
+                ' equals DescriptionBuffer.mei in mode 4.
                 siwake.aitesaki = Space(24)
                 siwake.tekiyouno = 0
                 siwake.tekiyou = Space(32)
                 siwake.dummydata1 = Space(7)
                 siwake.denban = 0
-            Case 2 'dummyhojoのクリア
-                dummyhojo.kakunin = 0
-                dummyhojo.hojono = 0
-                dummyhojo.hojo = 0
-                dummyhojo.kamokuno = 0
-                dummyhojo.kamokucode = 0
+            Case 2 'AuxiliaryBufferのクリア
+                AuxiliaryBuffer.kakunin = 0
+                AuxiliaryBuffer.hojono = 0
+                AuxiliaryBuffer.hojo = 0
+                AuxiliaryBuffer.kamokuno = 0
+                AuxiliaryBuffer.kamokucode = 0
                 ' Mode 3 uses the same widths for senkana and mei. Mode 4 differs only in making
                 ' mei 32 wide.
-                dummyhojo.senkana = Space(1)
-                dummyhojo.mei = Space(24)
+                AuxiliaryBuffer.senkana = Space(1)
+                AuxiliaryBuffer.mei = Space(24)
             Case 3  'dummyaitesakiのクリア
                 dummyaitesaki.kakunin = 0
                 dummyaitesaki.aitesakino = 0
@@ -214,13 +214,13 @@ Partial Public Class frmnensiwa
                 dummyaitesaki.kamokucode = 0
                 dummyaitesaki.senkana = Space(1)
                 dummyaitesaki.mei = Space(24)
-            Case 4 'dummytekiyouのクリア
-                dummytekiyou.kakunin = 0
-                dummytekiyou.tekiyouno = 0
-                dummytekiyou.kamokuno = 0
-                dummytekiyou.kamokucode = 0
-                dummytekiyou.senkana = Space(1)
-                dummytekiyou.mei = Space(32)
+            Case 4 'DescriptionBufferのクリア
+                DescriptionBuffer.kakunin = 0
+                DescriptionBuffer.DescriptionNumber = 0
+                DescriptionBuffer.kamokuno = 0
+                DescriptionBuffer.kamokucode = 0
+                DescriptionBuffer.senkana = Space(1)
+                DescriptionBuffer.mei = Space(32)
             Case 5 '入力・データ保持
                 ' The caller must load siwake first. This mode stores it as row b's record, takes
                 ' densortnum(b) from its densort, and then draws it. Mode 8 runs the same steps,
@@ -948,7 +948,7 @@ Partial Public Class frmnensiwa
                 ' Resets stored records only. densortnum and the row controls keep their values,
                 ' so a redraw is needed for the screen to match. Field widths are the same as in
                 ' modes 1 and 11.
-                For i = 0 To 5
+                For i = 1 To 6
                     hyousiwake(i).flag = 0
                     hyousiwake(i).denno = 0
                     hyousiwake(i).denshurui = 0

@@ -212,12 +212,12 @@ Partial Public Class frmnensiwa
                     If tekiyouno + i > tekiyoumax Then
                         dummyhyouji(i).mei = Space(10)
                     Else
-                        ' As with the previous list, each row reads dummytekiyou right after this
+                        ' As with the previous list, each row reads DescriptionBuffer right after this
                         ' call.
                         Call tekiyounyusen(3, tekiyouno + i, 0)
-                        tempmei = Mid(dummytekiyou.mei, 1, 10)
+                        tempmei = Mid(DescriptionBuffer.mei, 1, 10)
                         dummyhyouji(i).iro = 1
-                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & dummytekiyou.senkana & "):" & tempmei
+                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & DescriptionBuffer.senkana & "):" & tempmei
                     End If
                 Next
                 Call hyoujikoumoku()

@@ -106,22 +106,22 @@ Partial Public Class frmnensiwa
                 ' hojomax = 20, "7" takes hyouhojo(7) and "25" takes hyouhojo(1). The box text
                 ' itself is not changed here.
                 If Val(karihojotext) >= 1 And Val(karihojotext) <= hojomax Then
-                    dummyhojo = hyouhojo(Val(karihojotext))
+                    AuxiliaryBuffer = hyouhojo(Val(karihojotext))
 
                 Else
                     karihojotext = "1"
-                    dummyhojo = hyouhojo(Val(karihojotext))
+                    AuxiliaryBuffer = hyouhojo(Val(karihojotext))
 
                 End If
 
 
-                ' okikaehojo(1, 2, row) runs after dummyhojo is chosen. senkarikamoku and
+                ' okikaehojo(1, 2, row) runs after AuxiliaryBuffer is chosen. senkarikamoku and
                 ' dummykarihojono(row) are then both set from that same entry, so they stay in
                 ' step.
                 okikaehojo(1, 2, Val(cntname))
-                senkarikamoku.hojo = dummyhojo.hojo
-                senkarikamoku.hojono = dummyhojo.hojono
-                dummykarihojono(Val(cntname)) = dummyhojo.hojono
+                senkarikamoku.hojo = AuxiliaryBuffer.hojo
+                senkarikamoku.hojono = AuxiliaryBuffer.hojono
+                dummykarihojono(Val(cntname)) = AuxiliaryBuffer.hojono
 
 
                 Select Case Val(cntname)

@@ -13,8 +13,8 @@ Module nennyusen
     Public Sub nensiwakenyusen(ByVal a As Integer, ByVal b As Integer)
         '帳簿の年月選択のマスタファイルより抽出する  
         Dim ks As String = ""
-        DataTeigi.HDdrv = "c:"
-        DataTeigi.Sname = DataTeigi.HDdrv & "\kosumodum"
+        DataTeigi.DriveRoot = "c:"
+        DataTeigi.Sname = DataTeigi.DriveRoot & "\kosumodum"
         Dim ncod As Integer
         Dim buf As String
         Dim i, j, k, ecount As Integer

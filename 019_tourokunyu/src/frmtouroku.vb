@@ -245,9 +245,9 @@ Public Class frmtouroku
                         dummyhyouji(i).mei = Space(10)
                     Else
                         Call tekiyounyusen(3, tekiyouno + i, 0)
-                        mei = Mid(dummytekiyou.mei, 1, 10)
+                        mei = Mid(DescriptionBuffer.mei, 1, 10)
                         dummyhyouji(i).iro = 1
-                        waku = {Str(tekiyouno + i), "(", dummytekiyou.senkana, "):", mei}
+                        waku = {Str(tekiyouno + i), "(", DescriptionBuffer.senkana, "):", mei}
                         dummyhyouji(i).mei = String.Concat(waku)
                     End If
                     i = i + 1
@@ -591,8 +591,8 @@ Public Class frmtouroku
         Else
             ' Loading an existing entry replaces all of henhojo, including the account number and
             ' code set by the code lookup. From here on they come from the stored entry.
-            dummyhojo = hyouhojo(CInt(Val(hojononyu.Value)))
-            henhojo = dummyhojo
+            AuxiliaryBuffer = hyouhojo(CInt(Val(hojononyu.Value)))
+            henhojo = AuxiliaryBuffer
             hojokananyu.Text = henhojo.senkana
             hojomeinyu.Text = henhojo.mei
             hyouhomeinyu.Text = henhojo.hyouhomei
@@ -626,10 +626,10 @@ Public Class frmtouroku
             henhojo.hojono = kaidata.maxhojo
         End If
 
-        dummyhojo = henhojo
+        AuxiliaryBuffer = henhojo
         ' Saving any sub-account also sets the account's sub-account flag. Button5 is the only
         ' place shown that clears it.
-        kamoku(dummyhojo.kamokuno).hojoflag = 1
+        kamoku(AuxiliaryBuffer.kamokuno).hojoflag = 1
         Call datanyusen(3, 0)
         Call hojonyusen(2, 0, 0)
         pichojohen.Visible = False
@@ -686,6 +686,7 @@ Public Class frmtouroku
         If henhojo.kakunin = 1 Then
             '空白
             henhojo.kakunin = 9
+            AuxiliaryBuffer = henhojo
             Call hojonyusen(2, 0, 0)
         End If
         pichojohen.Visible = False
@@ -694,9 +695,9 @@ Public Class frmtouroku
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        ' Uses dummyhojo.kamokuno. That value is set only by loading an existing entry or by
+        ' Uses AuxiliaryBuffer.kamokuno. That value is set only by loading an existing entry or by
         ' saving, not by the code lookup alone.
-        kamoku(dummyhojo.kamokuno).hojoflag = 0
+        kamoku(AuxiliaryBuffer.kamokuno).hojoflag = 0
         pichojohen.Visible = False
         kamokuhyou.Visible = False
 
