@@ -85,22 +85,22 @@ Partial Public Class frmsiwakenyu
                         ' the call has to stay first.
                         Call tekiyounyusen(3, tekiyouban1.Value, 0)
                         ' Trim drops leading and trailing spaces and turns Nothing into "".
-                        tekiyoumei1.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei1.Text = Trim(DescriptionBuffer.mei)
                     Case 2
                         Call tekiyounyusen(3, tekiyouban2.Value, 0)
-                        tekiyoumei2.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei2.Text = Trim(DescriptionBuffer.mei)
                     Case 3
                         Call tekiyounyusen(3, tekiyouban3.Value, 0)
-                        tekiyoumei3.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei3.Text = Trim(DescriptionBuffer.mei)
                     Case 4
                         Call tekiyounyusen(3, tekiyouban4.Value, 0)
-                        tekiyoumei4.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei4.Text = Trim(DescriptionBuffer.mei)
                     Case 5
                         Call tekiyounyusen(3, tekiyouban5.Value, 0)
-                        tekiyoumei5.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei5.Text = Trim(DescriptionBuffer.mei)
                     Case 6
                         Call tekiyounyusen(3, tekiyouban6.Value, 0)
-                        tekiyoumei6.Text = Trim(dummytekiyou.mei)
+                        tekiyoumei6.Text = Trim(DescriptionBuffer.mei)
                 End Select
             Case 9
                 ' Clears only the code. The description name in the row is left as it is.

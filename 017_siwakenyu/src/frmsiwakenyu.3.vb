@@ -18,7 +18,7 @@ Partial Public Class frmsiwakenyu
                         ' account code.
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.karihojono Then
-                                dummyhojo = hyouhojo(i)
+                                AuxiliaryBuffer = hyouhojo(i)
                                 ' The first match wins, so a duplicate hojono later in the table
                                 ' is never reached. If no entry matches, dummyhojo is not reset
                                 ' and keeps what it held before, and the row is filled from that.
@@ -27,24 +27,24 @@ Partial Public Class frmsiwakenyu
                         Next
                         Select Case c
                             Case 1
-                                karihojomei1.Text = dummyhojo.hyouhomei
+                                karihojomei1.Text = AuxiliaryBuffer.hyouhomei
                                 ' The box gets sortno, while the search above matched on hojono.
-                                karihojo1.Text = dummyhojo.sortno
+                                karihojo1.Text = AuxiliaryBuffer.sortno
                             Case 2
-                                karihojomei2.Text = dummyhojo.hyouhomei
-                                karihojo2.Text = dummyhojo.sortno
+                                karihojomei2.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo2.Text = AuxiliaryBuffer.sortno
                             Case 3
-                                karihojomei3.Text = dummyhojo.hyouhomei
-                                karihojo3.Text = dummyhojo.sortno
+                                karihojomei3.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo3.Text = AuxiliaryBuffer.sortno
                             Case 4
-                                karihojomei4.Text = dummyhojo.hyouhomei
-                                karihojo4.Text = dummyhojo.sortno
+                                karihojomei4.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo4.Text = AuxiliaryBuffer.sortno
                             Case 5
-                                karihojomei5.Text = dummyhojo.hyouhomei
-                                karihojo5.Text = dummyhojo.sortno
+                                karihojomei5.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo5.Text = AuxiliaryBuffer.sortno
                             Case 6
-                                karihojomei6.Text = dummyhojo.hyouhomei
-                                karihojo6.Text = dummyhojo.sortno
+                                karihojomei6.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo6.Text = AuxiliaryBuffer.sortno
                         End Select
                     ' Mode 2 does no search. It writes dummyhojo as it currently stands, so
                     ' dummyhojo must already hold the wanted entry, for instance from an earlier
@@ -52,23 +52,23 @@ Partial Public Class frmsiwakenyu
                     Case 2  'コピー
                         Select Case c
                             Case 1
-                                karihojomei1.Text = dummyhojo.hyouhomei
-                                karihojo1.Text = dummyhojo.sortno
+                                karihojomei1.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo1.Text = AuxiliaryBuffer.sortno
                             Case 2
-                                karihojomei2.Text = dummyhojo.hyouhomei
-                                karihojo2.Text = dummyhojo.sortno
+                                karihojomei2.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo2.Text = AuxiliaryBuffer.sortno
                             Case 3
-                                karihojomei3.Text = dummyhojo.hyouhomei
-                                karihojo3.Text = dummyhojo.sortno
+                                karihojomei3.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo3.Text = AuxiliaryBuffer.sortno
                             Case 4
-                                karihojomei4.Text = dummyhojo.hyouhomei
-                                karihojo4.Text = dummyhojo.sortno
+                                karihojomei4.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo4.Text = AuxiliaryBuffer.sortno
                             Case 5
-                                karihojomei5.Text = dummyhojo.hyouhomei
-                                karihojo5.Text = dummyhojo.sortno
+                                karihojomei5.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo5.Text = AuxiliaryBuffer.sortno
                             Case 6
-                                karihojomei6.Text = dummyhojo.hyouhomei
-                                karihojo6.Text = dummyhojo.sortno
+                                karihojomei6.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo6.Text = AuxiliaryBuffer.sortno
                         End Select
                     ' Copy-down takes only the sub-account code box from the row above, not its
                     ' name label. Row 1 has no case because there is no row above it, so c = 1
@@ -143,52 +143,52 @@ Partial Public Class frmsiwakenyu
                         Call hojonyusen(1, siwake.kasicode, 0)
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.kasihojono Then
-                                dummyhojo = hyouhojo(i)
+                                AuxiliaryBuffer = hyouhojo(i)
                                 Exit For
                             End If
                         Next
                         Select Case c
                             Case 1
-                                kasihojomei1.Text = dummyhojo.hyouhomei
-                                kasihojo1.Text = dummyhojo.sortno
+                                kasihojomei1.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo1.Text = AuxiliaryBuffer.sortno
                             Case 2
-                                kasihojomei2.Text = dummyhojo.hyouhomei
-                                kasihojo2.Text = dummyhojo.sortno
+                                kasihojomei2.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo2.Text = AuxiliaryBuffer.sortno
                             Case 3
-                                kasihojomei3.Text = dummyhojo.hyouhomei
-                                kasihojo3.Text = dummyhojo.sortno
+                                kasihojomei3.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo3.Text = AuxiliaryBuffer.sortno
                             Case 4
-                                kasihojomei4.Text = dummyhojo.hyouhomei
-                                kasihojo4.Text = dummyhojo.sortno
+                                kasihojomei4.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo4.Text = AuxiliaryBuffer.sortno
                             Case 5
-                                kasihojomei5.Text = dummyhojo.hyouhomei
-                                kasihojo5.Text = dummyhojo.sortno
+                                kasihojomei5.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo5.Text = AuxiliaryBuffer.sortno
                             Case 6
-                                kasihojomei6.Text = dummyhojo.hyouhomei
-                                kasihojo6.Text = dummyhojo.sortno
+                                kasihojomei6.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo6.Text = AuxiliaryBuffer.sortno
                         End Select
 
                     ' As on the debit side, the row is filled from dummyhojo without a search.
                     Case 2  'コピー
                         Select Case c
                             Case 1
-                                kasihojomei1.Text = dummyhojo.hyouhomei
-                                kasihojo1.Text = dummyhojo.sortno
+                                kasihojomei1.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo1.Text = AuxiliaryBuffer.sortno
                             Case 2
-                                kasihojomei2.Text = dummyhojo.hyouhomei
-                                kasihojo2.Text = dummyhojo.sortno
+                                kasihojomei2.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo2.Text = AuxiliaryBuffer.sortno
                             Case 3
-                                kasihojomei3.Text = dummyhojo.hyouhomei
-                                kasihojo3.Text = dummyhojo.sortno
+                                kasihojomei3.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo3.Text = AuxiliaryBuffer.sortno
                             Case 4
-                                kasihojomei4.Text = dummyhojo.hyouhomei
-                                kasihojo4.Text = dummyhojo.sortno
+                                kasihojomei4.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo4.Text = AuxiliaryBuffer.sortno
                             Case 5
-                                kasihojomei5.Text = dummyhojo.hyouhomei
-                                kasihojo5.Text = dummyhojo.sortno
+                                kasihojomei5.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo5.Text = AuxiliaryBuffer.sortno
                             Case 6
-                                kasihojomei6.Text = dummyhojo.hyouhomei
-                                kasihojo6.Text = dummyhojo.sortno
+                                kasihojomei6.Text = AuxiliaryBuffer.hyouhomei
+                                kasihojo6.Text = AuxiliaryBuffer.sortno
                         End Select
 
                     Case 9  '修正

@@ -218,7 +218,7 @@ Partial Public Class frmsiwakenyu
             ' Resets dummyhojo. senkana becomes one blank and mei 24 blanks.
             Case 2
 
-                With dummyhojo
+                With AuxiliaryBuffer
 
                     .kakunin = 0
                     .hojono = 0
@@ -248,10 +248,10 @@ Partial Public Class frmsiwakenyu
             ' siwake.tekiyou.
             Case 4
 
-                With dummytekiyou
+                With DescriptionBuffer
 
                     .kakunin = 0
-                    .tekiyouno = 0
+                    .DescriptionNumber = 0
                     .kamokuno = 0
                     .kamokucode = 0
                     .senkana = Space(1)

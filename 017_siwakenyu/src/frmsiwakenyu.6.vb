@@ -237,10 +237,10 @@ Partial Public Class frmsiwakenyu
                         ' The lines below read dummytekiyou right after this call, so the call
                         ' must stay before them.
                         Call tekiyounyusen(3, tekiyouno + i, 0)
-                        hatumei = Mid(dummytekiyou.mei, 1, 10)
+                        hatumei = Mid(DescriptionBuffer.mei, 1, 10)
 
                         dummyhyouji(i).iro = 1
-                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & dummytekiyou.senkana & "):" & hatumei
+                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & DescriptionBuffer.senkana & "):" & hatumei
                     End If
                 Next i
                 Call hyoujikoumoku()

@@ -205,18 +205,18 @@ Partial Public Class frmsiwakenyu
                 If Val(dummy) >= 1 And Val(dummy) <= hojomax Then
                     ' dummyhojo is loaded before okikaehojo(1, 2, row) runs. Only after that is it
                     ' copied into senkarikamoku and dummykarihojono for this row.
-                    dummyhojo = hyouhojo(Val(dummy))
+                    AuxiliaryBuffer = hyouhojo(Val(dummy))
                     okikaehojo(1, 2, Val(waname))
-                    senkarikamoku.hojo = dummyhojo.hojo
-                    senkarikamoku.hojono = dummyhojo.hojono
-                    dummykarihojono(Val(waname)) = dummyhojo.hojono
+                    senkarikamoku.hojo = AuxiliaryBuffer.hojo
+                    senkarikamoku.hojono = AuxiliaryBuffer.hojono
+                    dummykarihojono(Val(waname)) = AuxiliaryBuffer.hojono
                 Else
                     dummy = "1"
-                    dummyhojo = hyouhojo(Val(dummy))
+                    AuxiliaryBuffer = hyouhojo(Val(dummy))
                     okikaehojo(1, 2, Val(waname))
-                    senkarikamoku.hojo = dummyhojo.hojo
-                    senkarikamoku.hojono = dummyhojo.hojono
-                    dummykarihojono(Val(waname)) = dummyhojo.hojono
+                    senkarikamoku.hojo = AuxiliaryBuffer.hojo
+                    senkarikamoku.hojono = AuxiliaryBuffer.hojono
+                    dummykarihojono(Val(waname)) = AuxiliaryBuffer.hojono
                 End If
                 Select Case Val(waname)
                     Case 1

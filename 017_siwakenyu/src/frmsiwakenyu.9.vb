@@ -470,18 +470,18 @@ Partial Public Class frmsiwakenyu
                 ' choice per row.
                 If Val(Hojo) >= 1 And Val(Hojo) <= DataTeigi.hojomax Then
                     '補助科目コードを記録
-                    DataTeigi.dummyhojo = DataTeigi.hyouhojo(Val(Hojo))
+                    DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(Val(Hojo))
                     okikaehojo(2, 2, Val(datano))
-                    DataTeigi.senkasikamoku.hojo = DataTeigi.dummyhojo.hojo
-                    DataTeigi.senkasikamoku.hojono = DataTeigi.dummyhojo.hojono
-                    DataTeigi.dummykasihojono(Val(datano)) = DataTeigi.dummyhojo.hojono
+                    DataTeigi.senkasikamoku.hojo = DataTeigi.AuxiliaryBuffer.hojo
+                    DataTeigi.senkasikamoku.hojono = DataTeigi.AuxiliaryBuffer.hojono
+                    DataTeigi.dummykasihojono(Val(datano)) = DataTeigi.AuxiliaryBuffer.hojono
                 Else
                     Hojo = "1"
-                    DataTeigi.dummyhojo = DataTeigi.hyouhojo(Val(Hojo))
+                    DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(Val(Hojo))
                     okikaehojo(2, 2, Val(datano))
-                    DataTeigi.senkasikamoku.hojo = DataTeigi.dummyhojo.hojo
-                    DataTeigi.senkasikamoku.hojono = DataTeigi.dummyhojo.hojono
-                    DataTeigi.dummykasihojono(Val(datano)) = DataTeigi.dummyhojo.hojono
+                    DataTeigi.senkasikamoku.hojo = DataTeigi.AuxiliaryBuffer.hojo
+                    DataTeigi.senkasikamoku.hojono = DataTeigi.AuxiliaryBuffer.hojono
+                    DataTeigi.dummykasihojono(Val(datano)) = DataTeigi.AuxiliaryBuffer.hojono
                 End If
                 '貸方前残とのカーソル移動を反対にする
                 '0510

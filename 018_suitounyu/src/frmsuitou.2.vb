@@ -256,31 +256,31 @@ Partial Public Class frmsuitou
                             ' loop leaves dummyhojo unchanged, so row c gets whatever dummyhojo
                             ' held before.
                             If hyouhojo(n).hojono = siwake.karihojono Then
-                                dummyhojo = hyouhojo(n)
+                                AuxiliaryBuffer = hyouhojo(n)
                                 Exit For
                             End If
                         Next
 
                         Select Case c
                             Case 1
-                                karihojomei1.Text = dummyhojo.hyouhomei
-                                karihojo1.Text = dummyhojo.sortno
+                                karihojomei1.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo1.Text = AuxiliaryBuffer.sortno
                             Case 2
 
-                                karihojomei2.Text = dummyhojo.hyouhomei
-                                karihojo2.Text = dummyhojo.sortno
+                                karihojomei2.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo2.Text = AuxiliaryBuffer.sortno
                             Case 3
-                                karihojomei3.Text = dummyhojo.hyouhomei
-                                karihojo3.Text = dummyhojo.sortno
+                                karihojomei3.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo3.Text = AuxiliaryBuffer.sortno
                             Case 4
-                                karihojomei4.Text = dummyhojo.hyouhomei
-                                karihojo4.Text = dummyhojo.sortno
+                                karihojomei4.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo4.Text = AuxiliaryBuffer.sortno
                             Case 5
-                                karihojomei5.Text = dummyhojo.hyouhomei
-                                karihojo5.Text = dummyhojo.sortno
+                                karihojomei5.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo5.Text = AuxiliaryBuffer.sortno
                             Case 6
-                                karihojomei6.Text = dummyhojo.hyouhomei
-                                karihojo6.Text = dummyhojo.sortno
+                                karihojomei6.Text = AuxiliaryBuffer.hyouhomei
+                                karihojo6.Text = AuxiliaryBuffer.sortno
                         End Select
                     ' Copies only the sub-account number from the row above. The name label is not
                     ' copied, and row 1 is not handled.

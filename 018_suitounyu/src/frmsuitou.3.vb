@@ -170,13 +170,13 @@ Partial Public Class frmsuitou
                 ' dummyhojo, dummyaitesaki and dummytekiyou follow the same pattern: numbers are
                 ' zeroed, senkana becomes one space, and mei becomes 24 spaces, or 32 for
                 ' dummytekiyou.
-                dummyhojo.kakunin = 0
-                dummyhojo.hojono = 0
-                dummyhojo.hojo = 0
-                dummyhojo.kamokuno = 0
-                dummyhojo.kamokucode = 0
-                dummyhojo.senkana = Space(1)
-                dummyhojo.mei = Space(24)
+                AuxiliaryBuffer.kakunin = 0
+                AuxiliaryBuffer.hojono = 0
+                AuxiliaryBuffer.hojo = 0
+                AuxiliaryBuffer.kamokuno = 0
+                AuxiliaryBuffer.kamokucode = 0
+                AuxiliaryBuffer.senkana = Space(1)
+                AuxiliaryBuffer.mei = Space(24)
 
             Case 3
                 dummyaitesaki.kakunin = 0
@@ -187,12 +187,12 @@ Partial Public Class frmsuitou
                 dummyaitesaki.mei = Space(24)
 
             Case 4
-                dummytekiyou.kakunin = 0
-                dummytekiyou.tekiyouno = 0
-                dummytekiyou.kamokuno = 0
-                dummytekiyou.kamokucode = 0
-                dummytekiyou.senkana = Space(1)
-                dummytekiyou.mei = Space(32)
+                DescriptionBuffer.kakunin = 0
+                DescriptionBuffer.DescriptionNumber = 0
+                DescriptionBuffer.kamokuno = 0
+                DescriptionBuffer.kamokucode = 0
+                DescriptionBuffer.senkana = Space(1)
+                DescriptionBuffer.mei = Space(32)
 
             Case 5 'dbからコピー
                 '======================================================================
@@ -233,7 +233,7 @@ Partial Public Class frmsuitou
                                     ' the value it had before.
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -265,7 +265,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -304,7 +304,7 @@ Partial Public Class frmsuitou
                                 If siwake.kasihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -330,7 +330,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -365,7 +365,7 @@ Partial Public Class frmsuitou
                                 If siwake.kasihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -391,7 +391,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -426,7 +426,7 @@ Partial Public Class frmsuitou
                                 If siwake.kasihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -452,7 +452,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -486,7 +486,7 @@ Partial Public Class frmsuitou
                                 If siwake.kasihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -512,7 +512,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -546,7 +546,7 @@ Partial Public Class frmsuitou
                                 If siwake.kasihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.kasihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next
@@ -572,7 +572,7 @@ Partial Public Class frmsuitou
                                 If siwake.karihojono >= 1 Then
                                     For j As Integer = 1 To hojomax
                                         If hyouhojo(j).hojono = siwake.karihojono Then
-                                            dummyhojo = hyouhojo(j)
+                                            AuxiliaryBuffer = hyouhojo(j)
                                             Exit For
                                         End If
                                     Next

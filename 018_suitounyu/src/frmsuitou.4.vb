@@ -231,11 +231,11 @@ Partial Public Class frmsuitou
                         ' As with counterparties, dummytekiyou is read only after this call fills
                         ' it for item tekiyouno+i.
                         Snyusen.tekiyounyusen(3, DataTeigi.tekiyouno + i, 0)
-                        hojomei = Mid(DataTeigi.dummytekiyou.mei, 1, 10)
+                        hojomei = Mid(DataTeigi.DescriptionBuffer.mei, 1, 10)
                         DataTeigi.dummyhyouji(i).iro = 1
                         DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.tekiyouno + i) & _
                                                        "(" & _
-                                                       DataTeigi.dummytekiyou.senkana & _
+                                                       DataTeigi.DescriptionBuffer.senkana & _
                                                        "):" & hojomei
                     End If
                     i = i + 1

@@ -88,21 +88,21 @@ Partial Public Class frmsuitou
                 ' just like a number that is too large. With hojomax = 12, both "15" and "" beep
                 ' and fall back to entry 1.
                 If Val(str) >= 1 And Val(str) <= hojomax Then
-                    dummyhojo = hyouhojo(Val(str))
+                    AuxiliaryBuffer = hyouhojo(Val(str))
                     okikaehojo(1, 1, Val(strname))
-                    senkarikamoku.hojo = dummyhojo.sortno
-                    senkarikamoku.hojono = dummyhojo.hojono  '  ←歩み値
-                    dummykarihojono(Val(strname)) = dummyhojo.hojono
+                    senkarikamoku.hojo = AuxiliaryBuffer.sortno
+                    senkarikamoku.hojono = AuxiliaryBuffer.hojono  '  ←歩み値
+                    dummykarihojono(Val(strname)) = AuxiliaryBuffer.hojono
                 Else
                     Beep()
                     ' The fallback entry number is kept as text so it goes through the same Val
                     ' lookup as typed input.
                     str = "1"
-                    dummyhojo = hyouhojo(Val(str))
+                    AuxiliaryBuffer = hyouhojo(Val(str))
                     okikaehojo(1, 1, Val(strname))
-                    senkarikamoku.hojo = dummyhojo.sortno
-                    senkarikamoku.hojono = dummyhojo.hojono  '  ←歩み値
-                    dummykarihojono(Val(strname)) = dummyhojo.hojono
+                    senkarikamoku.hojo = AuxiliaryBuffer.sortno
+                    senkarikamoku.hojono = AuxiliaryBuffer.hojono  '  ←歩み値
+                    dummykarihojono(Val(strname)) = AuxiliaryBuffer.hojono
                 End If
                 Select Case Val(strname)
                     Case 1

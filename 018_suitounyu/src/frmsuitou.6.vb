@@ -528,13 +528,13 @@ Partial Public Class frmsuitou
                     DataTeigi.datashoki(4)
 
                     If aitesakinonyu.Value >= (DataTeigi.tekiyoumax + 1) Then
-                        DataTeigi.dummytekiyou.kakunin = 0
+                        DataTeigi.DescriptionBuffer.kakunin = 0
                         aitesakinonyu.Value = DataTeigi.tekiyoumax + 1
                         Exit Sub
                     Else
                         Snyusen.tekiyounyusen(3, aitesakinonyu.Value, 0)
-                        aitesakikananyu.Text = DataTeigi.dummytekiyou.senkana
-                        aitesakimeinyu.Text = Trim(DataTeigi.dummytekiyou.mei)
+                        aitesakikananyu.Text = DataTeigi.DescriptionBuffer.senkana
+                        aitesakimeinyu.Text = Trim(DataTeigi.DescriptionBuffer.mei)
                     End If
 
                 End If
@@ -576,18 +576,18 @@ Partial Public Class frmsuitou
 
                 Else        '摘要
 
-                    If DataTeigi.dummytekiyou.kakunin = 0 Then
-                        DataTeigi.kaidata.maxtekiyou = DataTeigi.kaidata.maxtekiyou + 1
-                        DataTeigi.dummytekiyou.kakunin = 1
-                        DataTeigi.dummytekiyou.tekiyouno = DataTeigi.kaidata.maxtekiyou
+                    If DataTeigi.DescriptionBuffer.kakunin = 0 Then
+                        DataTeigi.kaidata.DescriptionCount = DataTeigi.kaidata.DescriptionCount + 1
+                        DataTeigi.DescriptionBuffer.kakunin = 1
+                        DataTeigi.DescriptionBuffer.DescriptionNumber = DataTeigi.kaidata.DescriptionCount
 
                     End If
 
-                    DataTeigi.dummytekiyou.kamokuno = DataTeigi.senkarikamoku.kamokuno
-                    DataTeigi.dummytekiyou.kamokucode = DataTeigi.senkarikamoku.kamokucode
+                    DataTeigi.DescriptionBuffer.kamokuno = DataTeigi.senkarikamoku.kamokuno
+                    DataTeigi.DescriptionBuffer.kamokucode = DataTeigi.senkarikamoku.kamokucode
 
-                    DataTeigi.dummytekiyou.senkana = aitesakikananyu.Text
-                    DataTeigi.dummytekiyou.mei = aitesakimeinyu.Text
+                    DataTeigi.DescriptionBuffer.senkana = aitesakikananyu.Text
+                    DataTeigi.DescriptionBuffer.mei = aitesakimeinyu.Text
 
                     Snyusen.datanyusen(3, 0)      'メモリーに追加
                     Snyusen.tekiyounyusen(2, 0, 0)   'データコミット
@@ -614,17 +614,17 @@ Partial Public Class frmsuitou
 
                 Else        '摘要
 
-                    If DataTeigi.dummytekiyou.kakunin = 0 Then
-                        DataTeigi.kaidata.maxtekiyou = DataTeigi.kaidata.maxtekiyou + 1
-                        DataTeigi.dummytekiyou.kakunin = 1
-                        DataTeigi.dummytekiyou.tekiyouno = DataTeigi.kaidata.maxtekiyou
+                    If DataTeigi.DescriptionBuffer.kakunin = 0 Then
+                        DataTeigi.kaidata.DescriptionCount = DataTeigi.kaidata.DescriptionCount + 1
+                        DataTeigi.DescriptionBuffer.kakunin = 1
+                        DataTeigi.DescriptionBuffer.DescriptionNumber = DataTeigi.kaidata.DescriptionCount
                     End If
 
-                    DataTeigi.dummytekiyou.kamokuno = DataTeigi.suikamoku.kamokuno
-                    DataTeigi.dummytekiyou.kamokucode = DataTeigi.suikamoku.kamokucode
+                    DataTeigi.DescriptionBuffer.kamokuno = DataTeigi.suikamoku.kamokuno
+                    DataTeigi.DescriptionBuffer.kamokucode = DataTeigi.suikamoku.kamokucode
 
-                    DataTeigi.dummytekiyou.senkana = aitesakikananyu.Text
-                    DataTeigi.dummytekiyou.mei = aitesakimeinyu.Text
+                    DataTeigi.DescriptionBuffer.senkana = aitesakikananyu.Text
+                    DataTeigi.DescriptionBuffer.mei = aitesakimeinyu.Text
 
                     Snyusen.datanyusen(3, 0)      'メモリーに追加
                     Snyusen.tekiyounyusen(2, 0, 0)   'データコミット
@@ -643,8 +643,8 @@ Partial Public Class frmsuitou
                         Snyusen.aitesakinyusen(2, 0, 0)   'データコミット
                     End If
                 Else            '摘要
-                    If DataTeigi.dummytekiyou.kakunin = 1 Then
-                        DataTeigi.dummytekiyou.kakunin = 9
+                    If DataTeigi.DescriptionBuffer.kakunin = 1 Then
+                        DataTeigi.DescriptionBuffer.kakunin = 9
                         Snyusen.tekiyounyusen(2, 0, 0)   'データコミット
                     End If
                 End If

@@ -266,27 +266,27 @@ Partial Public Class frmsuitou
                         ' The name is read from DataTeigi.dummytekiyou only after tekiyounyusen
                         ' returns, so this call must stay first.
                         tekiyounyusen(3, tekiyouban1.Value, 0)
-                        tekiyoumei1.Text = Trim(DataTeigi.dummytekiyou.mei) '摘要項目に代入
+                        tekiyoumei1.Text = Trim(DataTeigi.DescriptionBuffer.mei) '摘要項目に代入
 
                     Case 2  '摘要選択
                         tekiyounyusen(3, tekiyouban2.Value, 0)
-                        tekiyoumei2.Text = Trim(DataTeigi.dummytekiyou.mei)  '摘要項目に代入
+                        tekiyoumei2.Text = Trim(DataTeigi.DescriptionBuffer.mei)  '摘要項目に代入
 
                     Case 3  '摘要選択
                         tekiyounyusen(3, tekiyouban3.Value, 0)
-                        tekiyoumei3.Text = Trim(DataTeigi.dummytekiyou.mei)  '摘要項目に代入
+                        tekiyoumei3.Text = Trim(DataTeigi.DescriptionBuffer.mei)  '摘要項目に代入
 
                     Case 4  '摘要選択
                         tekiyounyusen(3, tekiyouban4.Value, 0)
-                        tekiyoumei4.Text = Trim(DataTeigi.dummytekiyou.mei)  '摘要項目に代入
+                        tekiyoumei4.Text = Trim(DataTeigi.DescriptionBuffer.mei)  '摘要項目に代入
 
                     Case 5  '摘要選択
                         tekiyounyusen(3, tekiyouban5.Value, 0)
-                        tekiyoumei5.Text = Trim(DataTeigi.dummytekiyou.mei)  '摘要項目に代入
+                        tekiyoumei5.Text = Trim(DataTeigi.DescriptionBuffer.mei)  '摘要項目に代入
 
                     Case 6  '摘要選択
                         tekiyounyusen(3, tekiyouban6.Value, 0)
-                        tekiyoumei6.Text = Trim(DataTeigi.dummytekiyou.mei)  '摘要項目に代入
+                        tekiyoumei6.Text = Trim(DataTeigi.DescriptionBuffer.mei)  '摘要項目に代入
 
                 End Select
 
