@@ -56,8 +56,8 @@ namespace keirimenu
             // The same file number must be used for open, write and close.
             int pfilenum = Microsoft.VisualBasic.FileSystem.FreeFile();
             DataTeigi.Fname = Label2.Text;
-            DataTeigi.HDdrv = "c:";
-            data = DataTeigi.HDdrv + @"\Ginkeiri\kedatabasho.txt";
+            DataTeigi.DriveRoot = "c:";
+            data = DataTeigi.DriveRoot + @"\Ginkeiri\kedatabasho.txt";
             // Output mode truncates any existing settings file, so only the latest path is kept;
             // FileOpen throws if the Ginkeiri folder is absent.
             Microsoft.VisualBasic.FileSystem.FileOpen(pfilenum, data, Microsoft.VisualBasic.OpenMode.Output, Microsoft.VisualBasic.OpenAccess.Default, Microsoft.VisualBasic.OpenShare.Default, -1);

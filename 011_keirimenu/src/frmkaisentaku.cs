@@ -300,7 +300,7 @@ public partial class frmkaisentaku
                     {
                         // Shell returns without waiting (Wait is false), so this screen stays
                         // usable while the external tool runs.
-                        RC = Interaction.Shell(Di, AppWinStyle.NormalFocus, false, -1);
+                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di), AppWinStyle.NormalFocus, false, -1);
                     }
                     catch (System.IO.FileNotFoundException ex)
                     {
@@ -318,7 +318,7 @@ public partial class frmkaisentaku
                     Di = DataTeigi.Dname + @"keirifd.exe 2";
                     try
                     {
-                        RC = Interaction.Shell(Di, AppWinStyle.NormalFocus, false, -1);
+                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di), AppWinStyle.NormalFocus, false, -1);
                     }
                     catch (System.IO.FileNotFoundException ex)
                     {
@@ -362,6 +362,7 @@ public partial class frmkaisentaku
         Height = DataTeigi.goheight;
         Width = DataTeigi.gowidth;
         DataTeigi.kakudai(this, DataTeigi.maewidth, DataTeigi.maeheight, DataTeigi.gowidth, DataTeigi.goheight, 0.0f);
+        DataTeigi.drvkakunin();
         Button1.Text = "経理メニュー・・・" + DataTeigi.Fname;
         // Focus goes to Button1 so Enter opens the accounting menu right away.
         Button1.Focus();
