@@ -8,7 +8,7 @@ Public Class frmkeirifd
         Dim p2 As String
         Select Case mode
             Case 1
-                kaidata.kfile = "KB"
+                kaidata.kfile = IIf(kata = 2, "ke", "KB")
                 kaidata.kcode = sdatanyu1.Value
                 kaidata.shogo = mdatanyu1.Text
                 ' Takes characters 1-3 and 5-8, so character 4 is dropped. For example, "123-4567"
@@ -31,7 +31,7 @@ Public Class frmkeirifd
                 kaidata.maxsuisiwake = 0
                 kaidata.maxhojo = 0
                 kaidata.maxaitesaki = 0
-                kaidata.maxtekiyou = 0
+                kaidata.DescriptionCount = 0
                 kaidata.dummydata1 = 0
                 kaidata.dummydata2 = 0
                 kaidata.dummydata3 = 0
@@ -77,7 +77,7 @@ Public Class frmkeirifd
                 sdatanyu4.Text = kaidata.kisuu
                 Combo1.SelectedIndex = Val(kaidata.gyousyu)
             Case 3
-                kaidata.kfile = "KB"
+                kaidata.kfile = IIf(kata = 4, "ke", "KB")
                 kaidata.kcode = sdatanyu1.Value
                 kaidata.shogo = mdatanyu1.Text
                 kaidata.yuu1 = Mid(ydatanyu1.Text, 1, 3)
@@ -250,6 +250,7 @@ Public Class frmkeirifd
     Private Sub frmkeirifd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim s1 As String
         Dim p1 As Process()
+        kata = Val(Command())
         s1 = Process.GetCurrentProcess.ProcessName
         p1 = Process.GetProcessesByName(s1)
         ' The list includes this process, so more than one entry means another copy is already
@@ -282,12 +283,12 @@ Public Class frmkeirifd
         Combo1.Items.Add("不動産業")
         Combo1.Items.Add("その他")
 
-        ' Only 1 (new) and 3 (edit) are handled. Any other value leaves the fields empty.
+        ' 1 and 2 (new) and 3 and 4 (edit) are handled. Any other value leaves the fields empty.
         Select Case kata
-            Case 1
+            Case 1, 2
                 Label22.Text = "新規"
                 datashoki(0)
-            Case 3
+            Case 3, 4
                 Label22.Text = "修正"
                 Call datanyusen(4, 0)
                 kaidataokikae(2)
@@ -314,11 +315,11 @@ Public Class frmkeirifd
         ' Any failing step below is skipped silently and the next one still runs.
         On Error Resume Next
         Select Case kata
-            Case 1
+            Case 1, 2
                 Call kaidataokikae(1)
                 ' The folder is named from the end-date year: "250331" gives c:\Ginkeiri\25keiri.
                 Fname = "c:\Ginkeiri\" + Mid(kaidata.kimatuhi, 1, 2) + "keiri"
-                MkDir(Fname)
+                MkDir(IO.Path.GetFullPath(Fname))
                 Dim s01 As String
                 Dim s02 As String
                 s01 = kaidata.shogo
@@ -336,8 +337,8 @@ Public Class frmkeirifd
                 End If
                 ' For example, end date 250331 and name ABCDEF give c:\Ginkeiri\25keiri\R2503ABCD.
                 Fname = Fname + "\R" + Mid(kaidata.kimatuhi, 1, 4) + s02
-                If System.IO.Directory.Exists(Fname) = False Then
-                    System.IO.Directory.CreateDirectory(Fname)
+                If System.IO.Directory.Exists(IO.Path.GetFullPath(Fname)) = False Then
+                    System.IO.Directory.CreateDirectory(IO.Path.GetFullPath(Fname))
                 End If
                 Dim kedatabasho As String
                 kedatabasho = "c:\Ginkeiri\kedatabasho.txt"
@@ -352,7 +353,7 @@ Public Class frmkeirifd
                 Call shokidata.shokinyusen()
                 Call Snyusen.datanyusen(8, 0)
 
-            Case 3
+            Case 3, 4
                 Call kaidataokikae(3)
                 ' Mode 3 keeps the stored counters, so existing entry numbering continues.
                 Call datanyusen(3, 0)

@@ -1,0 +1,36 @@
+''' <summary>
+''' Work files of a new company. shokisettei loads the default chart before densikamokusettei and
+''' kamokunyusen(3) number and write it; shokinyusen writes the company record and leaves every
+''' other work file that datanyusen(8) copies empty, so a new company keeps nothing of the last one.
+''' </summary>
+Module shokidata
+    Public Sub shokisettei()
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\" & "kosumodum"
+        ' MkDir on an existing folder fails and is skipped.
+        On Error Resume Next
+        MkDir(IO.Path.GetFullPath(Sname))
+        Call shokikamoku(0)
+    End Sub
+
+    Public Sub shokinyusen()
+        Dim fmei As String
+        Dim fflg As Integer
+        On Error Resume Next
+        Call datanyusen(3, 0)
+        fflg = FreeFile()
+        ' Output mode creates each file, or empties one left by the last company.
+        For Each fmei In New String() {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake", "gaidata", "gaikyukamoku", "gaikyutuki", "gaikyumei", "tyuudata", "hendata"}
+            FileOpen(fflg, Sname & "\" & fmei & ".dum", OpenMode.Output)
+            FileClose(fflg)
+        Next
+        ' Months 0 to 13: toukamozan gets 216 zero records, the other balance files stay empty.
+        For tuki = 0 To 13
+            Call siwakenyusen(5, 0)
+            For Each fmei In New String() {"touhozan", "zen1kamozan", "zen2kamozan", "zen1hozan", "zen2hozan"}
+                FileOpen(fflg, Sname & "\" & fmei & Trim(Str(tuki)) & ".dum", OpenMode.Output)
+                FileClose(fflg)
+            Next
+        Next
+    End Sub
+End Module
