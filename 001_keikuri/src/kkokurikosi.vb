@@ -4,8 +4,8 @@ Module kkokurikosi
     ''' kamokuzan(13, …) into touzan.k0 and from hojozan(13, …) into touzan.h0 as opening balances.
     ''' </summary>
     Public Sub kkojinkuri()
-        HDdrv = "c:"
-        Sname = HDdrv + "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot + "\kosumodum"
 
         Dim fnname As String
         Dim kspno As Integer
@@ -43,6 +43,7 @@ Module kkokurikosi
                         kkurikosi.zenkuri.karitukikei = Math.Abs(dummykamokuzan.kingaku) '前期繰越金額の借方計
                     End If
                 Case Else
+                    kkurikosi.zenkuri = dummykamokuzan
                     kkurikosi.zenkuri.kasitukikei = 0 '前期繰越金額の貸方計
                     kkurikosi.zenkuri.karitukikei = 0 '前期繰越金額の借方計
                     kkurikosi.zenkuri.kingaku = 0 '前期繰越金額
@@ -53,6 +54,7 @@ Module kkokurikosi
         Next bb
         ' Record 96 takes the net total. Example: debit-side 500 and credit-side 300 give 200,
         ' written as a 200 credit. A total of 0 falls to Else and writes 0 on both sides.
+        kkurikosi.zenkuri.kamokuno = 96
         kkurikosi.zenkuri.kingaku = kkurikosi.zenkurikingaku  '前期繰越金額計
         If kkurikosi.zenkuri.kingaku >= 1 Then
             kkurikosi.zenkuri.kasitukikei = kkurikosi.zenkuri.kingaku '前期繰越金額の貸方計
@@ -94,6 +96,7 @@ Module kkokurikosi
                         kkurikosi.hozenkuri.karitukikei = Math.Abs(dummyhojozan.kingaku)
                     End If
                 Case Else
+                    kkurikosi.hozenkuri = dummyhojozan
                     kkurikosi.hozenkuri.kasitukikei = 0
                     kkurikosi.hozenkuri.karitukikei = 0
                     kkurikosi.hozenkuri.kingaku = 0

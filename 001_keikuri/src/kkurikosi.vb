@@ -3,7 +3,7 @@
 ''' touzan.k0 and .h0, and dummykaidata holds the next year's company record being built.
 ''' </summary>
 Module kkurikosi
-    Public zenkuri As TGkamokuzan
+    Public zenkuri As AccountBalanceRecord
     Public hozenkuri As TGhojozan
     Public zenkurikingaku As Long
     Public dummynen As String
@@ -19,8 +19,8 @@ Module kkurikosi
     ''' </summary>
     Public Sub kaidatanyusen(ByVal a As Integer)
 
-        HDdrv = "c:"
-        Sname = HDdrv + "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot + "\kosumodum"
 
         On Error GoTo ERR1
         Dim fnname As String
@@ -58,8 +58,8 @@ ERR1:
     ''' </summary>
     Public Sub zenkurikeisan(ByVal z As Integer)
 
-        HDdrv = "c:"
-        Sname = HDdrv + "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot + "\kosumodum"
 
         ' Errors are ignored and execution continues with the next statement, so a failed copy,
         ' open or MkDir leaves no trace.
@@ -87,7 +87,7 @@ ERR1:
 
                     Select Case bb
                         ' Accounts up to 75 are debit-side and 76–104 credit-side. From 105 on,
-                        ' only the debit and credit columns are cleared and kingaku is kept.
+                        ' each record carries its own kamokuno with all amounts 0.
                         Case Is <= 75
                             zenkuri = dummykamokuzan
                             zenkurikingaku = zenkurikingaku + zenkuri.kingaku '前期繰越金額計
@@ -109,8 +109,10 @@ ERR1:
                                 zenkuri.karitukikei = Math.Abs(dummykamokuzan.kingaku) '前期繰越金額の借方計
                             End If
                         Case Else
+                            zenkuri = dummykamokuzan
                             zenkuri.kasitukikei = 0
                             zenkuri.karitukikei = 0
+                            zenkuri.kingaku = 0
 
                     End Select
 
@@ -120,6 +122,7 @@ ERR1:
                 ' Record 216 holds the net carry-forward. Example: debit-side 1,000 and
                 ' credit-side 800 give 200, stored as a 200 credit. A negative total is stored as
                 ' a debit.
+                zenkuri.kamokuno = 216
                 zenkuri.kingaku = zenkurikingaku  '前期繰越金額計
                 If zenkurikingaku >= 0 Then
                     zenkuri.kasitukikei = zenkurikingaku        '前期繰越金額の貸方計
@@ -223,13 +226,13 @@ ERR1:
                 ' Example: year 06, closing month 03 and name ABCD give
                 ' c:\Ginkeiri\R06keiri\R0603ABCD.
                 Fname = "c:\Ginkeiri\R" + dummynen + "keiri"    'データパスを更新
-                MkDir(Fname)
+                MkDir(IO.Path.GetFullPath(Fname))
                 Fname = Fname + "\R" + dummynen + "" + Mid(dummykaidata.kimatuhi, 3, 2) + "" + shogomei
 
-                MkDir(Fname)
-                HDdrv = "c:"
+                MkDir(IO.Path.GetFullPath(Fname))
+                DriveRoot = "c:"
                 ' The new data path is written to kedatabasho.txt; Write stores it in quotes.
-                fnname = HDdrv + "\Ginkeiri\kedatabasho.txt"
+                fnname = DriveRoot + "\Ginkeiri\kedatabasho.txt"
                 FileOpen(1, fnname, OpenMode.Output)
                 Write(1, Fname)
                 FileClose(1)
