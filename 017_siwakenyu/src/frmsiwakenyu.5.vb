@@ -1028,11 +1028,11 @@ Partial Public Class frmsiwakenyu
 
                 End Select
 
-            ' Resets slots 0 to 5 of hyousiwake to the empty record. Slot 6, densortnum and all
-            ' screen fields are left as they are.
+            ' Resets the records of rows 1 to 6 in hyousiwake to the empty record. densortnum and
+            ' all screen fields are left as they are.
             Case 10
 
-                For i = 0 To 5
+                For i = 1 To 6
 
                     With hyousiwake(i)
 
