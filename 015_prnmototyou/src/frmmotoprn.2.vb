@@ -300,11 +300,11 @@ Partial Public Class frmmotoprn
                     If tekiyouno + iii > tekiyoumax Then
                         dummyhyouji(iii).mei = Space(10)
                     Else
-                        ' The text is read from dummytekiyou after this call, so the call must
+                        ' The text is read from DescriptionBuffer after this call, so the call must
                         ' come first.
                         tekiyounyusen(3, tekiyouno + iii, 0)
-                        hyoumei = Mid(dummytekiyou.mei, 1, 10)
-                        dummyhyouji(iii).mei = Str(tekiyouno + iii) + "(" + dummytekiyou.senkana + "):" + hyoumei
+                        hyoumei = Mid(DescriptionBuffer.mei, 1, 10)
+                        dummyhyouji(iii).mei = Str(tekiyouno + iii) + "(" + DescriptionBuffer.senkana + "):" + hyoumei
                     End If
                 Next iii
                 hyoujikoumoku()
@@ -448,10 +448,10 @@ Partial Public Class frmmotoprn
     Private Sub prnhojodata(ByVal row As Single, ByVal lm As Single, ByVal tm As Single, ByVal sfont As Font, ByVal sdrawformat As StringFormat, ByVal g As Graphics)
         'g・・・PaintイベントでわたされたGraphicsオブジェクト
         Dim hyoujimode As Integer
-        ' Overwrites the shared HDdrv and Sname on every call, so the data file is always read
+        ' Overwrites the shared DriveRoot and Sname on every call, so the data file is always read
         ' from the same folder on drive C.
-        HDdrv = "c:"
-        Sname = HDdrv + "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot + "\kosumodum"
         Dim insatu As String
         Dim tukiwk As String
         Dim uraseikyuu As Single

@@ -27,8 +27,8 @@ Partial Public Class frmmotoprn
         s1 = ""
 
         ' prnmotodata opens tukidata.dum under this folder and sets the same path itself.
-        DataTeigi.HDdrv = "c:"
-        DataTeigi.Sname = DataTeigi.HDdrv & "\kosumodum" '空の仕訳データ用
+        DataTeigi.DriveRoot = "c:"
+        DataTeigi.Sname = DataTeigi.DriveRoot & "\kosumodum" '空の仕訳データ用
 
         With CsmDocument2
 
@@ -368,8 +368,8 @@ Partial Public Class frmmotoprn
                             ByVal sdrawformat As System.Drawing.StringFormat, ByVal g As System.Drawing.Graphics)
         Dim s1 As String : Dim s2, s3 As String : Dim insatuno As Integer : Dim dd As TGsiwake
         Dim uuu As Single = 0
-        DataTeigi.HDdrv = "c:"
-        DataTeigi.Sname = DataTeigi.HDdrv & "\kosumodum" '空の仕訳データ用
+        DataTeigi.DriveRoot = "c:"
+        DataTeigi.Sname = DataTeigi.DriveRoot & "\kosumodum" '空の仕訳データ用
         With CsmDocument1
             ' On the back side of a vertical duplex page, every column moves 9 units left.
             ' urainsatuflag 2 marks a back page, because PrintPage flips it between 1 and 2 after

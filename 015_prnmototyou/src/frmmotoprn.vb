@@ -311,13 +311,13 @@ Partial Public Class frmmotoprn
             ' field (Val gives 0), clears the name label.
             If Val(dummy) >= 1 And Val(dummy) <= hojomax Then
                 hojomei1.Text = hyouhojo(Val(dummy)).hyouhomei
-                dummyhojo = hyouhojo(Val(dummy))
+                AuxiliaryBuffer = hyouhojo(Val(dummy))
             Else
                 hojomei1.Text = ""
             End If
-            prnkamoku1.hojo = dummyhojo.sortno
-            prnkamoku1.hojono = dummyhojo.hojono
-            prnkamoku1.hojomei = dummyhojo.mei
+            prnkamoku1.hojo = AuxiliaryBuffer.sortno
+            prnkamoku1.hojono = AuxiliaryBuffer.hojono
+            prnkamoku1.hojomei = AuxiliaryBuffer.mei
             hojono1 = Val(dummy)
             ' An empty or smaller end value is replaced by the start value, so the range never
             ' runs backwards.
@@ -335,13 +335,13 @@ Partial Public Class frmmotoprn
             dummy = hojonyu2.Value
             If Val(dummy) >= 1 And Val(dummy) <= hojomax Then
                 hojomei2.Text = hyouhojo(Val(dummy)).hyouhomei
-                dummyhojo = hyouhojo(Val(dummy))
+                AuxiliaryBuffer = hyouhojo(Val(dummy))
             Else
                 hojomei2.Text = ""
             End If
-            prnkamoku2.hojo = dummyhojo.sortno
-            prnkamoku2.hojono = dummyhojo.hojono
-            prnkamoku2.hojomei = dummyhojo.mei
+            prnkamoku2.hojo = AuxiliaryBuffer.sortno
+            prnkamoku2.hojono = AuxiliaryBuffer.hojono
+            prnkamoku2.hojomei = AuxiliaryBuffer.mei
             hojono2 = Val(dummy)
         End If
         kamokuhyou.Visible = False

@@ -17,11 +17,55 @@ Module prnmoto
     Public gyousuuflag As Long
     Public hojono1 As Integer
     Public hojono2 As Integer
-    Public prnkamoku1 As DataTeigi.TGkamoku
-    Public prnkamoku2 As DataTeigi.TGkamoku
+    Public prnkamoku1 As DataTeigi.AccountRecord
+    Public prnkamoku2 As DataTeigi.AccountRecord
     Public maehi As Integer
     Public wakuinsatuflag As Object
     Public newpagekakunin As Integer
+    Public tuki1 As Integer
+    Public tuki2 As Integer
+    ''' <summary>
+    ''' From the current account (a = 1: kamoku(hyoukamokuno) up to prnkamoku2.kamokuno) or
+    ''' sub-account (a = 2: hyouhojo(hojorenban) up to hojono2), moves to the first one with entries
+    ''' in tuki1..tuki2 and sets suikamoku, dummytuki, tukimax, prndatano and maezandata for it.
+    ''' hanteiflag is 0 when one is found and 9 when the range is used up.
+    ''' </summary>
+    Sub prnkakunin(ByVal a As Integer)
+        Do
+            If a = 1 Then
+                If hyoukamokuno > prnkamoku2.kamokuno Then hanteiflag = 9 : Exit Sub
+                suikamoku = kamoku(hyoukamokuno)
+                suikamoku.hojono = 0
+            Else
+                If hojorenban > hojono2 Then hanteiflag = 9 : Exit Sub
+                suikamoku = prnkamoku1
+                suikamoku.hojo = hyouhojo(hojorenban).sortno
+                suikamoku.hojono = hyouhojo(hojorenban).hojono
+                suikamoku.hojomei = hyouhojo(hojorenban).mei
+            End If
+            dummytuki = tuki1
+            Do
+                prndatakakunin()
+                If hanteiflag = 0 Or dummytuki = tuki2 Then Exit Do
+                Select Case dummytuki
+                    Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
+                        dummytuki = 13
+                    Case 12
+                        dummytuki = 1
+                    Case Else
+                        dummytuki = dummytuki + 1
+                End Select
+            Loop
+            If hanteiflag = 0 Then Exit Do
+            If a = 1 Then hyoukamokuno = hyoukamokuno + 1 Else hojorenban = hojorenban + 1
+        Loop
+        dummytuki = tuki1 : tukimax = 0 : prndatano = 0
+        If a = 1 Then
+            kamokunyusen(4, suikamoku.kamokuno, tuki1)
+        Else
+            hojonyusen(4, suikamoku.hojono, tuki1)
+        End If
+    End Sub
     Sub prndatakakunin()
         ' Nine means no qualifying entry was found. It becomes zero at the first match, and the
         ' scan stops there.
@@ -64,8 +108,8 @@ Module prnmoto
         FileClose(1)
     End Sub
     Sub prndatanyusen()
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         tukimax = 0
         Dim a As Integer = 0
         Dim i As Integer

@@ -304,8 +304,8 @@ Public Class frmshouhiprn
 
         '       変数に現在設定されている環境の取得
 
-        HDdrv = "c:"  '  HDドライブ
-        Sname = HDdrv + "\" + "kosumodum"
+        DriveRoot = "c:"  '  HDドライブ
+        Sname = DriveRoot + "\" + "kosumodum"
 
         '   各税適用科目
         If pflag = 1 Then

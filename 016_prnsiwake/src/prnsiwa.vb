@@ -35,8 +35,8 @@ Module prnsiwa
         Dim max As Integer
 
         ' The work folder is fixed and is set again on every call.
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
 
         Select Case a           '日付順
             Case 1
@@ -278,5 +278,99 @@ Module prnsiwa
                 ' is 0 when none qualify. tukimax is left unchanged in this mode.
                 kaidata.maxsuisiwake = max
         End Select
+    End Sub
+
+    ' Only its drawing routines are used; the page itself belongs to the caller's document.
+    Private siwadoc As New CsmCtl.CsmDocument
+
+    ''' <summary>
+    ''' Draws the journal frame: 23 rows of 10 from y 46 under a heading band from y 36, the
+    ''' column rules, the title, 商号, the page number (pageno, which the caller counts) and the
+    ''' column headings. The amount columns end at x 164 and 193, where the rows and 合計 print.
+    ''' </summary>
+    Public Sub wakusiwaprn(ByVal row As Single, ByVal lm As Single, ByVal tm As Single, ByVal sfont As Font, ByVal sdrawformat As StringFormat, ByVal spen As Pen, ByVal sbrush As SolidBrush, ByVal g As System.Drawing.Graphics)
+        Dim zandaka As Integer
+        Dim i As Integer
+        Dim x2 As Single
+        Dim tstr As String = ""
+        With siwadoc
+            .setsen(spen, sbrush, 1, 0.5)
+            .hyouRectangle(15, 36, 195, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            For i = 1 To 23
+                x2 = 36 + i * 10
+                .setsen(spen, sbrush, 1, 0.25)
+                .hyouLine(15, x2, 195, x2, zandaka, 0, lm, tm, spen, sbrush, g)
+                ' Splits the partner line from the description line of row i.
+                .setsen(spen, sbrush, 2, 0.25)
+                .hyouLine(93, x2 + 5, 140, x2 + 5, zandaka, 0, lm, tm, spen, sbrush, g)
+            Next
+            .setsen(spen, sbrush, 1, 0.25)
+            .hyouLine(27, 36, 27, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            .hyouLine(60, 36, 60, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            .hyouLine(93, 36, 93, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            .hyouLine(140, 36, 140, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            .hyouLine(166, 36, 166, 276, zandaka, 0, lm, tm, spen, sbrush, g)
+            .setfont(sfont, 16, 0, 0, 0)
+            .setsuumoji(0, sdrawformat)
+            tstr = "【  仕　　訳　　帳  】"
+            .hyoujitext(75, 14, tstr, zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .setfont(sfont, 10, 0, 0, 0)
+            tstr = "商号：" & Trim(kaidata.shogo)
+            .hyoujitext(15, 29, tstr, zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            tstr = Str(pageno) & "頁"
+            .hyoujitext(180, 29, tstr, zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .setfont(sfont, 9, 0, 0, 0)
+            .hyoujitext(17, 39, "月日", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(36, 39, "借方科目", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(69, 39, "貸方科目", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(102, 39, "相手先・摘要", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(145, 39, "借方金額", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(172, 39, "貸方金額", zandaka, lm, tm, sfont, sdrawformat, 0, g)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Prints the current siwake in row row (y 36 + row * 10): the date, the debit and credit code
+    ''' and name with the sub-account below, the partner over the description, and the two amounts,
+    ''' which it adds to karitoutal and kasitoutal.
+    ''' </summary>
+    Public Sub hyoujisiwa(ByVal row As Single, ByVal lm As Single, ByVal tm As Single, ByVal sfont As Font, ByVal sdrawformat As StringFormat, ByVal g As System.Drawing.Graphics)
+        Dim wstr1 As String
+        Dim wstr2 As String
+        Dim zandaka As Integer
+        Dim y As Single = 36 + row * 10
+        With siwadoc
+            .setfont(sfont, 8, 0, 0, 0)
+            .setsuumoji(0, sdrawformat)
+            ' Month 13 prints as the closing month, as the ledger does.
+            If siwake.tuki = 13 Then
+                wstr1 = Trim(Str(Val(Mid(kaidata.kimatuhi, 3, 2))))
+            Else
+                wstr1 = Trim(Str(siwake.tuki))
+            End If
+            If Len(wstr1) = 1 Then wstr1 = " " & wstr1
+            wstr2 = Trim(Str(siwake.hi))
+            If Len(wstr2) = 1 Then wstr2 = " " & wstr2
+            .hyoujitext(17, y + 1, wstr1 & "." & wstr2, zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            If siwake.karicode <> 0 Then
+                .hyoujinum(35, y + 1, siwake.karicode, zandaka, 4, lm, tm, sfont, sdrawformat, 0, g)
+                .hyoujitext(36, y + 1, Trim(kamoku(siwake.karicodeno).hyoukamomei), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+                .hyoujitext(36, y + 5.5, Trim(siwake.karihojomei), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            End If
+            If siwake.kasicode <> 0 Then
+                .hyoujinum(68, y + 1, siwake.kasicode, zandaka, 4, lm, tm, sfont, sdrawformat, 0, g)
+                .hyoujitext(69, y + 1, Trim(kamoku(siwake.kasicodeno).hyoukamomei), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+                .hyoujitext(69, y + 5.5, Trim(siwake.kasihojomei), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            End If
+            .setfont(sfont, 7, 0, 0, 0)
+            .hyoujitext(94, y + 0.8, Trim(siwake.aitesaki), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .hyoujitext(94, y + 5.8, Trim(siwake.tekiyou), zandaka, lm, tm, sfont, sdrawformat, 0, g)
+            .setfont(sfont, 9, 0, 0, 0)
+            .setsuumoji(1, sdrawformat)
+            .hyoujinum(164, y + 1, siwake.karikingaku, zandaka, 12, lm, tm, sfont, sdrawformat, 0, g)
+            karitoutal = karitoutal + siwake.karikingaku
+            .hyoujinum(193, y + 1, siwake.kasikingaku, zandaka, 12, lm, tm, sfont, sdrawformat, 0, g)
+            kasitoutal = kasitoutal + siwake.kasikingaku
+        End With
     End Sub
 End Module
