@@ -34,11 +34,11 @@ Public Class frmprngurafu
                         ' not stay on screen.
                         DataTeigi.dummyhyouji(i).mei = Space(10)
                     Else
-                        ' The entry is read back from DataTeigi.dummyhojo after this call, and its
+                        ' The entry is read back from DataTeigi.AuxiliaryBuffer after this call, and its
                         ' name is cut to 10 characters.
                         Snyusen.hojonyusen(3, DataTeigi.hojono + i, DataTeigi.tuki)
-                        w_mei = Mid(DataTeigi.dummyhojo.mei, 1, 10)
-                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.hojono + i) + "(" + DataTeigi.dummyhojo.senkana + "):" + w_mei
+                        w_mei = Mid(DataTeigi.AuxiliaryBuffer.mei, 1, 10)
+                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.hojono + i) + "(" + DataTeigi.AuxiliaryBuffer.senkana + "):" + w_mei
                     End If
                 Next
                 hyoujikoumoku()
@@ -94,8 +94,8 @@ Public Class frmprngurafu
                         DataTeigi.dummyhyouji(i).mei = Space(10)
                     Else
                         Snyusen.tekiyounyusen(3, DataTeigi.tekiyouno + i, 0)
-                        w_mei = Mid(DataTeigi.dummytekiyou.mei, 1, 10)
-                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.tekiyouno + i) + "(" + DataTeigi.dummytekiyou.senkana + "):" + w_mei
+                        w_mei = Mid(DataTeigi.DescriptionBuffer.mei, 1, 10)
+                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.tekiyouno + i) + "(" + DataTeigi.DescriptionBuffer.senkana + "):" + w_mei
                     End If
                 Next
                 hyoujikoumoku()
@@ -324,6 +324,8 @@ Public Class frmprngurafu
         ' again after the flag is set.
         DataTeigi.kamokuflag = 1
         Snyusen.kamokunyusen(1, 0, 0)
+        ' The sole-proprietor menu starts prngurafu.exe 4.
+        If Trim(Command()) = "4" Then DataTeigi.kata = 3
         If DataTeigi.kata = 3 Then
             Me.hyoushogo.Text = "個人名： " + Trim(DataTeigi.kaidata.daihyousha)
         Else
@@ -493,8 +495,8 @@ Public Class frmprngurafu
         w_suuji = 0
         CsmDocument1.kihonsettei(w_koteh, w_kotev, g)
         CsmDocument1.setfont(w_destfont, w_destfontSize, w_bold, w_under, w_suuji)
-        DataTeigi.HDdrv = "c:"
-        DataTeigi.Sname = DataTeigi.HDdrv + "\kosumodum"
+        DataTeigi.DriveRoot = "c:"
+        DataTeigi.Sname = DataTeigi.DriveRoot + "\kosumodum"
         Dim kingaku As Long
         Dim scale As Long
         Dim saisu As Double

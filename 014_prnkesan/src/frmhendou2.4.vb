@@ -48,10 +48,10 @@ Partial Public Class frmhendou2
             ' When genyokinkubun is 2, cash and deposits take a row each. Otherwise they share one
             ' combined row.
             If DataTeigi.kesandata.genyokinkubun = 2 Then '20200415
-                If teigisisan.shoukei1 <> 0 Then
+                If teigikesan.karishoukei1 <> 0 Then
                     DataTeigi.prngyou = DataTeigi.prngyou + 1
                 End If
-                If teigisisan.shoukei2 <> 0 Then
+                If teigikesan.karishoukei2 <> 0 Then
                     DataTeigi.prngyou = DataTeigi.prngyou + 1
                 End If
             Else

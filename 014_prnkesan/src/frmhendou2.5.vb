@@ -435,9 +435,9 @@ Partial Public Class frmhendou2
                     myStr = "  販売費及び一般管理費  "
                     .hyoujitext(80, 25, myStr, myf, lm, tm, sfont, sdrawformat, 0, g)
                 Case 3
-                    ' gyousyu "4" selects the construction cost title; every other value gets the
+                    ' gyousyu "3" (建設業) selects the construction cost title; every other value gets the
                     ' manufacturing cost title.
-                    If kaidata.gyousyu = "4" Then
+                    If kaidata.gyousyu = "3" Then
                         myStr = "  工 事 原 価 報 告 書  "
                         .hyoujitext(80, 25, myStr, myf, lm, tm, sfont, sdrawformat, 0, g)
                     Else
