@@ -37,10 +37,10 @@ Partial Public Class frmgaikyoutukibetu
                     Else
                         Call hojonyusen(3, hojono + i, tuki) '画面表示用にデータ読込み
                         ' Names are cut to their first 10 characters so each row fits its label.
-                        kanji = Mid(dummyhojo.mei, 1, 10) '補助科目名抽出
+                        kanji = Mid(AuxiliaryBuffer.mei, 1, 10) '補助科目名抽出
                         ' Str puts a leading space before a positive number, so item 17 shows as "
                         ' 17(" followed by the kana and name.
-                        dummyhyouji(i).mei = Str(hojono + i) + "(" + dummyhojo.senkana + "):" + kanji '表示用に名前合成
+                        dummyhyouji(i).mei = Str(hojono + i) + "(" + AuxiliaryBuffer.senkana + "):" + kanji '表示用に名前合成
                     End If
                 Next
                 Call hyoujikoumoku()
@@ -99,8 +99,8 @@ Partial Public Class frmgaikyoutukibetu
                         dummyhyouji(i).mei = Space(10)
                     Else
                         Call tekiyounyusen(3, tekiyouno + i, 0) '画面表示用にデータ読込み
-                        kanji = Mid(dummytekiyou.mei, 1, 10) '摘要名抽出
-                        dummyhyouji(i).mei = Str(tekiyouno + i) + "(" + dummytekiyou.senkana + "):" + kanji '表示用に名前合成
+                        kanji = Mid(DescriptionBuffer.mei, 1, 10) '摘要名抽出
+                        dummyhyouji(i).mei = Str(tekiyouno + i) + "(" + DescriptionBuffer.senkana + "):" + kanji '表示用に名前合成
                     End If
                 Next
                 Call hyoujikoumoku()
@@ -399,7 +399,7 @@ Partial Public Class frmgaikyoutukibetu
         Me.Height = goheight
         Me.Width = gowidth
         Call kakudai(Me, maewidth, maeheight, gowidth, goheight, 0)
-
+        Call drvkakunin()
 
         '全ての科目を表示するよう設定
         Call kamokunyusen(2, 0, 0)
@@ -485,7 +485,7 @@ Partial Public Class frmgaikyoutukibetu
                         ' gaitukibetu1 holds the starting account of each row; the matching made
                         ' handler writes the ending account into gaitukibetu2.
                         gaikyouteigi.gaitukibetu1(Val(m)) = senkamoku
-                        Call dataokikae(1, Val(m), 0, senkamoku.hyoukamomei)
+                        Call dataokikae(3, 0, 0, "")
                     End If
                 End If
         End Select
@@ -544,7 +544,7 @@ Partial Public Class frmgaikyoutukibetu
                     Next
                     If flag = 1 Then
                         gaikyouteigi.gaitukibetu2(Val(m)) = senkamoku
-                        Call dataokikae(1, Val(m), 0, senkamoku.hyoukamomei)
+                        Call dataokikae(3, 0, 0, "")
                     End If
                 End If
         End Select

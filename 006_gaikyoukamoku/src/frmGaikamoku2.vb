@@ -57,13 +57,13 @@ Partial Public Class frmgaikamoku2
                         dummyhyouji(i).mei = Space(10)
                     Else
                         ' This call must come before the row is built, because the row is read
-                        ' from dummyhojo straight after it.
+                        ' from AuxiliaryBuffer straight after it.
                         Snyusen.hojonyusen(3, hojono + i, tuki)
                         ' Only the first 10 characters of the name are shown.
-                        hh = Mid(dummyhojo.mei, 1, 10)
+                        hh = Mid(AuxiliaryBuffer.mei, 1, 10)
                         ' Str puts a leading space before a positive number, so item 5 starts as "
                         ' 5(".
-                        dummyhyouji(i).mei = Str(hojono + i) & "(" & dummyhojo.senkana & "):" & hh
+                        dummyhyouji(i).mei = Str(hojono + i) & "(" & AuxiliaryBuffer.senkana & "):" & hh
                     End If
                 Next
                 Call hyoujikoumoku()
@@ -121,11 +121,11 @@ Partial Public Class frmgaikamoku2
                     If tekiyouno + i > tekiyoumax Then
                         dummyhyouji(i).mei = Space(10)
                     Else
-                        ' The row is read from dummytekiyou straight after this call, so the call
+                        ' The row is read from DescriptionBuffer straight after this call, so the call
                         ' must come first.
                         Snyusen.tekiyounyusen(3, tekiyouno + i, 0)
-                        hh = Mid(dummytekiyou.mei, 1, 10)
-                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & dummytekiyou.senkana & "):" & hh
+                        hh = Mid(DescriptionBuffer.mei, 1, 10)
+                        dummyhyouji(i).mei = Str(tekiyouno + i) & "(" & DescriptionBuffer.senkana & "):" & hh
                     End If
                 Next
                 Call hyoujikoumoku()

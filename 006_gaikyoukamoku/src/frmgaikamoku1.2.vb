@@ -36,16 +36,16 @@ Partial Public Class frmgaikamoku1
                     If hojono + i > hojomax Then
                         dummyhyouji(i).mei = Space(10)
                     Else
-                        ' dummyhojo is read right after this call, so the call must leave entry
+                        ' AuxiliaryBuffer is read right after this call, so the call must leave entry
                         ' hojono + i in it. Unlike the counterparty and description lookups, which
                         ' pass 0, this one passes tuki.
                         Snyusen.hojonyusen(3, hojono + i, tuki)
                         ' Only the first 10 characters of the name are shown.
-                        mei = Mid$(dummyhojo.mei, 1, 10)
+                        mei = Mid$(AuxiliaryBuffer.mei, 1, 10)
                         ' Str puts a leading space before a positive number, so slot text looks
                         ' like " 16(kana):name".
                         dummyhyouji(i).mei = Str(hojono + i)
-                        dummyhyouji(i).mei = dummyhyouji(i).mei & "(" & dummyhojo.senkana & "):" & mei
+                        dummyhyouji(i).mei = dummyhyouji(i).mei & "(" & AuxiliaryBuffer.senkana & "):" & mei
                     End If
                 Next
                 hyoujikoumoku()
@@ -101,9 +101,9 @@ Partial Public Class frmgaikamoku1
                         dummyhyouji(i).mei = Space(10)
                     Else
                         Snyusen.tekiyounyusen(3, tekiyouno + i, 0)
-                        mei = Mid$(dummytekiyou.mei, 1, 10)
+                        mei = Mid$(DescriptionBuffer.mei, 1, 10)
                         dummyhyouji(i).mei = Str(tekiyouno + i)
-                        dummyhyouji(i).mei = dummyhyouji(i).mei & "(" & dummytekiyou.senkana & "):" & mei
+                        dummyhyouji(i).mei = dummyhyouji(i).mei & "(" & DescriptionBuffer.senkana & "):" & mei
                     End If
                 Next
                 hyoujikoumoku()

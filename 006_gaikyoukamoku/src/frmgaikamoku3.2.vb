@@ -58,13 +58,13 @@ Partial Public Class frmgaikamoku3
 
                     Else
 
-                        ' The next two lines read dummyhojo, so this call has to come first for
+                        ' The next two lines read AuxiliaryBuffer, so this call has to come first for
                         ' every row. Only this list passes tuki; partners and descriptions pass 0.
                         hojonyusen(3, hojono + i, tuki)
-                        moji = Mid(dummyhojo.mei, 1, 10)
+                        moji = Mid(AuxiliaryBuffer.mei, 1, 10)
                         ' Str keeps a leading space for the sign, so entry 16 begins " 16(". Names
                         ' are cut to their first ten characters.
-                        dummyhyouji(i).mei = Str(hojono + i) + "(" + dummyhojo.senkana + "):" + moji
+                        dummyhyouji(i).mei = Str(hojono + i) + "(" + AuxiliaryBuffer.senkana + "):" + moji
 
                     End If
                 Next
@@ -122,11 +122,11 @@ Partial Public Class frmgaikamoku3
                     If tekiyouno + i > tekiyoumax Then
                         dummyhyouji(i).mei = Space(10)
                     Else
-                        ' dummytekiyou is read right after this call, so the call must stay ahead
+                        ' DescriptionBuffer is read right after this call, so the call must stay ahead
                         ' of those lines.
                         tekiyounyusen(3, tekiyouno + i, 0)
-                        moji = Mid(dummytekiyou.mei, 1, 10)
-                        dummyhyouji(i).mei = Str(tekiyouno + i) + "(" + dummytekiyou.senkana + "):" + moji
+                        moji = Mid(DescriptionBuffer.mei, 1, 10)
+                        dummyhyouji(i).mei = Str(tekiyouno + i) + "(" + DescriptionBuffer.senkana + "):" + moji
                     End If
                 Next
                 hyoujikoumoku()

@@ -44,10 +44,10 @@ Partial Public Class frmgaikamoku4
                     Else
                         Call hojonyusen(3, DataTeigi.hojono + i, DataTeigi.tuki)
                         ' Names are cut to their first 10 characters so a row fits its label.
-                        mei = Mid(DataTeigi.dummyhojo.mei, 1, 10)
+                        mei = Mid(DataTeigi.AuxiliaryBuffer.mei, 1, 10)
                         ' Str puts a leading space before a positive number, so item 31 reads "
                         ' 31(kana):name".
-                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.hojono + i) & "(" & DataTeigi.dummyhojo.senkana & ")" & ":" & mei
+                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.hojono + i) & "(" & DataTeigi.AuxiliaryBuffer.senkana & ")" & ":" & mei
                     End If
                 Next i
                 'DataTeigi.dummyhyouji()を表示に使う
@@ -110,8 +110,8 @@ Partial Public Class frmgaikamoku4
                         DataTeigi.dummyhyouji(i).mei = Space(10)
                     Else
                         Call tekiyounyusen(3, DataTeigi.tekiyouno + i, 0)
-                        mei = Mid(DataTeigi.dummytekiyou.mei, 1, 10)
-                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.tekiyouno + i) & "(" & DataTeigi.dummytekiyou.senkana & ")" & ":" & mei
+                        mei = Mid(DataTeigi.DescriptionBuffer.mei, 1, 10)
+                        DataTeigi.dummyhyouji(i).mei = Str(DataTeigi.tekiyouno + i) & "(" & DataTeigi.DescriptionBuffer.senkana & ")" & ":" & mei
                     End If
                 Next i
                 Call hyoujikoumoku()

@@ -3,15 +3,15 @@ Module gaikyouteigi
     ''' Only indices 1 to 84 are used; index 0 is never read or written here. gaikamoku0 is the
     ''' single-record buffer for Random file I/O.
     ''' </summary>
-    Public gaikamoku1(84) As TGkamoku
-    Public gaikamoku2(84) As TGkamoku
-    Public gaikamoku0 As TGkamoku
+    Public gaikamoku1(84) As AccountRecord
+    Public gaikamoku2(84) As AccountRecord
+    Public gaikamoku0 As AccountRecord
     ''' <summary>
     ''' Only indices 1 to 24 are used; gaitukibetu0 is the buffer for Random file I/O.
     ''' </summary>
-    Public gaitukibetu1(24) As TGkamoku
-    Public gaitukibetu2(24) As TGkamoku
-    Public gaitukibetu0 As TGkamoku
+    Public gaitukibetu1(24) As AccountRecord
+    Public gaitukibetu2(24) As AccountRecord
+    Public gaitukibetu0 As AccountRecord
     Public gaikyoudata As TGgaikyoudata
     ''' <summary>
     ''' dummygaitukimei is the buffer for month-name records, and only gaitukimei(1) to
@@ -117,8 +117,8 @@ Module gaikyouteigi
         On Error Resume Next
         ' Sname is reset to c:\kosumodum on every call. Fname is not set here and must be set
         ' before cases 6, 10 and 11.
-        HDdrv = "c:"
-        Sname = HDdrv + "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot + "\kosumodum"
         Select Case a
             Case 0
                 Dim filnam As String
@@ -234,7 +234,7 @@ Module gaikyouteigi
 
                 ' This reads five fixed-length month-name records into gaitukimei(1) to
                 ' gaitukimei(5).
-                filnam = Sname + "\gaikyoumei.dum"
+                filnam = Sname + "\gaikyumei.dum"
                 FileOpen(1, filnam, OpenMode.Random, , , Len(dummygaitukimei))
 
                 For i = 1 To 5
@@ -264,7 +264,7 @@ Module gaikyouteigi
 
                 FileClose(1)
 
-                filnam = Sname + "\gaikyoumei.dum"
+                filnam = Sname + "\gaikyumei.dum"
                 FileOpen(1, filnam, OpenMode.Random, , , Len(dummygaitukimei))
 
                 For i = 1 To 5

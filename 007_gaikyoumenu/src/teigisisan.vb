@@ -62,8 +62,8 @@ Module teigisisan
     ''' Mode 2 of sikamokunyusen and kosikamokunyusen fills maetoukamokuzan and toukamokuzan. Mode 2
     ''' of sihojonyusen fills maetouhojozan and touhojozan.
     ''' </summary>
-    Public maetoukamokuzan As DataTeigi.TGkamokuzan
-    Public maezenkamokuzan As DataTeigi.TGkamokuzan
+    Public maetoukamokuzan As DataTeigi.AccountBalanceRecord
+    Public maezenkamokuzan As DataTeigi.AccountBalanceRecord
     Public touhojozan As DataTeigi.TGhojozan
     Public zenhojozan As DataTeigi.TGhojozan
     Public maetouhojozan As DataTeigi.TGhojozan
@@ -84,8 +84,8 @@ Module teigisisan
     ''' the month index, where 13 means the closing month.
     ''' </summary>
     Public Sub sikamokunyusen(ByVal a As Integer, ByVal b As Integer, ByVal c As Integer)
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         ' A missing file or failed read does not stop the run. The record keeps its zeroed fields
         ' and adds nothing.
         On Error Resume Next
@@ -215,8 +215,8 @@ Module teigisisan
     ''' Same as sikamokunyusen, except mode 0 always sums records 105 to 211, whatever kata is.
     ''' </summary>
     Public Sub kosikamokunyusen(ByVal a As Integer, ByVal b As Integer, ByVal c As Integer)
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
         On Error Resume Next
         Dim d, f As String
         Dim e, i, g, h As Integer
@@ -311,21 +311,21 @@ Module teigisisan
     Public Sub sihojonyusen(ByVal a As Integer, ByVal b As Integer, ByVal c As Integer)
         Dim e, d As String
         Dim f As Integer
-        HDdrv = "c:"
-        Sname = HDdrv & "\kosumodum"
+        DriveRoot = "c:"
+        Sname = DriveRoot & "\kosumodum"
 
         Select Case a
             Case 0
                 e = Sname & "\hojo.dum"
-                FileOpen(1, e, OpenMode.Random, OpenAccess.Default, , Len(dummyhojo))
-                ' dummyhojo is not cleared here. Mode 1 reads its kamokuno, so a mode 0 call for
+                FileOpen(1, e, OpenMode.Random, OpenAccess.Default, , Len(AuxiliaryBuffer))
+                ' AuxiliaryBuffer is not cleared here. Mode 1 reads its kamokuno, so a mode 0 call for
                 ' the same sub-account must come first.
-                FileGet(1, dummyhojo, b)
+                FileGet(1, AuxiliaryBuffer, b)
                 FileClose(1)
             Case 1
                 ' The file is chosen from the account number of the sub-account loaded by mode 0,
                 ' not from b.
-                If taisyakuflag = 0 And dummyhojo.kamokuno <= 104 Then
+                If taisyakuflag = 0 And AuxiliaryBuffer.kamokuno <= 104 Then
                     e = Sname & "\zen1hozan13.dum"
                     FileOpen(1, e, OpenMode.Random, OpenAccess.Default, , Len(dummyhojozan))
                     dummyhojozan.kakunin = 0
