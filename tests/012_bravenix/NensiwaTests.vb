@@ -1,0 +1,182 @@
+Imports System.IO
+Imports bravenix
+
+Public Class NensiwaTests
+    Inherits WorkFolder
+
+    ''' <summary>A company as keirifd makes it and the menu copies it into c:\kosumodum.</summary>
+    Private Sub Kaisha()
+        Fname = "c:\Ginkeiri\R0703test"
+        Directory.CreateDirectory(C(Fname))
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "060401"
+        kaidata.kimatuhi = "070331"
+        shokikamoku(0)
+        densikamokusettei()
+        kamokunyusen(3, 0, 0)
+        datanyusen(3, 0)
+        For Each f As String In {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake"}
+            File.WriteAllBytes(C("c:\kosumodum\" & f & ".dum"), {})
+        Next
+        For tuki = 0 To 13
+            siwakenyusen(5, 0)
+        Next
+        datanyusen(8, 0)
+        datanyusen(0, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Types into the fields as a user does: each field the form moves to gets its value (fields not
+    ''' named keep what the form puts in) and Enter, up to Enter on the field named last.
+    ''' </summary>
+    Private Shared Sub Nyuryoku(ByVal f As Form, ByVal ParamArray kv() As String)
+        For n As Integer = 1 To 30
+            Dim c As TextBox = f.ActiveControl
+            Dim mei As String = c.Name.TrimEnd("123456".ToCharArray())
+            Dim i As Integer = Array.IndexOf(kv, mei)
+            If i >= 0 Then c.Text = kv(i + 1)
+            Press(c, Keys.Enter)
+            If i = kv.Length - 2 Then Exit Sub
+        Next
+        Throw New Exception("input did not reach " & kv(kv.Length - 2))
+    End Sub
+
+    ''' <summary>One entry on the current row: month, day 10, accounts (tax classes), amount, description.</summary>
+    Private Shared Sub Gyou(ByVal f As frmnensiwa, ByVal tuki As Integer, ByVal kari As String, ByVal karishou As String, ByVal kasi As String, ByVal kasishou As String, ByVal kin As Long, ByVal tekiyou As String)
+        Dim kv As New List(Of String) From {"tukinyu", tuki, "hinyu", "10", "karikamoku", kari, "kasikamoku", kasi, "karikingaku", kin, "kasikingaku", kin, "tekiyoumei", tekiyou}
+        If karishou IsNot Nothing Then kv.InsertRange(6, {"karishou", karishou})
+        If kasishou IsNot Nothing Then kv.InsertRange(kv.IndexOf("kasikamoku") + 2, {"kasishou", kasishou})
+        Nyuryoku(f, kv.ToArray())
+    End Sub
+
+    Private Function Hyouji() As frmnensiwa
+        ' Each test starts as a new process does: the modules' fields as first initialised.
+        For Each m As Type In {GetType(DataTeigi), GetType(nennyusen)}
+            For Each fi In m.GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
+            Next
+            m.TypeInitializer?.Invoke(Nothing, Nothing)
+        Next
+        Kaisha()
+        Dim f As frmnensiwa = Global.bravenix.My.MyProject.Forms.frmnensiwa
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Function Kiroku(ByVal n As Integer) As DataTeigi.TGsiwake
+        Dim r As New DataTeigi.TGsiwake
+        FileOpen(9, "c:\kosumodum\suisiwake.dum", OpenMode.Random, , , Len(r))
+        FileGet(9, r, n)
+        FileClose(9)
+        Return r
+    End Function
+
+    ''' <summary>Prints pages into bitmaps.</summary>
+    Private Class BitmapController
+        Inherits Drawing.Printing.PrintController
+        Public ReadOnly Pages As New List(Of Bitmap)
+        Public Overrides Function OnStartPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs) As Graphics
+            Dim b As New Bitmap(827, 1169)
+            b.SetResolution(100, 100)
+            Pages.Add(b)
+            Return Graphics.FromImage(b)
+        End Function
+    End Class
+
+    ''' <summary>Clicks a print button and answers the print dialog with OK; the pages go to bitmaps.</summary>
+    Private Shared Function Insatu(ByVal f As frmnensiwa, ByVal b As Button) As BitmapController
+        Dim pc As New BitmapController
+        f.CsmDocument1.PrintController = pc
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        b.PerformClick()
+        t.Stop()
+        Return pc
+    End Function
+
+    <Fact>
+    Public Sub EnterOnTheDescriptionRegistersTheEntry()
+        Dim f As frmnensiwa = Hyouji()
+        Gyou(f, 4, "111", Nothing, "411", Nothing, 5000, "売上")
+        Assert.Same(f.tukinyu2, f.ActiveControl)
+        Dim r As DataTeigi.TGsiwake = Kiroku(1)
+        Assert.Equal(1, r.flag)
+        Assert.Equal(4, r.tuki)
+        Assert.Equal(111, r.karicode)
+        Assert.Equal(411, r.kasicode)
+        Assert.Equal(5000L, r.karikingaku)
+        Assert.Equal("売上", Trim(r.tekiyou))
+        datanyusen(4, 0)
+        Assert.Equal(1, kaidata.maxsuisiwake)
+    End Sub
+
+    <Fact>
+    Public Sub SearchByAmountListsTheEntriesWithTotals()
+        Dim f As frmnensiwa = Hyouji()
+        Gyou(f, 4, "111", Nothing, "411", Nothing, 5000, "売上Ａ")
+        Gyou(f, 5, "111", Nothing, "411", Nothing, 3000, "売上Ｂ")
+        Gyou(f, 6, "111", Nothing, "411", Nothing, 5000, "売上Ｃ")
+        f.Button2.PerformClick()
+        Application.DoEvents()
+        Nyuryoku(Global.bravenix.My.MyProject.Forms.frmkensaku, "kskarikingaku", "5000", "kstekiyoumei", "")
+        Application.DoEvents()
+        Assert.Equal(2, tukimax)
+        Assert.Equal("10,000", f.Textex1.Text)
+        Assert.Equal("10,000", f.Textex2.Text)
+        Assert.Equal("売上Ｃ", Trim(f.tekiyoumei1.Text))
+    End Sub
+
+    <Fact>
+    Public Sub PrintOfTheListedEntriesPrintsTheirTotals()
+        Dim f As frmnensiwa = Hyouji()
+        For i As Integer = 1 To 3
+            Gyou(f, 4 + i, "111", Nothing, "411", Nothing, 1000 * i, "売上")
+        Next
+        Dim pc As BitmapController = Insatu(f, f.Button1)
+        Assert.Single(pc.Pages)
+        Assert.Equal(6000L, karitoutal)
+        Assert.Equal(6000L, kasitoutal)
+    End Sub
+
+    <Fact>
+    Public Sub TaxPrintListsOnlyClasses7And17()
+        Dim f As frmnensiwa = Hyouji()
+        Gyou(f, 4, "111", Nothing, "411", "7", 1100, "課税売上")
+        Gyou(f, 5, "111", Nothing, "411", Nothing, 2000, "その他")
+        Gyou(f, 6, "411", "17", "111", Nothing, 3300, "課税仕入")
+        Dim pc As BitmapController = Insatu(f, f.Button5)
+        Assert.Single(pc.Pages)
+        Assert.Equal(2, tukimax)
+        Assert.Equal(4400L, karitoutal)
+        siwakenyusen(1, 2)
+        Assert.Equal("課税仕入", Trim(siwake.tekiyou))
+    End Sub
+
+    ''' <summary>
+    ''' After a search the six rows are cleared; F4 on the emptied row 6 must delete nothing, even
+    ''' when row 6 showed an entry before the search.
+    ''' </summary>
+    <Fact>
+    Public Sub F4OnRowSixAfterASearchDeletesNothing()
+        Dim f As frmnensiwa = Hyouji()
+        For i As Integer = 1 To 7
+            Gyou(f, 4, "111", Nothing, "411", Nothing, 100 * i, "売上")
+        Next
+        f.tukinyu1.Focus()
+        Press(f.tukinyu1, Keys.Up)
+        Assert.Equal("700", f.karikingaku6.Text)
+        f.Button2.PerformClick()
+        Application.DoEvents()
+        Nyuryoku(Global.bravenix.My.MyProject.Forms.frmkensaku, "kskarikingaku", "100", "kstekiyoumei", "")
+        f.tukinyu6.Focus()
+        Press(f.tukinyu6, Keys.F4)
+        Assert.Equal(1, Kiroku(7).flag)
+    End Sub
+End Class
