@@ -1,0 +1,75 @@
+Imports System.IO
+Imports tourokunyu
+
+Public Class ToutourokuTests
+    Inherits WorkFolder
+
+    ''' <summary>A company as keirifd makes it and the menu copies it into c:\kosumodum.</summary>
+    Private Sub Kaisha()
+        Fname = "c:\Ginkeiri\R0703test"
+        Directory.CreateDirectory(C(Fname))
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "060401"
+        kaidata.kimatuhi = "070331"
+        shokikamoku(0)
+        densikamokusettei()
+        kamokunyusen(3, 0, 0)
+        datanyusen(3, 0)
+        For Each f As String In {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake"}
+            File.WriteAllBytes(C("c:\kosumodum\" & f & ".dum"), {})
+        Next
+        For tuki = 0 To 13
+            siwakenyusen(5, 0)
+        Next
+        datanyusen(8, 0)
+        datanyusen(0, 0)
+    End Sub
+
+    Private Function Hyouji() As frmtouroku
+        ' Each test starts as a new process does: the module's fields as first initialised.
+        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
+        Next
+        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
+        Kaisha()
+        Dim f As frmtouroku = Global.tourokunyu.My.MyProject.Forms.frmtouroku
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>補助科目登録 of 111 and the sub-account number; the form loads that entry when the number is left.</summary>
+    Private Shared Sub Hojosentaku(ByVal f As frmtouroku, ByVal no As Integer)
+        f.Button2.PerformClick()
+        f.hojokamokunyu.Text = "111"
+        Press(f.hojokamokunyu, Keys.Enter)
+        Assert.Same(f.hojononyu, f.ActiveControl)
+        f.hojononyu.Text = no
+        f.hojomeinyu.Focus()
+    End Sub
+
+    ''' <summary>The live sub-accounts of 111 as hojo.dum holds them.</summary>
+    Private Shared Function Hojo111() As String()
+        hojonyusen(0, 0, 0)
+        hojonyusen(1, 111, 0)
+        Return Enumerable.Range(1, hojomax).Select(Function(i) Trim(hyouhojo(i).mei)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SubAccountIsRegisteredAndDeleted()
+        Dim f As frmtouroku = Hyouji()
+        Hojosentaku(f, 1)
+        f.hojomeinyu.Text = "Ａ銀行"
+        f.hyouhomeinyu.Focus()
+        f.hyouhomeinyu.Text = "Ａ銀"
+        f.hojobtn1.Focus()
+        f.hojobtn1.PerformClick()
+        Assert.Equal({"Ａ銀行"}, Hojo111())
+
+        Hojosentaku(f, 1)
+        Assert.Equal("Ａ銀行", Trim(f.hojomeinyu.Text))
+        f.Button4.PerformClick()
+        Assert.Empty(Hojo111())
+    End Sub
+End Class
