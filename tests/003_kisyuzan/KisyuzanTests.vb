@@ -1,0 +1,78 @@
+Imports System.IO
+Imports kisyuzan
+
+Public Class KisyuzanTests
+    Inherits WorkFolder
+
+    ''' <summary>A company as keirifd makes it and the menu copies it into c:\kosumodum.</summary>
+    Private Sub Kaisha()
+        Fname = "c:\Ginkeiri\R0703test"
+        Directory.CreateDirectory(C(Fname))
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "060401"
+        kaidata.kimatuhi = "070331"
+        shokikamoku(0)
+        densikamokusettei()
+        kamokunyusen(3, 0, 0)
+        datanyusen(3, 0)
+        For Each f As String In {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake"}
+            File.WriteAllBytes(C("c:\kosumodum\" & f & ".dum"), {})
+        Next
+        For tuki = 0 To 13
+            siwakenyusen(5, 0)
+        Next
+        datanyusen(8, 0)
+        datanyusen(0, 0)
+    End Sub
+
+    Private Function Hyouji() As frmkisyuzan
+        ' Each test starts as a new process does: the module's fields as first initialised.
+        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
+        Next
+        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
+        Kaisha()
+        Dim f As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Kamoku(ByVal f As frmkisyuzan, ByVal code As String, ByVal kari As String, ByVal kasi As String)
+        f.kamokunyu.Text = code
+        Press(f.kamokunyu, Keys.Enter)
+        f.karinyu.Text = kari
+        Press(f.karinyu, Keys.Enter)
+        f.kasinyu.Text = kasi
+        Press(f.kasinyu, Keys.Enter)
+        Assert.Same(f.kamokunyu, f.ActiveControl)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningBalancesAreWrittenAndTotalled()
+        Dim f As frmkisyuzan = Hyouji()
+        Kamoku(f, "111", "50000", "0")
+        Kamoku(f, "131", "0", "20000")
+        Assert.Equal("50,000", f.goukeikari.Text)
+        Assert.Equal("20,000", f.goukeikasi.Text)
+        Dim r As New DataTeigi.AccountBalanceRecord
+        FileOpen(9, "c:\kosumodum\toukamozan0.dum", OpenMode.Random, , , Len(r))
+        FileGet(9, r, 1)
+        FileClose(9)
+        Assert.Equal(50000L, CLng(r.karitukikei))
+    End Sub
+
+    <Fact>
+    Public Sub PageDownOnTheSubAccountsAccountPagesTheList()
+        Dim f As frmkisyuzan = Hyouji()
+        f.hojokamonyu.Focus()
+        Press(f.hojokamonyu, Keys.F9)
+        Assert.Equal("全て表示", f.lblkamo.Text)
+        Dim mae As String = f.lblkamoku1.Text
+        Press(f.hojokamonyu, Keys.PageDown)
+        Assert.NotEqual(mae, f.lblkamoku1.Text)
+        Press(f.hojokamonyu, Keys.PageUp)
+        Assert.Equal(mae, f.lblkamoku1.Text)
+    End Sub
+End Class
