@@ -5,8 +5,8 @@ Imports System.IO
 Partial Public Class frmmotoprn
     Inherits System.Windows.Forms.Form
 
-    '補助内容印刷
-    Private Sub CsmDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles CsmDocument2.PrintPage
+    '総勘定元帳(CsmDocument1)・補助内容印刷(CsmDocument2)
+    Private Sub CsmDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles CsmDocument1.PrintPage, CsmDocument2.PrintPage
         ' Each call prints one page. DataTeigi.flag carries the state between calls: 0 starts a
         ' sub-account, 1 continues entries, 2 means the page is full, 3 means there is nothing to
         ' print, 5 means the page ended on a month's last entry, 6 means no next month has data, 7
@@ -18,6 +18,9 @@ Partial Public Class frmmotoprn
         Dim bou As Integer = 0 : Dim wa As Integer = 0
         Dim fontsize As Integer = 0 : Dim F0 As Font : Dim PS As System.Drawing.Printing.PrinterSettings
         Dim s1 As String : Dim s2 As New SolidBrush(Color.Green)
+        ' 1 for the general ledger (accounts), 2 for the sub-ledger (sub-accounts).
+        Dim kubun As Integer = 2
+        If sender Is CsmDocument1 Then kubun = 1
 
         P1 = New Pen(Color.Black, LW)
         fontsize = 10
@@ -33,12 +36,12 @@ Partial Public Class frmmotoprn
         With CsmDocument2
 
             Do While True
-                ' Flag 0 checks the sub-account with prnkakunin(2). If hanteiflag is 9 and
-                ' hojorenban is past hojono2, flag 3 leads to the "nothing to print" message.
+                ' Flag 0 checks the account or sub-account with prnkakunin. If hanteiflag is 9 and
+                ' the range is used up, flag 3 leads to the "nothing to print" message.
                 If DataTeigi.flag = 0 Then
-                    prnkakunin(2)
+                    prnkakunin(kubun)
                     If DataTeigi.hanteiflag = 9 Then
-                        If DataTeigi.hojorenban > hojono2 Then
+                        If prnsaigo(kubun) Then
                             DataTeigi.flag = 3
                             Exit Do
                         End If
@@ -57,7 +60,11 @@ Partial Public Class frmmotoprn
                     End If
                 End If
                 If DataTeigi.tukimax >= 1 Then
-                    prnhojodata(DataTeigi.prngyou, lm, tm, F0, F1, g)   '補助項目の印刷
+                    If kubun = 1 Then
+                        prnmotodata(DataTeigi.prngyou, lm, tm, F0, F1, g)
+                    Else
+                        prnhojodata(DataTeigi.prngyou, lm, tm, F0, F1, g)   '補助項目の印刷
+                    End If
                 End If
 
                 If DataTeigi.flag = 10 Then Exit Do
@@ -135,14 +142,12 @@ Partial Public Class frmmotoprn
                     Else
                         urainsatuflag = 1
                     End If
-                    ' After the final total, printing stops only when hyoukamokuno equals
-                    ' prnkamoku2.kamokuno. Otherwise hojorenban advances and flag 0 starts the
-                    ' next sub-account on a new page.
-                    If DataTeigi.hyoukamokuno = prnkamoku2.kamokuno Then
+                    ' After the final total, printing stops at the last account or sub-account of
+                    ' the range. Otherwise flag 0 starts the next one with entries on a new page.
+                    If prnsaigo(kubun) Then
                         e.HasMorePages = False
                     Else
-                        DataTeigi.hojorenban = DataTeigi.hojorenban + 1
-                        e.HasMorePages = True
+                        e.HasMorePages = prntugi(kubun)
                     End If
                     DataTeigi.flag = 0 : DataTeigi.prngyou = 0
                 Case 2
@@ -256,10 +261,9 @@ Partial Public Class frmmotoprn
                     DataTeigi.flag = 1 : DataTeigi.tukimax = 0 : DataTeigi.prndatano = 0
                     DataTeigi.prngyou = 0
                 Case Else
-                    ' When the last month is done and hojorenban is at or past hojono2, this is
-                    ' the last page. A different hojorenban moves on to the next sub-account and
-                    ' resets pageno.
-                    If DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And DataTeigi.hojorenban >= hojono2 And _
+                    ' When the last month is done at the last account or sub-account, this is the
+                    ' last page. Otherwise it moves on to the next one and resets pageno.
+                    If DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And prnsaigo(kubun) And _
                             (DataTeigi.flag = 0 Or DataTeigi.flag = 9) Then
                         wakuprn1(DataTeigi.prngyou, lm, tm, F0, F1, P1, s2, g)
                         If urainsatuflag = 1 Then
@@ -268,7 +272,7 @@ Partial Public Class frmmotoprn
                             urainsatuflag = 1
                         End If
                         e.HasMorePages = False
-                    ElseIf DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And DataTeigi.hojorenban <> hojono2 And _
+                    ElseIf DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And Not prnsaigo(kubun) And _
                             DataTeigi.flag <> 0 Then
                         wakuprn1(DataTeigi.prngyou, lm, tm, F0, F1, P1, s2, g)
                         If urainsatuflag = 1 Then
@@ -276,7 +280,7 @@ Partial Public Class frmmotoprn
                         Else
                             urainsatuflag = 1
                         End If
-                        e.HasMorePages = True : DataTeigi.hojorenban = DataTeigi.hojorenban + 1
+                        e.HasMorePages = prntugi(kubun)
                         DataTeigi.pageno = 0 : DataTeigi.prngyou = 0 : DataTeigi.flag = 0
                     ElseIf DataTeigi.prngyou >= gyousuu And DataTeigi.flag <> 0 Then
                         wakuprn1(DataTeigi.prngyou, lm, tm, F0, F1, P1, s2, g)
@@ -338,6 +342,20 @@ Partial Public Class frmmotoprn
         g.Dispose()
     End Sub
 
+
+    ' Whether the account (kubun 1) or sub-account (kubun 2) being printed is the last of the range.
+    Private Function prnsaigo(ByVal kubun As Integer) As Boolean
+        If kubun = 1 Then Return DataTeigi.hyoukamokuno >= prnkamoku2.kamokuno
+        Return DataTeigi.hojorenban >= hojono2
+    End Function
+
+    ' Moves to the next account or sub-account with entries, so a range that ends on ones
+    ' without entries prints no empty page; True when there is one.
+    Private Function prntugi(ByVal kubun As Integer) As Boolean
+        If kubun = 1 Then DataTeigi.hyoukamokuno = DataTeigi.hyoukamokuno + 1 Else DataTeigi.hojorenban = DataTeigi.hojorenban + 1
+        prnkakunin(kubun)
+        Return DataTeigi.hanteiflag = 0
+    End Function
 
     '補助科目を選択  Downキー　Upキー　Enterキー
     Private Sub hojonyu1_KeyDown1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles hojonyu1.KeyDown
@@ -512,7 +530,7 @@ operationb0:
                                 GoTo operationb1
                             End If
                         ElseIf DataTeigi.prngyou >= gyousuu Then
-                            .hyoujinum(180 - uuu, (wakugyoukan1 + (DataTeigi.prngyou * gyoukan)), DataTeigi.maezandata, insatuno, 12, lm, tm, sfont, sdrawformat, 0, g)
+                            .hyoujinum(192 - uuu, (wakugyoukan1 + (DataTeigi.prngyou * gyoukan)), DataTeigi.maezandata, insatuno, 12, lm, tm, sfont, sdrawformat, 0, g)
                             DataTeigi.flag = 9
                             Exit Do
                         End If
