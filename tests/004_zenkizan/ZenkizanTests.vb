@@ -1,0 +1,83 @@
+Imports System.IO
+Imports zenkizan
+
+Public Class ZenkizanTests
+    Inherits WorkFolder
+
+    ''' <summary>A company as keirifd makes it and the menu copies it into c:\kosumodum.</summary>
+    Private Sub Kaisha()
+        Fname = "c:\Ginkeiri\R0703test"
+        Directory.CreateDirectory(C(Fname))
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "060401"
+        kaidata.kimatuhi = "070331"
+        shokikamoku(0)
+        densikamokusettei()
+        kamokunyusen(3, 0, 0)
+        datanyusen(3, 0)
+        For Each f As String In {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake"}
+            File.WriteAllBytes(C("c:\kosumodum\" & f & ".dum"), {})
+        Next
+        For tuki = 0 To 13
+            siwakenyusen(5, 0)
+            ' Previous years' files hold a zero record per account, as the opening balances do
+            ' (FileGet past the end of a shorter file fails).
+            File.Copy(C("c:\kosumodum\toukamozan" & tuki & ".dum"), C("c:\kosumodum\zen1kamozan" & tuki & ".dum"))
+            File.Copy(C("c:\kosumodum\toukamozan" & tuki & ".dum"), C("c:\kosumodum\zen2kamozan" & tuki & ".dum"))
+        Next
+        datanyusen(8, 0)
+        datanyusen(0, 0)
+    End Sub
+
+    Private Function Hyouji() As frmzenkizan
+        ' Each test starts as a new process does: the module's fields as first initialised.
+        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
+        Next
+        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
+        Kaisha()
+        Dim f As frmzenkizan = Global.zenkizan.My.MyProject.Forms.frmzenkizan
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Loads account 111, types the 14 rows (debit n * kin, credit kin) and clicks 書き込む.</summary>
+    Private Shared Sub Kakikomi(ByVal f As frmzenkizan, ByVal kin As Long)
+        f.suikamokunyu.Text = "111"
+        Press(f.suikamokunyu, Keys.Enter)
+        Assert.Same(f.Controls.Find("karinyu1", True)(0), f.ActiveControl)
+        For n As Integer = 1 To 14
+            Dim kari As TextBox = f.Controls.Find("karinyu" & n, True)(0)
+            Dim kasi As TextBox = f.Controls.Find("kasinyu" & n, True)(0)
+            kari.Text = n * kin
+            Press(kari, Keys.Enter)
+            kasi.Text = kin
+            Press(kasi, Keys.Enter)
+        Next
+        f.Button3.PerformClick()
+    End Sub
+
+    Private Function Zan(ByVal fn As String) As DataTeigi.AccountBalanceRecord
+        Dim r As New DataTeigi.AccountBalanceRecord
+        FileOpen(9, "c:\kosumodum\" & fn, OpenMode.Random, , , Len(r))
+        FileGet(9, r, 1)
+        FileClose(9)
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub PreviousYearsRowsAreWritten()
+        Dim f As frmzenkizan = Hyouji()
+        f.Button1.PerformClick()
+        Kakikomi(f, 1000)
+        f.Button2.PerformClick()
+        Kakikomi(f, 10)
+        Assert.Equal(1000L, CLng(Zan("zen1kamozan0.dum").karitukikei))
+        Assert.Equal(14000L, CLng(Zan("zen1kamozan13.dum").karitukikei))
+        Assert.Equal(1000L, CLng(Zan("zen1kamozan13.dum").kasitukikei))
+        Assert.Equal(10L, CLng(Zan("zen2kamozan0.dum").karitukikei))
+        Assert.Equal(140L, CLng(Zan("zen2kamozan13.dum").karitukikei))
+    End Sub
+End Class
