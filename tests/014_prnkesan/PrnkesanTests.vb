@@ -1,0 +1,169 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports gaikyoumenu
+Imports prnkesan
+
+''' <summary>
+''' 決算書の印刷 as the user runs it: the notes form, 次へ, the two equity-change pages, 印刷.
+''' </summary>
+Public Class PrnkesanTests
+    Inherits WorkFolder
+
+    ''' <summary>
+    ''' A company for 2026-04 to 2027-03: openings 現金 300,000, 普通預金 700,000, 資本金
+    ''' 800,000, 繰越利益 200,000; entries 売上 500,000, 仕入 200,000, 給与 100,000, 労務費 40,000,
+    ''' 建物 300,000, (76) 50,000 and, in the closing month, 法人税等 30,000.
+    ''' </summary>
+    Private Sub kaisha()
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "260401"
+        kaidata.kimatuhi = "270331"
+        kaidata.kisuu = 2
+        shokikamoku(0)
+        kamokunyusen(3, 0, 0)
+        Array.Clear(kamokuzan, 0, kamokuzan.Length)
+        kamokuzan(0, 1).kingaku = 300000
+        kamokuzan(0, 13).kingaku = 700000
+        kamokuzan(0, 96).kingaku = 800000
+        kamokuzan(0, 216).kingaku = 200000
+        kamokunyusen(32, 0, 0)
+        siwakeire(4, 13, 500000, 105)
+        siwakeire(5, 111, 200000, 1)
+        siwakeire(6, 164, 100000, 13)
+        siwakeire(6, 128, 40000, 13)
+        siwakeire(7, 50, 300000, 13)
+        siwakeire(8, 13, 50000, 76)
+        siwakeire(13, 211, 30000, 76)
+        datanyusen(3, 0)
+    End Sub
+
+    Private Sub siwakeire(ByVal tuki As Integer, ByVal kari As Integer, ByVal kingaku As Long, ByVal kasi As Integer)
+        datashoki(1)
+        kaidata.maxsuisiwake = kaidata.maxsuisiwake + 1
+        siwake.denno = kaidata.maxsuisiwake
+        siwake.densort = siwake.denno
+        siwake.flag = 1
+        siwake.tuki = tuki
+        siwake.hi = 1
+        siwake.karicode = kamoku(kari).kamokucode
+        siwake.karicodeno = kari
+        siwake.karikingaku = kingaku
+        siwake.kasicode = kamoku(kasi).kamokucode
+        siwake.kasicodeno = kasi
+        siwake.kasikingaku = kingaku
+        siwakenyusen(2, 0)
+    End Sub
+
+    Private Shared Sub Yobu(ByVal ctl As Control, ByVal name As String)
+        ctl.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types into a box and leaves it.</summary>
+    Private Shared Sub Nyuryoku(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        Yobu(box, "OnLostFocus")
+    End Sub
+
+    ''' <summary>frmkesan, note 1 ticked with method 2, then 次へ to the first equity page.</summary>
+    Private Function Tyuuki() As frmhendou1
+        kaisha()
+        Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
+        f.Show()
+        Application.DoEvents()
+        Yobu(f.Check1, "OnClick")
+        Nyuryoku(f.kubunnyu1, "2")
+        Assert.Equal("先入先出法による原価法", Trim(f.tyuukinyu1.Text))
+        f.Button1.PerformClick()
+        Application.DoEvents()
+        Return Global.prnkesan.My.MyProject.Forms.frmhendou1
+    End Function
+
+    Private Class BitmapController
+        Inherits PrintController
+        Public ReadOnly Pages As New List(Of Bitmap)
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Dim b As New Bitmap(827, 1169)
+            Pages.Add(b)
+            Dim g As Graphics = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            Return g
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub NotesAndEquityEntriesAreKeptInTheirFiles()
+        Dim h1 As frmhendou1 = Tyuuki()
+        ' The opening of 資本金 comes from its balance.
+        Assert.Equal(800000L, ksnyusen.hendoudata(1))
+        Nyuryoku(h1.hendounyu2, "100000")
+        Assert.Equal(900000L, ksnyusen.hendoudata(10))
+        h1.Button2.PerformClick()
+        Application.DoEvents()
+        Dim h2 As frmhendou2 = Global.prnkesan.My.MyProject.Forms.frmhendou2
+        ' 繰越利益 opens at 200,000; 当期純利益 is 130,000.
+        Assert.Equal(200000L, ksnyusen.hendoudata(51))
+        Assert.Equal(130000L, ksnyusen.hendoudata(55))
+        Nyuryoku(h2.hendounyu2, "-5000")
+        h2.Button3.PerformClick()
+        Application.DoEvents()
+
+        Array.Clear(ksnyusen.tyuukidata, 0, 19)
+        Array.Clear(ksnyusen.hendoudata, 0, 112)
+        ksnyusen.kessannyusen(1)
+        ksnyusen.kessannyusen(3)
+        Assert.True(ksnyusen.tyuukidata(1).insatukakunin)
+        Assert.Equal(2, ksnyusen.tyuukidata(1).sentakuban)
+        Assert.Equal("先入先出法による原価法", Trim(ksnyusen.tyuukidata(1).sentakumoji))
+        Assert.False(ksnyusen.tyuukidata(2).insatukakunin)
+        Assert.Equal(100000L, ksnyusen.hendoudata(2))
+        Assert.Equal(-5000L, ksnyusen.hendoudata(52))
+    End Sub
+
+    <Fact>
+    Public Sub PrintGivesSevenPagesAndABalancedSheet()
+        Dim h1 As frmhendou1 = Tyuuki()
+        h1.Button2.PerformClick()
+        Application.DoEvents()
+        Dim h2 As frmhendou2 = Global.prnkesan.My.MyProject.Forms.frmhendou2
+        Dim pc As New BitmapController
+        h2.CsmDocument1.PrintController = pc
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        h2.Button1.PerformClick()
+        t.Stop()
+        ' Cover, balance sheet, profit and loss, 販管費, 製造原価, equity changes, notes.
+        Assert.Equal(7, pc.Pages.Count)
+        Assert.Equal(1210000L, teigikesan.karigoukei4)
+        Assert.Equal(1210000L, teigikesan.kasigoukei3)
+        Assert.Equal(80000L, teigikesan.kasigoukei1)
+    End Sub
+
+    <Fact>
+    Public Sub MissingFilesReadAsZerosAndRecordsRoundTrip()
+        ksnyusen.tyuukidata(18).kingaku = 7
+        ksnyusen.hendoudata(111) = 7
+        ksnyusen.kessannyusen(1)
+        ksnyusen.kessannyusen(3)
+        Assert.Equal(0L, ksnyusen.tyuukidata(18).kingaku)
+        Assert.Equal(0L, ksnyusen.hendoudata(111))
+        ksnyusen.tyuukidata(18).kingaku = 1234567
+        ksnyusen.tyuukidata(8).sentakumoji = "税抜経理方式による"
+        ksnyusen.hendoudata(111) = -42
+        ksnyusen.kessannyusen(2)
+        ksnyusen.kessannyusen(4)
+        Array.Clear(ksnyusen.tyuukidata, 0, 19)
+        Array.Clear(ksnyusen.hendoudata, 0, 112)
+        ksnyusen.kessannyusen(1)
+        ksnyusen.kessannyusen(3)
+        Assert.Equal(1234567L, ksnyusen.tyuukidata(18).kingaku)
+        Assert.Equal("税抜経理方式による", Trim(ksnyusen.tyuukidata(8).sentakumoji))
+        Assert.Equal(-42L, ksnyusen.hendoudata(111))
+    End Sub
+End Class
