@@ -142,6 +142,9 @@ Public Class NensiwaTests
         Dim pc As BitmapController = Insatu(f, f.Button1)
         Assert.Single(pc.Pages)
         Assert.Equal(6000L, karitoutal)
+        ' 合計 goes on row 4 (y 76 mm), its debit total ending at x 164 mm.
+        Dim sumi = Function(x1 As Integer, x2 As Integer) Enumerable.Range(x1, x2 - x1).Any(Function(x) Enumerable.Range(300, 15).Any(Function(y) pc.Pages(0).GetPixel(x, y).GetBrightness() < 0.5))
+        Assert.True(sumi(600, 645))
         Assert.Equal(6000L, kasitoutal)
     End Sub
 
