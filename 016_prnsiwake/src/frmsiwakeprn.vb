@@ -100,9 +100,10 @@ Public Class frmsiwakeprn
     End Sub
 
     ''' <summary>
-    ''' Sets the print up from tuki1: the first month with entries, its list, the totals and page 1.
+    ''' Sets every print and preview up from tuki1 (the preview dialog may lay the pages out more
+    ''' than once): the first month with entries, its list and page 1.
     ''' </summary>
-    Private Sub siwaprnjunbi()
+    Private Sub CsmDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles CsmDocument1.BeginPrint
         tuki = prnmoto.tuki1
         prnsiwanyusen(sentakuno)
         If sentakuno = 5 Then
@@ -117,8 +118,6 @@ Public Class frmsiwakeprn
         Do While tukimax = 0 And tuki <> prnmoto.tuki2
             tukisusumu()
         Loop
-        karitoutal = 0
-        kasitoutal = 0
         pageno = 1
     End Sub
 
@@ -129,13 +128,11 @@ Public Class frmsiwakeprn
         If (dlgresult = DialogResult.OK) Then
             CsmDocument1.PrinterSettings.PrinterName = PrintDialog1.PrinterSettings.PrinterName
             CsmDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-            siwaprnjunbi()
             CsmDocument1.Print()
         End If
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        siwaprnjunbi()
         CsmDocument1.DefaultPageSettings.Landscape = False
         PrintPreviewDialog1.Document = CsmDocument1
         PrintPreviewDialog1.ShowDialog()
@@ -165,6 +162,11 @@ Public Class frmsiwakeprn
         Dim pitch, prnj As Integer
         CsmDocument1.kihonsettei(lm, tm, g)
         CsmDocument1.setfont(sfont, 10, 0, 0, 0)
+        ' A month's totals start with its first entry.
+        If prndatano = 0 Then
+            karitoutal = 0
+            kasitoutal = 0
+        End If
         With CsmDocument1
             wakusiwaprn(pitch, lm, tm, sfont, sdrawformat, sdrawpen, sdrawbrush, g)
             Do Until prndatano >= tukimax
@@ -185,8 +187,6 @@ Public Class frmsiwakeprn
                 .setsuumoji(1, sdrawformat)
                 .hyoujinum(164, 36 + pitch * 10, karitoutal, prnj, 12, lm, tm, sfont, sdrawformat, 0, g)
                 .hyoujinum(193, 36 + pitch * 10, kasitoutal, prnj, 12, lm, tm, sfont, sdrawformat, 0, g)
-                karitoutal = 0
-                kasitoutal = 0
                 e.HasMorePages = False
                 Do While tuki <> prnmoto.tuki2
                     tukisusumu()
