@@ -1,0 +1,106 @@
+Imports System.Drawing.Printing
+Imports gaikyoumenu
+Imports prngurafu
+
+''' <summary>
+''' グラフの印刷 as the user runs it: month, account range, preview and print.
+''' </summary>
+Public Class PrngurafuTests
+    Inherits WorkFolder
+
+    ''' <summary>
+    ''' A company for 2026-04 to 2027-03 with openings 現金 300,000 and 普通預金 700,000 and, in
+    ''' 現金 and 預金, April +500,000, May -200,000, June -140,000, July -300,000; last April 現金
+    ''' +123,456.
+    ''' </summary>
+    Private Sub kaisha()
+        datashoki(0)
+        kaidata.shogo = "テスト商事"
+        kaidata.kaisihi = "260401"
+        kaidata.kimatuhi = "270331"
+        kaidata.kisuu = 2
+        shokikamoku(0)
+        kamokunyusen(3, 0, 0)
+        Array.Clear(kamokuzan, 0, kamokuzan.Length)
+        kamokuzan(0, 1).kingaku = 300000
+        kamokuzan(0, 13).kingaku = 700000
+        kamokuzan(0, 96).kingaku = 1000000
+        kamokunyusen(32, 0, 0)
+        siwakeire(4, 13, 500000, 105)
+        siwakeire(5, 111, 200000, 1)
+        siwakeire(6, 164, 140000, 13)
+        siwakeire(7, 50, 300000, 13)
+        datanyusen(3, 0)
+        dummykamokuzan = New AccountBalanceRecord With {.kamokuno = 1, .karitukikei = 123456}
+        kamokunyusen(7, 1, 4)
+    End Sub
+
+    Private Sub siwakeire(ByVal tuki As Integer, ByVal kari As Integer, ByVal kingaku As Long, ByVal kasi As Integer)
+        datashoki(1)
+        kaidata.maxsuisiwake = kaidata.maxsuisiwake + 1
+        siwake.denno = kaidata.maxsuisiwake
+        siwake.densort = siwake.denno
+        siwake.flag = 1
+        siwake.tuki = tuki
+        siwake.hi = 1
+        siwake.karicode = kamoku(kari).kamokucode
+        siwake.karicodeno = kari
+        siwake.karikingaku = kingaku
+        siwake.kasicode = kamoku(kasi).kamokucode
+        siwake.kasicodeno = kasi
+        siwake.kasikingaku = kingaku
+        siwakenyusen(2, 0)
+    End Sub
+
+    Private Class BitmapController
+        Inherits PrintController
+        Public ReadOnly Pages As New List(Of Bitmap)
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Dim b As New Bitmap(1169, 827)
+            Pages.Add(b)
+            Return Graphics.FromImage(b)
+        End Function
+    End Class
+
+    ''' <summary>Clicks b and closes the modal window it opens (OK) once pages have been drawn.</summary>
+    Private Shared Sub Kotaeru(ByVal b As Button, ByVal pages As Func(Of Integer))
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If d.Modal AndAlso (pages() > 0 OrElse Not TypeOf d Is PrintPreviewDialog) Then t.Stop() : d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        b.PerformClick()
+        t.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub MonthAndRangePreviewAndPrintTheThreeYearChart()
+        kaisha()
+        Dim f As frmprngurafu = Global.prngurafu.My.MyProject.Forms.frmprngurafu
+        f.Show()
+        Application.DoEvents()
+        f.tukinyu.Text = "6"
+        Press(f.tukinyu, Keys.Enter)
+        f.kamokunyu1.Text = "111"
+        Press(f.kamokunyu1, Keys.Enter)
+        f.kamokunyu2.Text = "131"
+        Press(f.kamokunyu2, Keys.Enter)
+        Assert.Equal("普通預金", Trim(f.kamokumei2.Text))
+
+        Dim n As Integer = 0
+        AddHandler f.CsmDocument1.PrintPage, Sub() n += 1
+        Kotaeru(f.Button3, Function() n)
+        ' The preview window may draw its page more than once.
+        Assert.True(n > 0)
+        ' The bars: 現金 to 普通預金 month by month in thousands, up to June.
+        Assert.Equal({500L, -200L, -140L, 0L}, teigigurafu.toudata.Skip(1).Take(4).ToArray())
+        Assert.Equal(123L, teigigurafu.zendata(1))
+
+        Dim pc As New BitmapController
+        f.CsmDocument1.PrintController = pc
+        Kotaeru(f.Button1, Function() pc.Pages.Count)
+        Assert.Equal(1, pc.Pages.Count)
+    End Sub
+End Class
