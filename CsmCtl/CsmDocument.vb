@@ -77,15 +77,15 @@ Public Class CsmDocument
     ''' <summary>
     ''' Draws s at the millimetre position (x, y): left from x, right-aligned ending at x, or centred
     ''' on x. libgdiplus ignores the millimetre page unit for text, so the position is turned into
-    ''' device pixels and the text drawn in pixel units. A printer's page (the standard controller:
-    ''' PostScript under libgdiplus) takes those units as points, whatever DpiX says.
+    ''' device pixels and the text drawn in pixel units. libgdiplus's printer page (PostScript, the
+    ''' one Graphics that shows no visible bounds) takes those units as points, whatever DpiX says.
     ''' </summary>
-    Private Sub mojiprn(ByVal g As Graphics, ByVal s As String, ByVal f As Font, ByVal iro As Integer, ByVal x As Single, ByVal y As Single, ByVal yose As StringAlignment)
+    Private Shared Sub mojiprn(ByVal g As Graphics, ByVal s As String, ByVal f As Font, ByVal iro As Integer, ByVal x As Single, ByVal y As Single, ByVal yose As StringAlignment)
         Dim unit As GraphicsUnit = g.PageUnit
         Dim scale As Single = g.PageScale
         g.PageUnit = GraphicsUnit.Pixel
         g.PageScale = 1
-        Dim insatuki As Boolean = TypeOf PrintController Is StandardPrintController
+        Dim insatuki As Boolean = g.VisibleClipBounds.IsEmpty
         Dim px As Single = x * If(insatuki, 72.0F, g.DpiX) / 25.4F
         Dim py As Single = y * If(insatuki, 72.0F, g.DpiY) / 25.4F
         Dim haba As Single = g.MeasureString(s, f).Width
