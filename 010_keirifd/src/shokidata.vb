@@ -24,10 +24,13 @@ Module shokidata
             FileOpen(fflg, Sname & "\" & fmei & ".dum", OpenMode.Output)
             FileClose(fflg)
         Next
-        ' Months 0 to 13: toukamozan gets 216 zero records, the other balance files stay empty.
+        ' Months 0 to 13: toukamozan, zen1kamozan and zen2kamozan get 216 zero records (the previous
+        ' years' screen reads them by account number), the sub-account balance files stay empty.
         For tuki = 0 To 13
             Call siwakenyusen(5, 0)
-            For Each fmei In New String() {"touhozan", "zen1kamozan", "zen2kamozan", "zen1hozan", "zen2hozan"}
+            FileCopy(Sname & "\toukamozan" & Trim(Str(tuki)) & ".dum", Sname & "\zen1kamozan" & Trim(Str(tuki)) & ".dum")
+            FileCopy(Sname & "\toukamozan" & Trim(Str(tuki)) & ".dum", Sname & "\zen2kamozan" & Trim(Str(tuki)) & ".dum")
+            For Each fmei In New String() {"touhozan", "zen1hozan", "zen2hozan"}
                 FileOpen(fflg, Sname & "\" & fmei & Trim(Str(tuki)) & ".dum", OpenMode.Output)
                 FileClose(fflg)
             Next

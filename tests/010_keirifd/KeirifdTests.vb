@@ -63,7 +63,7 @@ Public Class KeirifdTests
         Assert.Equal(216 * Len(dummykamoku), New IO.FileInfo(C(Folder26 & "\kamoku.kei")).Length)
         For m As Integer = 0 To 13
             Assert.Equal(216 * Len(dummykamokuzan), New IO.FileInfo(C(Folder26 & "\touzan.k" & m)).Length)
-            Assert.Equal(0, New IO.FileInfo(C(Folder26 & "\zen1zan.k" & m)).Length)
+            Assert.Equal(216 * Len(dummykamokuzan), New IO.FileInfo(C(Folder26 & "\zen1zan.k" & m)).Length)
         Next
         Assert.Equal(0, New IO.FileInfo(C(Folder26 & "\siwake.sui")).Length)
         Assert.Equal(0, New IO.FileInfo(C(Folder26 & "\hojo.kei")).Length)
