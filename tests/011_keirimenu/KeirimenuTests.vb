@@ -1,0 +1,116 @@
+Imports System.IO
+Imports keirimenu
+
+Public Class KeirimenuTests
+    Inherits WorkFolder
+
+    ''' <summary>A company folder under the working folder, named in c:\Ginkeiri\kedatabasho.txt.</summary>
+    Private Function Company(ByVal kfile As String) As String
+        Dim co As String = Path.Combine(Folder, "co")
+        Directory.CreateDirectory(co)
+        datashoki(0)
+        kaidata.kfile = kfile
+        datanyusen(3)
+        File.Copy(C("c:\kosumodum\kshogo.dum"), Path.Combine(co, "kshogo.kei"))
+        File.WriteAllText(C("c:\Ginkeiri\kedatabasho.txt"), """" & co & """" & vbCrLf)
+        Return co
+    End Function
+
+    ''' <summary>Clicks a button and answers the message box it shows; gives the box's caption.</summary>
+    Private Shared Function ClickAnswering(ByVal b As Button) As String
+        Dim caption As String = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick,
+            Sub()
+                For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                    caption = m.Text
+                    m.Close()
+                Next
+            End Sub
+        t.Start()
+        b.PerformClick()
+        t.Dispose()
+        Return caption
+    End Function
+
+    Private Function Menu() As frmkaisentaku
+        Dim f As New frmkaisentaku
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub MenuButtonStartsItsProgramFromTheInstallFolder()
+        Dim co As String = Company("")
+        Dim inst As String = Path.Combine(Folder, "C:", "Program Files", "銀河シリーズ", "かんたん経理")
+        Directory.CreateDirectory(inst)
+        File.WriteAllText(Path.Combine(inst, "keirifd.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > started.txt" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(inst, "keirifd.exe") & """").WaitForExit()
+        Dim f As frmkaisentaku = Menu()
+        Assert.Equal("経理メニュー・・・" & co, f.Button1.Text)
+        f.Button1.PerformClick()
+        Dim m As frmkeirimenu = Application.OpenForms.OfType(Of frmkeirimenu)().Single()
+        Assert.Equal(co, m.Label5.Text)
+        Assert.Null(ClickAnswering(m.Button12))
+        Dim started As String = Path.Combine(Folder, "started.txt")
+        For i As Integer = 1 To 100
+            If File.Exists(started) AndAlso File.ReadAllText(started) <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("3", File.ReadAllText(started).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub ProgramOutsideTheBuildCannotBeStarted()
+        Company("")
+        Menu().Button1.PerformClick()
+        Dim m As frmkeirimenu = Application.OpenForms.OfType(Of frmkeirimenu)().Single()
+        Assert.Equal("エラー", ClickAnswering(m.Button5))
+    End Sub
+
+    <Fact>
+    Public Sub SoleProprietorCompanyOpensTheKojinMenu()
+        Dim co As String = Company("ke")
+        Menu().Button1.PerformClick()
+        Dim m As frmkojinmenu = Application.OpenForms.OfType(Of frmkojinmenu)().Single()
+        Assert.Equal(co, m.Label5.Text)
+        Assert.Empty(Application.OpenForms.OfType(Of frmkeirimenu)())
+    End Sub
+
+    <Fact>
+    Public Sub ChosenDataFolderIsSavedAndShown()
+        Dim f As frmkaisentaku = Menu()
+        f.Button2.PerformClick()
+        Dim b As frmbasho = Application.OpenForms.OfType(Of frmbasho)().Single()
+        b.Label2.Text = Path.Combine(Folder, "data")
+        b.Button1.PerformClick()
+        Assert.True(b.IsDisposed)
+        Assert.StartsWith("""" & Path.Combine(Folder, "data") & """", File.ReadAllText(C("c:\Ginkeiri\kedatabasho.txt")))
+        f.Button6.PerformClick()
+        Assert.Equal("経理メニュー・・・" & Path.Combine(Folder, "data"), f.Button1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BackupCopiesTheCompanyFilesToTheChosenFolder()
+        Dim co As String = Company("")
+        Dim names As New List(Of String) From {"kamoku.kei", "hojo.kei", "aitesaki.kei", "tekiyou.kei", "siwake.den", "siwake.sui"}
+        For Each s As String In {"touzan.k", "touzan.h", "zen1zan.k", "zen2zan.k", "zen1zan.h", "zen2zan.h"}
+            names.AddRange(Enumerable.Range(0, 14).Select(Function(i) s & i))
+        Next
+        For Each n As String In names
+            File.WriteAllText(Path.Combine(co, n), n)
+        Next
+        Dim bak As String = Path.Combine(Folder, "bak")
+        Directory.CreateDirectory(bak)
+        Menu().Button3.PerformClick()
+        Dim f As frmcsvyomi = Application.OpenForms.OfType(Of frmcsvyomi)().Single()
+        f.Label2.Text = bak
+        Assert.Equal("データのバックアップ", ClickAnswering(f.Button1))
+        Assert.True(f.IsDisposed)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(co, "kshogo.kei")), File.ReadAllBytes(Path.Combine(bak, "kshogo.kei")))
+        For Each n As String In names
+            Assert.Equal(n, File.ReadAllText(Path.Combine(bak, n)))
+        Next
+    End Sub
+End Class
