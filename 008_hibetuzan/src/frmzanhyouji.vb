@@ -83,13 +83,19 @@ Public Class frmzanhyouji
     ''' 921 to 926 grow with a debit; all others grow with a credit.
     ''' </summary>
     Private Function zanhyouji_gyou(ByVal hi As Integer, ByVal karikei As Long, ByVal kasikei As Long, ByVal zan As Long) As Long
+        Dim hiduke As String
         Select Case suikamoku.kamokucode
             Case Is <= 300, 711 To 869, 921 To 926
                 zan = zan + karikei - kasikei
             Case Else
                 zan = zan - karikei + kasikei
         End Select
-        zanhyou.Rows.Add(lbltuki.Text.Replace("月分", "月") & Trim(Str(hi)) & "日", Format(karikei, "#,##0"), Format(kasikei, "#,##0"), Format(zan, "#,##0"))
+        If tuki = 13 Then
+            hiduke = "決算" & Trim(Str(hi)) & "日"
+        Else
+            hiduke = Trim(Str(tuki)) & "月" & Trim(Str(hi)) & "日"
+        End If
+        zanhyou.Rows.Add(hiduke, Format(karikei, "#,##0"), Format(kasikei, "#,##0"), Format(zan, "#,##0"))
         Return zan
     End Function
 
@@ -101,11 +107,5 @@ Public Class frmzanhyouji
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
-    End Sub
-
-    ' A closed dialog is only hidden, and Load would not run again for the next account and
-    ' month. Disposing it lets My.Forms build a new one.
-    Private Sub frmzanhyouji_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
     End Sub
 End Class
