@@ -300,7 +300,7 @@ public partial class frmkaisentaku
                     {
                         // Shell returns without waiting (Wait is false), so this screen stays
                         // usable while the external tool runs.
-                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di), AppWinStyle.NormalFocus, false, -1);
+                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di.Replace(@"\", "/")), AppWinStyle.NormalFocus, false, -1);
                     }
                     catch (System.IO.FileNotFoundException ex)
                     {
@@ -318,7 +318,7 @@ public partial class frmkaisentaku
                     Di = DataTeigi.Dname + @"keirifd.exe 2";
                     try
                     {
-                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di), AppWinStyle.NormalFocus, false, -1);
+                        RC = Interaction.Shell(System.IO.Path.GetFullPath(Di.Replace(@"\", "/")), AppWinStyle.NormalFocus, false, -1);
                     }
                     catch (System.IO.FileNotFoundException ex)
                     {

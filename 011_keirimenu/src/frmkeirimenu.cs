@@ -161,7 +161,7 @@ namespace keirimenu
                 // click on a button with no mapped number leaves prgname empty, and Shell is then
                 // called with an empty command. Only FileNotFoundException is caught; any other
                 // failure from Shell propagates out of the handler.
-                retcod = Interaction.Shell(System.IO.Path.GetFullPath(prgname), AppWinStyle.NormalFocus, false);
+                retcod = Interaction.Shell(System.IO.Path.GetFullPath(prgname.Replace(@"\", "/")), AppWinStyle.NormalFocus, false);
                 // After starting the carry-over tool the menu ends its own process, so it does not
                 // remain open alongside that tool.
                 if (Conversion.Val(btnum)  == 14)

@@ -1217,7 +1217,7 @@ namespace keirimenu
                 // Wait is false, so Shell returns as soon as the program starts and the menu stays
                 // responsive. The -1 timeout has no effect when not waiting. The returned process
                 // id is stored but not read afterwards.
-                ItemId = Interaction.Shell(Path.GetFullPath(nam), AppWinStyle.NormalFocus, false, -1);
+                ItemId = Interaction.Shell(Path.GetFullPath(nam.Replace(@"\", "/")), AppWinStyle.NormalFocus, false, -1);
                 // Only button 14, the carry-over to the next year, ends the menu application right
                 // after starting its program. All other programs run alongside the menu.
                 if (Conversion.Val(r9) == 14)

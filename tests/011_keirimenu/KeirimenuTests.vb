@@ -10,6 +10,8 @@ Public Class KeirimenuTests
         Directory.CreateDirectory(co)
         datashoki(0)
         kaidata.kfile = kfile
+        kaidata.kaisihi = "060401"
+        kaidata.kimatuhi = "070331"
         datanyusen(3)
         File.Copy(C("c:\kosumodum\kshogo.dum"), Path.Combine(co, "kshogo.kei"))
         File.WriteAllText(C("c:\Ginkeiri\kedatabasho.txt"), """" & co & """" & vbCrLf)
@@ -40,25 +42,39 @@ Public Class KeirimenuTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' 日別残の確認 starts hibetuzan.exe, copied with the dll it loads into the install folder: its
+    ''' Load, which runs only when that dll loads from the exe's folder, opens c:\kosumodum\toukamozan0.dum.
+    ''' </summary>
     <Fact>
     Public Sub MenuButtonStartsItsProgramFromTheInstallFolder()
         Dim co As String = Company("")
         Dim inst As String = Path.Combine(Folder, "C:", "Program Files", "銀河シリーズ", "かんたん経理")
         Directory.CreateDirectory(inst)
-        File.WriteAllText(Path.Combine(inst, "keirifd.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > started.txt" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(inst, "keirifd.exe") & """").WaitForExit()
+        For Each n As String In {"hibetuzan.exe", "CsmCtl.dll"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, n), Path.Combine(inst, n))
+        Next
         Dim f As frmkaisentaku = Menu()
         Assert.Equal("経理メニュー・・・" & co, f.Button1.Text)
         f.Button1.PerformClick()
         Dim m As frmkeirimenu = Application.OpenForms.OfType(Of frmkeirimenu)().Single()
         Assert.Equal(co, m.Label5.Text)
-        Assert.Null(ClickAnswering(m.Button12))
-        Dim started As String = Path.Combine(Folder, "started.txt")
-        For i As Integer = 1 To 100
-            If File.Exists(started) AndAlso File.ReadAllText(started) <> "" Then Exit For
+        Assert.Null(ClickAnswering(m.Button4))
+        Dim filled As String = C("c:\kosumodum\toukamozan0.dum")
+        For i As Integer = 1 To 300
+            If File.Exists(filled) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.Equal("3", File.ReadAllText(started).Trim())
+        ' The started program is found by its command line and ended.
+        For Each d As String In Directory.GetDirectories("/proc")
+            Dim cmd As String = ""
+            Try
+                cmd = File.ReadAllText(d & "/cmdline")
+            Catch ex As IOException
+            End Try
+            If cmd.Contains(Folder) AndAlso cmd.Contains("hibetuzan.exe") Then Process.GetProcessById(CInt(Path.GetFileName(d))).Kill()
+        Next
+        Assert.True(File.Exists(filled))
     End Sub
 
     <Fact>
