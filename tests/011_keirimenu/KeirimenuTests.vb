@@ -35,8 +35,9 @@ Public Class KeirimenuTests
         Return caption
     End Function
 
+    ''' <summary>The start form, as Program.Main runs it: the default instance.</summary>
     Private Function Menu() As frmkaisentaku
-        Dim f As New frmkaisentaku
+        Dim f As frmkaisentaku = Global.keirimenu.My.MyProject.Forms.frmkaisentaku
         f.Show()
         Application.DoEvents()
         Return f
@@ -102,6 +103,7 @@ Public Class KeirimenuTests
         b.Label2.Text = Path.Combine(Folder, "data")
         b.Button1.PerformClick()
         Assert.True(b.IsDisposed)
+        Assert.Same(f, Application.OpenForms.OfType(Of frmkaisentaku)().Single())
         Assert.StartsWith("""" & Path.Combine(Folder, "data") & """", File.ReadAllText(C("c:\Ginkeiri\kedatabasho.txt")))
         f.Button6.PerformClick()
         Assert.Equal("経理メニュー・・・" & Path.Combine(Folder, "data"), f.Button1.Text)
