@@ -339,7 +339,7 @@ Partial Public Class frmmotoprn
         P1.Dispose()
         s2.Dispose()
         F0.Dispose()
-        g.Dispose()
+        ' e.Graphics is the print controller's: disposing it here makes Mono's cairo end of page fail.
     End Sub
 
 
