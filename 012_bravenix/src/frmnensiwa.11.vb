@@ -596,6 +596,5 @@ Partial Public Class frmnensiwa
         Pen.Dispose()
         Brush.Dispose()
         Font.Dispose()
-        g.Dispose()
     End Sub
 End Class
