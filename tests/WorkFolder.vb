@@ -22,6 +22,17 @@ Public MustInherit Class WorkFolder
             File.Copy(f, Path.Combine(Folder, Path.GetFileName(f)))
         Next
         Environment.CurrentDirectory = Folder
+        ' Each test starts as a new process does: the modules' fields as first initialised.
+        For Each a As Assembly In AppDomain.CurrentDomain.GetAssemblies()
+            If a Is GetType(DataTeigi).Assembly OrElse a.GetReferencedAssemblies().Any(Function(r) r.Name = "hibetuzan") Then
+                For Each m As Type In a.GetTypes().Where(Function(t) t.IsDefined(GetType(CompilerServices.StandardModuleAttribute), False))
+                    For Each fi As FieldInfo In m.GetFields(BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
+                        If Not fi.IsLiteral AndAlso Not fi.IsInitOnly Then fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
+                    Next
+                    m.TypeInitializer?.Invoke(Nothing, Nothing)
+                Next
+            End If
+        Next
     End Sub
 
     ''' <summary>A file under the working folder, given as the programs name it (c:\kosumodum\x).</summary>

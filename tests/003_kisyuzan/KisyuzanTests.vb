@@ -27,11 +27,6 @@ Public Class KisyuzanTests
     End Sub
 
     Private Function Hyouji() As frmkisyuzan
-        ' Each test starts as a new process does: the module's fields as first initialised.
-        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
-        Next
-        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
         Kaisha()
         Dim f As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
         f.Show()

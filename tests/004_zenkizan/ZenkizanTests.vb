@@ -31,11 +31,6 @@ Public Class ZenkizanTests
     End Sub
 
     Private Function Hyouji() As frmzenkizan
-        ' Each test starts as a new process does: the module's fields as first initialised.
-        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
-        Next
-        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
         Kaisha()
         Dim f As frmzenkizan = Global.zenkizan.My.MyProject.Forms.frmzenkizan
         f.Show()

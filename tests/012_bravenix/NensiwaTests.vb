@@ -51,13 +51,6 @@ Public Class NensiwaTests
     End Sub
 
     Private Function Hyouji() As frmnensiwa
-        ' Each test starts as a new process does: the modules' fields as first initialised.
-        For Each m As Type In {GetType(DataTeigi), GetType(nennyusen)}
-            For Each fi In m.GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-                fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
-            Next
-            m.TypeInitializer?.Invoke(Nothing, Nothing)
-        Next
         Kaisha()
         Dim f As frmnensiwa = Global.bravenix.My.MyProject.Forms.frmnensiwa
         f.Show()

@@ -27,11 +27,6 @@ Public Class ToutourokuTests
     End Sub
 
     Private Function Hyouji() As frmtouroku
-        ' Each test starts as a new process does: the module's fields as first initialised.
-        For Each fi In GetType(DataTeigi).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-            fi.SetValue(Nothing, If(fi.FieldType.IsValueType, Activator.CreateInstance(fi.FieldType), Nothing))
-        Next
-        GetType(DataTeigi).TypeInitializer?.Invoke(Nothing, Nothing)
         Kaisha()
         Dim f As frmtouroku = Global.tourokunyu.My.MyProject.Forms.frmtouroku
         f.Show()
