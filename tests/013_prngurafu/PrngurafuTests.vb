@@ -6,14 +6,14 @@ Imports prngurafu
 ''' グラフの印刷 as the user runs it: month, account range, preview and print.
 ''' </summary>
 Public Class PrngurafuTests
-    Inherits WorkFolder
+    Inherits TeigikesanKaisha
 
     ''' <summary>
     ''' A company for 2026-04 to 2027-03 with openings 現金 300,000 and 普通預金 700,000 and, in
     ''' 現金 and 預金, April +500,000, May -200,000, June -140,000, July -300,000; last April 現金
     ''' +123,456.
     ''' </summary>
-    Private Sub kaisha()
+    Private Shadows Sub kaisha()
         datashoki(0)
         kaidata.shogo = "テスト商事"
         kaidata.kaisihi = "260401"
@@ -33,23 +33,6 @@ Public Class PrngurafuTests
         datanyusen(3, 0)
         dummykamokuzan = New AccountBalanceRecord With {.kamokuno = 1, .karitukikei = 123456}
         kamokunyusen(7, 1, 4)
-    End Sub
-
-    Private Sub siwakeire(ByVal tuki As Integer, ByVal kari As Integer, ByVal kingaku As Long, ByVal kasi As Integer)
-        datashoki(1)
-        kaidata.maxsuisiwake = kaidata.maxsuisiwake + 1
-        siwake.denno = kaidata.maxsuisiwake
-        siwake.densort = siwake.denno
-        siwake.flag = 1
-        siwake.tuki = tuki
-        siwake.hi = 1
-        siwake.karicode = kamoku(kari).kamokucode
-        siwake.karicodeno = kari
-        siwake.karikingaku = kingaku
-        siwake.kasicode = kamoku(kasi).kamokucode
-        siwake.kasicodeno = kasi
-        siwake.kasikingaku = kingaku
-        siwakenyusen(2, 0)
     End Sub
 
     Private Class BitmapController

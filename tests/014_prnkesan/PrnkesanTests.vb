@@ -7,53 +7,7 @@ Imports prnkesan
 ''' 決算書の印刷 as the user runs it: the notes form, 次へ, the two equity-change pages, 印刷.
 ''' </summary>
 Public Class PrnkesanTests
-    Inherits WorkFolder
-
-    ''' <summary>
-    ''' A company for 2026-04 to 2027-03: openings 現金 300,000, 普通預金 700,000, 資本金
-    ''' 800,000, 繰越利益 200,000; entries 売上 500,000, 仕入 200,000, 給与 100,000, 労務費 40,000,
-    ''' 建物 300,000, (76) 50,000 and, in the closing month, 法人税等 30,000.
-    ''' </summary>
-    Private Sub kaisha()
-        datashoki(0)
-        kaidata.shogo = "テスト商事"
-        kaidata.kaisihi = "260401"
-        kaidata.kimatuhi = "270331"
-        kaidata.kisuu = 2
-        shokikamoku(0)
-        kamokunyusen(3, 0, 0)
-        Array.Clear(kamokuzan, 0, kamokuzan.Length)
-        kamokuzan(0, 1).kingaku = 300000
-        kamokuzan(0, 13).kingaku = 700000
-        kamokuzan(0, 96).kingaku = 800000
-        kamokuzan(0, 216).kingaku = 200000
-        kamokunyusen(32, 0, 0)
-        siwakeire(4, 13, 500000, 105)
-        siwakeire(5, 111, 200000, 1)
-        siwakeire(6, 164, 100000, 13)
-        siwakeire(6, 128, 40000, 13)
-        siwakeire(7, 50, 300000, 13)
-        siwakeire(8, 13, 50000, 76)
-        siwakeire(13, 211, 30000, 76)
-        datanyusen(3, 0)
-    End Sub
-
-    Private Sub siwakeire(ByVal tuki As Integer, ByVal kari As Integer, ByVal kingaku As Long, ByVal kasi As Integer)
-        datashoki(1)
-        kaidata.maxsuisiwake = kaidata.maxsuisiwake + 1
-        siwake.denno = kaidata.maxsuisiwake
-        siwake.densort = siwake.denno
-        siwake.flag = 1
-        siwake.tuki = tuki
-        siwake.hi = 1
-        siwake.karicode = kamoku(kari).kamokucode
-        siwake.karicodeno = kari
-        siwake.karikingaku = kingaku
-        siwake.kasicode = kamoku(kasi).kamokucode
-        siwake.kasicodeno = kasi
-        siwake.kasikingaku = kingaku
-        siwakenyusen(2, 0)
-    End Sub
+    Inherits TeigikesanKaisha
 
     Private Shared Sub Yobu(ByVal ctl As Control, ByVal name As String)
         ctl.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {EventArgs.Empty})
