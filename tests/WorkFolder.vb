@@ -48,6 +48,29 @@ Public MustInherit Class WorkFolder
         Return e
     End Function
 
+    ''' <summary>The control of that name anywhere on the form.</summary>
+    Protected Shared Function K(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>The control that has the focus, under c.</summary>
+    Protected Shared Function Focused(ByVal c As Control) As Control
+        For Each k As Control In c.Controls
+            If k.Focused Then Return k
+            Dim r As Control = Focused(k)
+            If r IsNot Nothing Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Types into the box with the focus and presses Enter.</summary>
+    Protected Shared Sub Nyuryoku(ByVal f As Form, ByVal name As String, ByVal atai As String)
+        Dim c As Control = Focused(f)
+        Assert.Equal(name, c.Name)
+        c.Text = atai
+        Press(c, Keys.Enter)
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()

@@ -24,27 +24,6 @@ Public Class SiwakenyuTests
         Return f
     End Function
 
-    Private Shared Function K(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    Private Shared Function Focused(ByVal c As Control) As Control
-        For Each k As Control In c.Controls
-            If k.Focused Then Return k
-            Dim r As Control = Focused(k)
-            If r IsNot Nothing Then Return r
-        Next
-        Return Nothing
-    End Function
-
-    ''' <summary>Types into the box with the focus and presses Enter.</summary>
-    Private Shared Sub Nyuryoku(ByVal f As Form, ByVal name As String, ByVal atai As String)
-        Dim c As Control = Focused(f)
-        Assert.Equal(name, c.Name)
-        c.Text = atai
-        Press(c, Keys.Enter)
-    End Sub
-
     ''' <summary>Types row n from its day box on as a user does, stopping before the box named owari.</summary>
     Private Shared Sub Gyou(ByVal f As Form, ByVal n As Integer, ByVal owari As String, ByVal ParamArray atai() As String)
         Dim d As New Dictionary(Of String, String)

@@ -27,30 +27,9 @@ Public Class SuitouTests
         Return f
     End Function
 
-    Private Shared Function K(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     Private Shared Function V(ByVal f As Form, ByVal name As String) As String
         Return CType(K(f, name), CsmCtl.textex).Value
     End Function
-
-    Private Shared Function Focused(ByVal c As Control) As Control
-        For Each k As Control In c.Controls
-            If k.Focused Then Return k
-            Dim r As Control = Focused(k)
-            If r IsNot Nothing Then Return r
-        Next
-        Return Nothing
-    End Function
-
-    ''' <summary>Types into the box with the focus and presses Enter.</summary>
-    Private Shared Sub Nyuryoku(ByVal f As Form, ByVal name As String, ByVal atai As String)
-        Dim c As Control = Focused(f)
-        Assert.Equal(name, c.Name)
-        c.Text = atai
-        Press(c, Keys.Enter)
-    End Sub
 
     ''' <summary>Month, account 111 and tax class 1 in the header.</summary>
     Private Shared Sub Tuki(ByVal f As Form, ByVal m As Integer)
