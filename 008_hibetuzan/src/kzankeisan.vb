@@ -151,11 +151,12 @@ Module kzankeisan
         Dim kaiji As Integer
 
         For kamokuno = 1 To kaidata.maxhojo
+            hojozan(0, kamokuno).kamokuno = hojo(kamokuno).kamokuno
             maehojozan = hojozan(0, kamokuno)
             startkai = Val(Trim(Mid(kaidata.kaisihi, 3, 2)))
             For kaiji = 1 To 13
-                ' Each period's kamokuno is copied forward from the opening row, so the sign rule
-                ' for every period follows the kamokuno in period 0.
+                ' Each period's kamokuno is copied forward from the opening row, which takes its
+                ' parent account from the sub-account master, so the sign rule follows that account.
                 hojozan(startkai, kamokuno).kamokuno = maehojozan.kamokuno
                 Select Case hojozan(startkai, kamokuno).kamokuno
                     Case 1 To 75, 110 To 195, 200 To 203, 208 To 211, 213 To 214
@@ -185,6 +186,7 @@ Module kzankeisan
         Dim startkai, kamokuno As Integer
         Dim kaiji As Integer
         For kamokuno = 1 To kaidata.maxhojo
+            hojozan(0, kamokuno).kamokuno = hojo(kamokuno).kamokuno
             maehojozan = hojozan(0, kamokuno)
             startkai = Val(Trim(Mid(kaidata.kaisihi, 3, 2)))
             For kaiji = 1 To 13
