@@ -710,6 +710,8 @@ Partial Public Class frmsuitou
         If DataTeigi.tuki >= 1 And DataTeigi.tuki <= 13 Then
             Snyusen.siwakenyusen(31, 0)      'データコミット
             kamokuzankousin()
+            Snyusen.siwakenyusen(54, 0)
+            hojozankousin()
             dataokikae(0, 0)
         End If
         suikamokunyu.Focus()
@@ -719,6 +721,8 @@ Partial Public Class frmsuitou
         If DataTeigi.tuki >= 1 And DataTeigi.tuki <= 13 Then
             Snyusen.siwakenyusen(31, 0)      'データコミット
             kamokuzankousin()
+            Snyusen.siwakenyusen(54, 0)
+            hojozankousin()
             dataokikae(0, 0)
         End If
         tukinyu.Focus()
