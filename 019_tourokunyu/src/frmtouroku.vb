@@ -632,6 +632,7 @@ Public Class frmtouroku
         kamoku(AuxiliaryBuffer.kamokuno).hojoflag = 1
         Call datanyusen(3, 0)
         Call hojonyusen(2, 0, 0)
+        Call hojonyusen(0, 0, 0)
         pichojohen.Visible = False
         kamokuhyou.Visible = False
         Button2.Focus()
