@@ -358,13 +358,12 @@ Public Class frmkisyuzan
 
         kzankeisan.zankeisan(0, 0)
 
-        ' Load fills karigoukei, kasigoukei and sagaku, while later edits refresh goukeikari,
-        ' goukeikasi and goukeisagaku instead.
-        karigoukei.Text = DataTeigi.karitoutal
-        kasigoukei.Text = DataTeigi.kasitoutal
+        ' Load fills the same total boxes that later edits refresh.
+        goukeikari.Text = DataTeigi.karitoutal
+        goukeikasi.Text = DataTeigi.kasitoutal
         ' The difference is debit total minus credit total. A debit of 1,000 and a credit of 800
         ' show 200; a larger credit gives a negative figure.
-        sagaku.Text = DataTeigi.karitoutal - DataTeigi.kasitoutal
+        goukeisagaku.Text = DataTeigi.karitoutal - DataTeigi.kasitoutal
 
         ' Offsets are reset and the account list reloaded before focus goes to the account field.
         DataTeigi.kamokuno = 0
