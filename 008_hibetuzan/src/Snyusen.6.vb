@@ -91,9 +91,9 @@ Partial Module Snyusen
     End Sub
     Public Sub bakkunyusen()
         Dim ix As Integer
-        ' A failed copy jumps to HIRO and ends the sub, so no later file is copied and no error
-        ' reaches the caller.
-        On Error GoTo HIRO
+        ' A failed copy (a file that the work folder lacks) is skipped and the next one is copied;
+        ' no error reaches the caller.
+        On Error Resume Next
         ' Target names do not follow the source names, for example densiwake.dum becomes
         ' siwake.den, so a restore must use this same mapping.
         FileCopy(Sname & "\kshogo.dum", Bakkudrv & "\kshogo.kei")

@@ -58,7 +58,7 @@ Public Class frmkeirifd
             Case 2
                 sdatanyu1.Text = kaidata.kcode
                 mdatanyu1.Text = kaidata.shogo
-                ydatanyu1.Text = kaidata.yuu1 + kaidata.yuu2
+                ydatanyu1.Text = kaidata.yuu1 + "-" + kaidata.yuu2
                 mdatanyu2.Text = kaidata.tokoro1
                 mdatanyu3.Text = kaidata.tokoro2
                 mdatanyu4.Text = kaidata.daihyousha

@@ -265,8 +265,11 @@ public partial class frmkaisentaku
         {
             case 1.0:
                 {
-                    // This call must run before the kfile test below, since the choice between the
-                    // personal and corporate menu reads kaidata after it.
+                    // The chosen company's files are copied into the work folder first, and datanyusen(4)
+                    // must run before the kfile test below, since the choice between the personal and
+                    // corporate menu reads kaidata after it.
+                    DataTeigi.drvkakunin();
+                    Snyusen.datanyusen(0);
                     Snyusen.datanyusen(4, 0);
                     // A kfile of exactly "ke" (case-sensitive, text comparison off) opens the
                     // personal menu; any other value opens the accounting menu.
@@ -332,8 +335,9 @@ public partial class frmkaisentaku
                 }
             case 6.0:
                 {
-                    // Refreshes the caption from Fname, which may have been changed by the data
-                    // selection screen.
+                    // Refreshes the caption from kedatabasho.txt, which the data selection screen or
+                    // keirifd may have changed.
+                    DataTeigi.drvkakunin();
                     Button1.Text = "経理メニュー・・・" + DataTeigi.Fname;
                     break;
                 }

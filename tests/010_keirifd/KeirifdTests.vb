@@ -91,6 +91,8 @@ Public Class KeirifdTests
         kaidata.kisuu = 3
         kaidata.maxsuisiwake = 5
         kaidata.gyousyu = "2"
+        kaidata.yuu1 = "100"
+        kaidata.yuu2 = "0001"
         datanyusen(3, 0)
         datashoki(0)
         Dim f = Start("3")
@@ -106,6 +108,7 @@ Public Class KeirifdTests
         Assert.Equal("KB", kaidata.kfile)
         Assert.Equal(5, kaidata.maxsuisiwake)
         Assert.Equal(3, kaidata.kisuu)
+        Assert.Equal("100-0001", kaidata.yuu1 & "-" & kaidata.yuu2)
     End Sub
 
     <Fact>

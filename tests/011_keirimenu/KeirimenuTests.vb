@@ -96,6 +96,17 @@ Public Class KeirimenuTests
     End Sub
 
     <Fact>
+    Public Sub ChosenCorporateCompanyOpensTheCorporateMenuAfterASoleProprietor()
+        Company("")
+        ' The work folder still holds the sole proprietor used last.
+        kaidata.kfile = "ke"
+        datanyusen(3)
+        Menu().Button1.PerformClick()
+        Assert.Single(Application.OpenForms.OfType(Of frmkeirimenu)())
+        Assert.Empty(Application.OpenForms.OfType(Of frmkojinmenu)())
+    End Sub
+
+    <Fact>
     Public Sub ChosenDataFolderIsSavedAndShown()
         Dim f As frmkaisentaku = Menu()
         f.Button2.PerformClick()
@@ -112,7 +123,7 @@ Public Class KeirimenuTests
     <Fact>
     Public Sub BackupCopiesTheCompanyFilesToTheChosenFolder()
         Dim co As String = Company("")
-        Dim names As New List(Of String) From {"kamoku.kei", "hojo.kei", "aitesaki.kei", "tekiyou.kei", "siwake.den", "siwake.sui"}
+        Dim names As New List(Of String) From {"gaidata.kei", "kamoku.kei", "hojo.kei", "aitesaki.kei", "tekiyou.kei", "siwake.den", "siwake.sui"}
         For Each s As String In {"touzan.k", "touzan.h", "zen1zan.k", "zen2zan.k", "zen1zan.h", "zen2zan.h"}
             names.AddRange(Enumerable.Range(0, 14).Select(Function(i) s & i))
         Next
@@ -127,6 +138,7 @@ Public Class KeirimenuTests
         Assert.Equal("データのバックアップ", ClickAnswering(f.Button1))
         Assert.True(f.IsDisposed)
         Assert.Equal(File.ReadAllBytes(Path.Combine(co, "kshogo.kei")), File.ReadAllBytes(Path.Combine(bak, "kshogo.kei")))
+        Assert.True(File.Exists(Path.Combine(bak, "shouhiku.kei")))
         For Each n As String In names
             Assert.Equal(n, File.ReadAllText(Path.Combine(bak, n)))
         Next
