@@ -1,0 +1,67 @@
+Imports System.IO
+Imports kisyuzan
+
+Public Class HojoKisyuzanTests
+    Inherits ShinkiKaisha
+
+    ''' <summary>
+    ''' Sub-accounts SAFE A under 111 (record 1, debit side) and KAKE A under 411 (record 96, credit
+    ''' side). 終了 ends the process, so the entries run in a second test runner on this working
+    ''' folder (named in KKT_CHILD), and this runner reads touhozan0.dum and reopens the form.
+    ''' </summary>
+    <Fact>
+    Public Sub SubAccountOpeningTakesItsAccountsSideAndTheTotalsShowOnReopening()
+        Dim parent As String = Environment.GetEnvironmentVariable("KKT_CHILD")
+        If parent Is Nothing Then
+            Kaisha()
+            kaidata.maxhojo = 2
+            For i As Integer = 1 To 2
+                datashoki(2)
+                AuxiliaryBuffer.kakunin = 1
+                AuxiliaryBuffer.hojono = i
+                AuxiliaryBuffer.kamokuno = If(i = 1, 1, 96)
+                AuxiliaryBuffer.kamokucode = If(i = 1, 111, 411)
+                AuxiliaryBuffer.senkana = "ｱ"
+                AuxiliaryBuffer.mei = If(i = 1, "SAFE A", "KAKE A")
+                hojonyusen(2, 0, 0)
+            Next
+            datanyusen(3, 0)
+            Dim si As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & GetType(HojoKisyuzanTests).Assembly.Location & """ -noshadow -method " & GetType(HojoKisyuzanTests).FullName & ".SubAccountOpeningTakesItsAccountsSideAndTheTotalsShowOnReopening") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            si.EnvironmentVariables("KKT_CHILD") = Folder
+            Dim p As Process = Process.Start(si)
+            Dim said As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Assert.True(p.ExitCode = 0 AndAlso Not said.Contains("[FAIL]"), said)
+            Dim r As New TGhojozan
+            FileOpen(9, "c:\kosumodum\touhozan0.dum", OpenMode.Random, , , Len(r))
+            FileGet(9, r, 1)
+            Assert.Equal(30000L, r.kingaku)
+            FileGet(9, r, 2)
+            Assert.Equal(30000L, r.kingaku)
+            FileClose(9)
+            Dim g As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
+            g.Show()
+            Application.DoEvents()
+            Assert.Equal({"30,000", "30,000"}, {g.goukeikari.Text, g.goukeikasi.Text})
+            Assert.Equal(30000L, hojozan(4, 1).kingaku)
+            Return
+        End If
+        Directory.Delete(Folder, True)
+        Environment.CurrentDirectory = parent
+        Dim f As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
+        f.Show()
+        Application.DoEvents()
+        For Each k As String() In {New String() {"111", "30000", "0"}, New String() {"411", "0", "30000"}}
+            Nyuryoku(f, "kamokunyu", k(0))
+            Nyuryoku(f, "karinyu", k(1))
+            Nyuryoku(f, "kasinyu", k(2))
+            f.hojokamonyu.Focus()
+            Nyuryoku(f, "hojokamonyu", k(0))
+            Nyuryoku(f, "hojonyu", "1")
+            Nyuryoku(f, "hojokarinyu", k(1))
+            Nyuryoku(f, "hojokasinyu", k(2))
+            f.kamokunyu.Focus()
+        Next
+        f.Button1.PerformClick()
+    End Sub
+End Class
