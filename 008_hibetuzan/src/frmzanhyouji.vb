@@ -14,6 +14,9 @@ Public Class frmzanhyouji
         Dim kasigoukei As Long
         Dim hi As Integer
         Dim i As Integer
+        ' frmzansentaku shows the same instance each time and Load runs on every showing, so the
+        ' controls are scaled on the first showing only.
+        Static kakudaizumi As Boolean
 
         sizea = Me.ClientSize
         maeheight = sizea.Height
@@ -26,7 +29,8 @@ Public Class frmzanhyouji
 
         Me.Height = goheight
         Me.Width = gowidth
-        Call DataTeigi.kakudai(Me, maewidth, maeheight, gowidth, goheight, 0)
+        If Not kakudaizumi Then Call DataTeigi.kakudai(Me, maewidth, maeheight, gowidth, goheight, 0)
+        kakudaizumi = True
 
         lblkamoku.Text = Trim(Str(suikamoku.kamokucode)) & ":" & Trim(suikamoku.hyoukamomei)
         ' The opening balance: the sub-account's when one is chosen, else the whole account's.
