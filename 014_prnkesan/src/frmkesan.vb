@@ -434,9 +434,9 @@ Public Class frmkesan
         b = Trim(c.Name.Replace("kubunnyu", ""))
         a = Val(b)
 
-        ' The typed number is stored first and the note text is rebuilt from it. A number with no
-        ' entry in sentakuhyouji leaves the text empty.
-        ksnyusen.tyuukidata(a).sentakuban = c.Text
+        ' The typed number (0 for a blank box) is stored first and the note text is rebuilt from
+        ' it. A number with no entry in sentakuhyouji leaves the text empty.
+        ksnyusen.tyuukidata(a).sentakuban = Val(c.Text)
         ksnyusen.tyuukidata(a).sentakumoji = sentakuhyouji(a, ksnyusen.tyuukidata(a).sentakuban)
 
         Call okikaetyuuki(1, a)
