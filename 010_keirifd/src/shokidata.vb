@@ -2,6 +2,8 @@
 ''' Work files of a new company. shokisettei loads the default chart before densikamokusettei and
 ''' kamokunyusen(3) number and write it; shokinyusen writes the company record and leaves every
 ''' other work file that datanyusen(8) copies empty, so a new company keeps nothing of the last one.
+''' gaidata.dum is removed instead: with no gaidata.kei, the overview menu's first open makes the
+''' defaults (gaifdkakunin).
 ''' </summary>
 Module shokidata
     Public Sub shokisettei()
@@ -20,10 +22,11 @@ Module shokidata
         Call datanyusen(3, 0)
         fflg = FreeFile()
         ' Output mode creates each file, or empties one left by the last company.
-        For Each fmei In New String() {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake", "gaidata", "gaikyukamoku", "gaikyutuki", "gaikyumei", "tyuudata", "hendata"}
+        For Each fmei In New String() {"hojo", "aitesaki", "tekiyou", "aisortdum", "tesortdum", "hosortdum", "densiwake", "suisiwake", "gaikyukamoku", "gaikyutuki", "gaikyumei", "tyuudata", "hendata"}
             FileOpen(fflg, Sname & "\" & fmei & ".dum", OpenMode.Output)
             FileClose(fflg)
         Next
+        Kill(Sname & "\gaidata.dum")
         ' Months 0 to 13: toukamozan, zen1kamozan and zen2kamozan get 216 zero records (the previous
         ' years' screen reads them by account number), the sub-account balance files stay empty.
         For tuki = 0 To 13
