@@ -411,6 +411,8 @@ Partial Public Class frmgaikyoutukibetu
         kamokuno = 1
 
         Call gaikyoudatasyoki(2)
+        ' The mapping saved last replaces the defaults.
+        Call gaikyounyusen(4, 0)
         ' This runs after gaikyoudatasyoki, so the names in gaitukimei 1 to 5 are blank before
         ' case 1 copies them to the boxes.
         Call dataokikae(0, 0, 0, "")

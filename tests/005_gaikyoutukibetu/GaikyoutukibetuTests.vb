@@ -21,6 +21,9 @@ Public Class GaikyoutukibetuTests
             kamoku(i).hyoukamomei = kamoku(i).kamokumei
         Next
         kamokunyusen(3, 0, 0)
+        ' The monthly mapping that the overview menu's first open writes.
+        gaikyoudatasyoki(2)
+        gaikyounyusen(5, 0)
         Dim f As New frmgaikyoutukibetu
         f.Show()
         Application.DoEvents()
