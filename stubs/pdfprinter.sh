@@ -8,7 +8,7 @@ if ! command -v cupsd >/dev/null || [ ! -e /usr/lib/cups/backend/cups-pdf ]; the
   apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q cups printer-driver-cups-pdf >/dev/null
 fi
 sed -i 's/^#* *Label .*/Label 1/' /etc/cups/cups-pdf.conf
-pgrep -x cupsd >/dev/null || cupsd
+lpstat -r 2>/dev/null | grep -q "is running" || cupsd
 for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
 if ! lpstat -p PDF >/dev/null 2>&1; then
   ppd=$(ls /usr/share/ppd/cups-pdf/*.ppd 2>/dev/null | head -1)
