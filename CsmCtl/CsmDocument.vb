@@ -8,6 +8,34 @@ Imports System.Drawing.Printing
 Public Class CsmDocument
     Inherits PrintDocument
 
+    Private insatu As PrintController = PrintController
+
+    ''' <summary>
+    ''' Mono's print preview leaves its own controller in the document: a Print that does not come
+    ''' from the preview goes to the controller the document had before the preview.
+    ''' </summary>
+    Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
+        If Not TypeOf PrintController Is PrintControllerWithStatusDialog Then
+            insatu = PrintController
+        ElseIf Not New StackTrace().GetFrames().Any(Function(s) s.GetMethod().DeclaringType Is GetType(PrintPreviewControl)) Then
+            PrintController = insatu
+        End If
+        MyBase.OnBeginPrint(e)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's preview sizes its page from the paper alone, so a landscape page is previewed on the
+    ''' paper turned.
+    ''' </summary>
+    Protected Overrides Sub OnQueryPageSettings(ByVal e As QueryPageSettingsEventArgs)
+        If e.PageSettings.Landscape AndAlso TypeOf PrintController Is PrintControllerWithStatusDialog Then
+            Dim p As PaperSize = e.PageSettings.PaperSize
+            e.PageSettings.PaperSize = New PaperSize(p.PaperName, p.Height, p.Width)
+            e.PageSettings.Landscape = False
+        End If
+        MyBase.OnQueryPageSettings(e)
+    End Sub
+
     Public Sub kihonsettei(ByRef lm As Single, ByRef tm As Single, ByVal g As Graphics)
         g.PageUnit = GraphicsUnit.Millimeter
         lm = 0
@@ -78,7 +106,8 @@ Public Class CsmDocument
     ''' Draws s at the millimetre position (x, y): left from x, right-aligned ending at x, or centred
     ''' on x. libgdiplus ignores the millimetre page unit for text, so the position is turned into
     ''' device pixels and the text drawn in pixel units. libgdiplus's printer page (PostScript, the
-    ''' one Graphics that shows no visible bounds) takes those units as points, whatever DpiX says.
+    ''' one Graphics that shows no visible bounds) takes those units as points, whatever DpiX says,
+    ''' so there the font too is given in pixel units of its point size.
     ''' </summary>
     Private Shared Sub mojiprn(ByVal g As Graphics, ByVal s As String, ByVal f As Font, ByVal iro As Integer, ByVal x As Single, ByVal y As Single, ByVal yose As StringAlignment)
         Dim unit As GraphicsUnit = g.PageUnit
@@ -88,12 +117,14 @@ Public Class CsmDocument
         Dim insatuki As Boolean = g.VisibleClipBounds.IsEmpty
         Dim px As Single = x * If(insatuki, 72.0F, g.DpiX) / 25.4F
         Dim py As Single = y * If(insatuki, 72.0F, g.DpiY) / 25.4F
+        If insatuki Then f = New Font(f.FontFamily, f.SizeInPoints, f.Style, GraphicsUnit.Pixel)
         Dim haba As Single = g.MeasureString(s, f).Width
         If yose = StringAlignment.Far Then px -= haba
         If yose = StringAlignment.Center Then px -= haba / 2
         Using b As New SolidBrush(ColorTranslator.FromOle(QBColor(iro)))
             g.DrawString(s, f, b, px, py)
         End Using
+        If insatuki Then f.Dispose()
         g.PageUnit = unit
         g.PageScale = scale
     End Sub

@@ -62,16 +62,34 @@ Public Class SiwakeprnTests
         AddHandler doc.BeginPrint, Sub() pages.Clear()
         AddHandler doc.PrintPage, Sub() pages.Add(karitoutal)
         doc.PrintController = New Drawing.Printing.PreviewPrintController
+        Kotaeru(b)
+        Return String.Join(",", pages)
+    End Function
+
+    ''' <summary>Clicks b and answers OK to the modal windows it opens.</summary>
+    Private Shared Sub Kotaeru(ByVal b As Button)
         Dim t As New Timer With {.Interval = 500}
         AddHandler t.Tick, Sub()
                                For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
+                                   If d.Modal Then d.DialogResult = DialogResult.OK
                                Next
                            End Sub
         t.Start()
         b.PerformClick()
         t.Stop()
-        Return String.Join(",", pages)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks 印刷の実行 with the printer printing to a PostScript file; gives the right edge, in
+    ''' points, of all that its first page draws (ghostscript's bbox).
+    ''' </summary>
+    Private Shared Function Migihasi(ByVal b As Button, ByVal doc As Drawing.Printing.PrintDocument) As Double
+        doc.PrinterSettings.PrintToFile = True
+        doc.PrinterSettings.PrintFileName = IO.Path.GetFullPath("insatu.ps")
+        Kotaeru(b)
+        Dim p As Process = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=bbox insatu.ps") With {.UseShellExecute = False, .RedirectStandardError = True})
+        Dim bbox As String = p.StandardError.ReadToEnd().Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("%%HiResBoundingBox"))
+        Return Val(bbox.Split(" "c)(3))
     End Function
 
     ''' <summary>
@@ -100,6 +118,17 @@ Public Class SiwakeprnTests
     End Sub
 
     <Fact>
+    Public Sub PrintAfterAPreviewGoesToThePrinter()
+        Kaisha()
+        kaidata.maxsuisiwake = Kiroku("suisiwake", {4, 1, 111, 612, 55000, 0, 0, 0})
+        datanyusen(3, 0)
+        Dim f As frmsiwakeprn = Hiraku(4, 4)
+        f.Button1.PerformClick()
+        Kotaeru(f.Button9)
+        Assert.True(Migihasi(f.Button7, f.CsmDocument1) > 400)
+    End Sub
+
+    <Fact>
     Public Sub TaxListOpensFromTheJournalFormAndPrintsItsCategories()
         Kaisha()
         kaidata.maxsuisiwake = Kiroku("suisiwake", {4, 1, 111, 612, 55000, 0, 0, 7}, {4, 2, 852, 111, 11000, 0, 17, 0})
@@ -111,7 +140,9 @@ Public Class SiwakeprnTests
         Assert.False(f.Visible)
         Assert.True(s.Visible)
         s.Button3.PerformClick()
-        Insatu(s.Button7, s.CsmDocument1)
+        ' On the printer's page the widest text, the heading 消費税額, ends over its amounts, which
+        ' end at 190 mm (539 pt), inside the A4 width.
+        Assert.InRange(Migihasi(s.Button7, s.CsmDocument1), 530, 545)
         ' 10% sales of 55000 hold 5000 tax and 10% purchases of 11000 hold 1000.
         Assert.Equal(4000L, prnsiwa.sasihikisyouhizei)
         s.Button8.PerformClick()
