@@ -1,10 +1,15 @@
 ' CsmCtl: stand-in for the maker's control library, which no registry serves; written from its callers.
 ''' <summary>
 ''' Numeric text box of the suite. Text set to a number is shown formatted; Value gives the number
-''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control.
+''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control. It keeps
+''' the size the designer gives it.
 ''' </summary>
 Public Class textex
     Inherits TextBox
+
+    Public Sub New()
+        AutoSize = False
+    End Sub
 
     Public Property TabEnter As Boolean
     Public Property Canma As Boolean
@@ -64,10 +69,15 @@ Public Class textex
 End Class
 
 ''' <summary>
-''' Text box for words; with TabEnter, Enter moves on to the next control.
+''' Text box for words; with TabEnter, Enter moves on to the next control. It keeps the size the
+''' designer gives it.
 ''' </summary>
 Public Class textmoji
     Inherits TextBox
+
+    Public Sub New()
+        AutoSize = False
+    End Sub
 
     Public Property TabEnter As Boolean
 
