@@ -2,13 +2,14 @@
 ''' <summary>
 ''' Numeric text box of the suite. Text set to a number is shown formatted; Value gives the number
 ''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control. It keeps
-''' the size the designer gives it.
+''' the size the designer gives it: Mono sizes a one-line box to its font, so the box is multiline,
+''' and Enter adds no line.
 ''' </summary>
 Public Class textex
     Inherits TextBox
 
     Public Sub New()
-        AutoSize = False
+        Multiline = True
     End Sub
 
     Public Property TabEnter As Boolean
@@ -65,18 +66,19 @@ Public Class textex
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         MyBase.OnKeyDown(e)
         If TabEnter Then tabenterkey(Me, e)
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 End Class
 
 ''' <summary>
 ''' Text box for words; with TabEnter, Enter moves on to the next control. It keeps the size the
-''' designer gives it.
+''' designer gives it, as textex does.
 ''' </summary>
 Public Class textmoji
     Inherits TextBox
 
     Public Sub New()
-        AutoSize = False
+        Multiline = True
     End Sub
 
     Public Property TabEnter As Boolean
@@ -84,6 +86,7 @@ Public Class textmoji
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         MyBase.OnKeyDown(e)
         If TabEnter Then tabenterkey(Me, e)
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 End Class
 
