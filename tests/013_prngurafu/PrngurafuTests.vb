@@ -73,10 +73,15 @@ Public Class PrngurafuTests
         Assert.Equal("普通預金", Trim(f.kamokumei2.Text))
 
         Dim n As Integer = 0
-        AddHandler f.CsmDocument1.PrintPage, Sub() n += 1
+        Dim yoko As Boolean
+        AddHandler f.CsmDocument1.PrintPage, Sub(s, e)
+                                                 n += 1
+                                                 yoko = e.PageBounds.Width > e.PageBounds.Height
+                                             End Sub
         Kotaeru(f.Button3, Function() n)
-        ' The preview window may draw its page more than once.
+        ' The preview window may draw its page more than once; its page is landscape, as printed.
         Assert.True(n > 0)
+        Assert.True(yoko)
         ' The bars: 現金 to 普通預金 month by month in thousands, up to June.
         Assert.Equal({500L, -200L, -140L, 0L}, teigigurafu.toudata.Skip(1).Take(4).ToArray())
         Assert.Equal(123L, teigigurafu.zendata(1))
