@@ -2,13 +2,15 @@
 ''' <summary>
 ''' Numeric text box of the suite. Text set to a number is shown formatted; Value gives the number
 ''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control. It keeps
-''' the size the designer gives it: Mono sizes a one-line box to its font, so the box is multiline,
-''' and Enter adds no line.
+''' the size the designer gives it, down to its font's height: Mono sizes a one-line box to its
+''' font, and an auto-sized one again at each font change, so the box is multiline and not
+''' auto-sized, and Enter adds no line.
 ''' </summary>
 Public Class textex
     Inherits TextBox
 
     Public Sub New()
+        AutoSize = False
         Multiline = True
     End Sub
 
@@ -78,6 +80,7 @@ Public Class textmoji
     Inherits TextBox
 
     Public Sub New()
+        AutoSize = False
         Multiline = True
     End Sub
 
