@@ -2,9 +2,9 @@
 ''' <summary>
 ''' Numeric text box of the suite. Text set to a number is shown formatted; Value gives the number
 ''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control. It keeps
-''' the size the designer gives it, down to its font's height: Mono sizes a one-line box to its
-''' font, and an auto-sized one again at each font change, so the box is multiline and not
-''' auto-sized, and Enter adds no line.
+''' the size the designer gives it: Mono sizes a one-line box to its font, and raises any box to its
+''' font's height when its handle is made or its font changes, so the box is multiline and not
+''' auto-sized, keeps its height across both, and Enter adds no line.
 ''' </summary>
 Public Class textex
     Inherits TextBox
@@ -12,6 +12,18 @@ Public Class textex
     Public Sub New()
         AutoSize = False
         Multiline = True
+    End Sub
+
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        Dim h As Integer = Height
+        MyBase.OnHandleCreated(e)
+        Height = h
+    End Sub
+
+    Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+        Dim h As Integer = Height
+        MyBase.OnFontChanged(e)
+        Height = h
     End Sub
 
     Public Property TabEnter As Boolean
@@ -82,6 +94,18 @@ Public Class textmoji
     Public Sub New()
         AutoSize = False
         Multiline = True
+    End Sub
+
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        Dim h As Integer = Height
+        MyBase.OnHandleCreated(e)
+        Height = h
+    End Sub
+
+    Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+        Dim h As Integer = Height
+        MyBase.OnFontChanged(e)
+        Height = h
     End Sub
 
     Public Property TabEnter As Boolean
