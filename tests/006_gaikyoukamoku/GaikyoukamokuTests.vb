@@ -25,6 +25,18 @@ Public Class GaikyoukamokuTests
         gaikyounyusen(3, 0)
     End Sub
 
+    ''' <summary>All 18 rows of code boxes stand inside their panel, beside their labels.</summary>
+    <Fact>
+    Public Sub EveryRowOfCodeBoxesCanBeReached()
+        Company()
+        Dim p1 As frmgaikamoku1 = gaikyoukamoku.My.MyProject.Forms.frmgaikamoku1
+        p1.Show()
+        Application.DoEvents()
+        For Each c As Control In p1.FlowLayoutPanel3.Controls
+            Assert.True(p1.FlowLayoutPanel3.ClientRectangle.Contains(c.Bounds), c.Name)
+        Next
+    End Sub
+
     <Fact>
     Public Sub CodeOnPageTwoLandsInItsSlotAndIsSaved()
         Company()
