@@ -9,21 +9,25 @@ Imports gaikyoutukibetu
 Public Class GaikyoutukibetuTests
     Inherits WorkFolder
 
-    <Fact>
-    Public Sub MonthlyMappingShowsItsNameAndIsSavedInTheCompanyFolder()
-        Dim co As String = Path.Combine(Folder, "co")
-        Directory.CreateDirectory(co)
-        File.WriteAllText(C("c:\Ginkeiri\kedatabasho.txt"), """" & co & """" & vbCrLf)
-        Fname = ""
+    ''' <summary>Every account shown, and the monthly mapping that the overview menu's first open writes.</summary>
+    Private Sub SubeteNoKamoku()
         shokikamoku(0)
         For i As Integer = 1 To 216
             kamoku(i).kakunin = 1
             kamoku(i).hyoukamomei = kamoku(i).kamokumei
         Next
         kamokunyusen(3, 0, 0)
-        ' The monthly mapping that the overview menu's first open writes.
         gaikyoudatasyoki(2)
         gaikyounyusen(5, 0)
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyMappingShowsItsNameAndIsSavedInTheCompanyFolder()
+        Dim co As String = Path.Combine(Folder, "co")
+        Directory.CreateDirectory(co)
+        File.WriteAllText(C("c:\Ginkeiri\kedatabasho.txt"), """" & co & """" & vbCrLf)
+        Fname = ""
+        SubeteNoKamoku()
         Dim f As New frmgaikyoutukibetu
         f.Show()
         Application.DoEvents()
@@ -41,5 +45,24 @@ Public Class GaikyoutukibetuTests
         gaitukibetu1(3).kamokucode = 0
         gaikyounyusen(4, 0)
         Assert.Equal(741, gaitukibetu1(3).kamokucode)
+    End Sub
+
+    ''' <summary>Opened again after its 登録, it shows the mapping saved last.</summary>
+    <Fact>
+    Public Sub ReopenedItShowsTheMappingSavedLast()
+        SubeteNoKamoku()
+        Dim f As New frmgaikyoutukibetu
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal("618", f.madekamokunyu1.Text)
+        f.madekamokunyu1.Text = "612"
+        Press(f.madekamokunyu1, Keys.Enter)
+        gaikyounyusen(5, 0)
+        f.Dispose()
+
+        f = New frmgaikyoutukibetu
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal("612", f.madekamokunyu1.Text)
     End Sub
 End Class
