@@ -1,32 +1,12 @@
 ' CsmCtl: stand-in for the maker's control library, which no registry serves; written from its callers.
 ''' <summary>
 ''' Numeric text box of the suite. Text set to a number is shown formatted; Value gives the number
-''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control. It keeps
-''' the size the designer gives it: Mono sizes a one-line box to its font, and raises any box to its
-''' font's height when its handle is made or its font changes, so the box is multiline and not
-''' auto-sized, keeps its height across both, and Enter adds no line.
+''' without commas ("0" when blank). With TabEnter, Enter moves on to the next control, and it keeps
+''' the size the designer gives it, as a textmoji does.
 ''' </summary>
 Public Class textex
-    Inherits TextBox
+    Inherits textmoji
 
-    Public Sub New()
-        AutoSize = False
-        Multiline = True
-    End Sub
-
-    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
-        Dim h As Integer = Height
-        MyBase.OnHandleCreated(e)
-        Height = h
-    End Sub
-
-    Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
-        Dim h As Integer = Height
-        MyBase.OnFontChanged(e)
-        Height = h
-    End Sub
-
-    Public Property TabEnter As Boolean
     Public Property Canma As Boolean
     Public Property hyozero As Boolean
     Public Property Shosu As Boolean
@@ -76,17 +56,13 @@ Public Class textex
         End If
         MyBase.OnKeyPress(e)
     End Sub
-
-    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        MyBase.OnKeyDown(e)
-        If TabEnter Then tabenterkey(Me, e)
-        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
-    End Sub
 End Class
 
 ''' <summary>
 ''' Text box for words; with TabEnter, Enter moves on to the next control. It keeps the size the
-''' designer gives it, as textex does.
+''' designer gives it: Mono sizes a one-line box to its font, and raises any box to its font's height
+''' when its handle is made or its font changes, so the box is multiline and not auto-sized, keeps
+''' its height across both, and Enter adds no line.
 ''' </summary>
 Public Class textmoji
     Inherits TextBox
