@@ -46,6 +46,19 @@ Public Class PrnkesanTests
         End Function
     End Class
 
+    ''' <summary>A method box (区分) left blank is taken as 0.</summary>
+    <Fact>
+    Public Sub BlankMethodBoxIsTakenAsZero()
+        kaisha()
+        Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
+        f.Show()
+        Application.DoEvents()
+        Nyuryoku(f.kubunnyu1, "2")
+        Nyuryoku(f.kubunnyu1, "")
+        Assert.Equal(0, ksnyusen.tyuukidata(1).sentakuban)
+        Assert.Equal("", Trim(f.tyuukinyu1.Text))
+    End Sub
+
     <Fact>
     Public Sub NotesAndEquityEntriesAreKeptInTheirFiles()
         Dim h1 As frmhendou1 = Tyuuki()
