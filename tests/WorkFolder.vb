@@ -71,6 +71,19 @@ Public MustInherit Class WorkFolder
         Press(c, Keys.Enter)
     End Sub
 
+    ''' <summary>
+    ''' Runs this class's test method in a second test runner on this working folder (named in
+    ''' KKT_CHILD), for a program step that ends the process; fails when that run fails.
+    ''' </summary>
+    Protected Sub Kodomo(ByVal method As String)
+        Dim si As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & [GetType]().Assembly.Location & """ -noshadow -method " & [GetType]().FullName & "." & method) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        si.EnvironmentVariables("KKT_CHILD") = Folder
+        Dim p As Process = Process.Start(si)
+        Dim said As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Assert.True(p.ExitCode = 0 AndAlso Not said.Contains("[FAIL]"), said)
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()

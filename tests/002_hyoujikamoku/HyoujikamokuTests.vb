@@ -22,12 +22,7 @@ Public Class HyoujikamokuTests
                 kamoku(i).kamokumei = "科目" & i
             Next
             kamokunyusen(3, 0, 0)
-            Dim si As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & GetType(HyoujikamokuTests).Assembly.Location & """ -noshadow -method " & GetType(HyoujikamokuTests).FullName & ".ToggledFlagIsWrittenToKamokuDumOnExit") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            si.EnvironmentVariables("KKT_CHILD") = Folder
-            Dim p As Process = Process.Start(si)
-            Dim said As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Assert.True(p.ExitCode = 0 AndAlso Not said.Contains("[FAIL]"), said)
+            Kodomo(NameOf(ToggledFlagIsWrittenToKamokuDumOnExit))
             kamokunyusen(2, 0, 0)
             Assert.Equal({1, 0, 1}, {kamoku(15).kakunin, kamoku(16).kakunin, kamoku(17).kakunin})
             Return

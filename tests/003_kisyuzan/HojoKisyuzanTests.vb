@@ -26,12 +26,7 @@ Public Class HojoKisyuzanTests
                 hojonyusen(2, 0, 0)
             Next
             datanyusen(3, 0)
-            Dim si As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & GetType(HojoKisyuzanTests).Assembly.Location & """ -noshadow -method " & GetType(HojoKisyuzanTests).FullName & ".SubAccountOpeningTakesItsAccountsSideAndTheTotalsShowOnReopening") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            si.EnvironmentVariables("KKT_CHILD") = Folder
-            Dim p As Process = Process.Start(si)
-            Dim said As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Assert.True(p.ExitCode = 0 AndAlso Not said.Contains("[FAIL]"), said)
+            Kodomo(NameOf(SubAccountOpeningTakesItsAccountsSideAndTheTotalsShowOnReopening))
             Dim r As New TGhojozan
             FileOpen(9, "c:\kosumodum\touhozan0.dum", OpenMode.Random, , , Len(r))
             FileGet(9, r, 1)
