@@ -62,7 +62,7 @@ End Class
 ''' Text box for words; with TabEnter, Enter moves on to the next control. It keeps the size the
 ''' designer gives it: Mono sizes a one-line box to its font, and raises any box to its font's height
 ''' when its handle is made or its font changes, so the box is multiline and not auto-sized, keeps
-''' its height across both, and Enter adds no line.
+''' its height across both, does not wrap, and Enter adds no line.
 ''' </summary>
 Public Class textmoji
     Inherits TextBox
@@ -70,6 +70,7 @@ Public Class textmoji
     Public Sub New()
         AutoSize = False
         Multiline = True
+        WordWrap = False
     End Sub
 
     Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
