@@ -118,6 +118,7 @@ Public Class frmkeirifd
             Case System.Windows.Forms.Keys.Enter
                 '(Enter)
                 ydatanyu1.Focus()
+                e.SuppressKeyPress = True
         End Select
     End Sub
 

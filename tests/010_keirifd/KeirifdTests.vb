@@ -128,4 +128,20 @@ Public Class KeirifdTests
             Assert.Equal(r(2), kamoku(r(0)).denhyouno)
         Next
     End Sub
+
+    <Fact>
+    Public Sub GyousyuPickedWithDownAndEnterIsSaved()
+        Dim f = Start("1")
+        Fill(f)
+        f.Combo1.Focus()
+        Press(f.Combo1, Keys.Down)
+        Press(f.Combo1, Keys.Down)
+        ' Enter as Mono's message loop hands it on: WM_KEYDOWN, then the WM_CHAR it makes.
+        For Each m As Message In {Message.Create(f.Combo1.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero), Message.Create(f.Combo1.Handle, &H102, New IntPtr(13), IntPtr.Zero)}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.Combo1, New Object() {m})
+        Next
+        Assert.True(f.ydatanyu1.Focused)
+        f.Button1.PerformClick()
+        Assert.Equal("1", Kaisha(Folder26 & "\kshogo.kei").gyousyu)
+    End Sub
 End Class
