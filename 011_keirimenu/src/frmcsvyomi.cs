@@ -49,10 +49,13 @@ namespace keirimenu
         [MethodImpl(MethodImplOptions.NoOptimization | MethodImplOptions.NoInlining)]
         private void Button1_Click(System.Object sender, EventArgs e)
         {
-            // The company folder is copied into the work folder first; bakkunyusen copies the
-            // work folder's files out under their company-folder names.
-            DataTeigi.drvkakunin();
-            Snyusen.datanyusen(0);
+            // With no menu open, the company folder is copied into the work folder first; bakkunyusen
+            // copies the work folder's files out under their company-folder names.
+            if (Application.OpenForms["frmkeirimenu"] is null && Application.OpenForms["frmkojinmenu"] is null)
+            {
+                DataTeigi.drvkakunin();
+                Snyusen.datanyusen(0);
+            }
             DataTeigi.Bakkudrv = Label2.Text;
             Snyusen.bakkunyusen();
             MessageBox.Show("バックアップが終了しました。", "データのバックアップ");

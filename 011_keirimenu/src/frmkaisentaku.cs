@@ -265,11 +265,15 @@ public partial class frmkaisentaku
         {
             case 1.0:
                 {
-                    // The chosen company's files are copied into the work folder first, and datanyusen(4)
-                    // must run before the kfile test below, since the choice between the personal and
-                    // corporate menu reads kaidata after it.
-                    DataTeigi.drvkakunin();
-                    Snyusen.datanyusen(0);
+                    // With no menu open, the chosen company's files are copied into the work folder first;
+                    // an open menu's work folder holds what has been entered, and its menu comes forward.
+                    // datanyusen(4) must run before the kfile test below, since the choice between the
+                    // personal and corporate menu reads kaidata after it.
+                    if (Application.OpenForms["frmkeirimenu"] is null && Application.OpenForms["frmkojinmenu"] is null)
+                    {
+                        DataTeigi.drvkakunin();
+                        Snyusen.datanyusen(0);
+                    }
                     Snyusen.datanyusen(4, 0);
                     // A kfile of exactly "ke" (case-sensitive, text comparison off) opens the
                     // personal menu; any other value opens the accounting menu.

@@ -143,4 +143,22 @@ Public Class KeirimenuTests
             Assert.Equal(n, File.ReadAllText(Path.Combine(bak, n)))
         Next
     End Sub
+
+    <Fact>
+    Public Sub WithAMenuOpenTheMenuButtonAndTheBackupKeepWhatWasEntered()
+        File.WriteAllText(Path.Combine(Company(""), "siwake.sui"), "")
+        Dim f As frmkaisentaku = Menu()
+        f.Button1.PerformClick()
+        File.WriteAllText(C("c:\kosumodum\suisiwake.dum"), "row")
+        f.Button1.PerformClick()
+        Assert.Single(Application.OpenForms.OfType(Of frmkeirimenu)())
+        Assert.Equal("row", File.ReadAllText(C("c:\kosumodum\suisiwake.dum")))
+        Dim bak As String = Path.Combine(Folder, "bak")
+        Directory.CreateDirectory(bak)
+        f.Button3.PerformClick()
+        Dim b As frmcsvyomi = Application.OpenForms.OfType(Of frmcsvyomi)().Single()
+        b.Label2.Text = bak
+        ClickAnswering(b.Button1)
+        Assert.Equal("row", File.ReadAllText(Path.Combine(bak, "siwake.sui")))
+    End Sub
 End Class
