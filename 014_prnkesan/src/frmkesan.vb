@@ -492,11 +492,6 @@ Public Class frmkesan
         Call okikaekubun(1, a)
         Call okikaetyuuki(1, a) '注記名称文字
 
-        ' Whichever box was clicked, kubunnyu1 shows "KB" when kaidata.kfile is "KB".
-        If kaidata.kfile = "KB" Then
-            kubunnyu1.Text = "KB"
-        End If
-
     End Sub
 
 

@@ -59,6 +59,21 @@ Public Class PrnkesanTests
         Assert.Equal("", Trim(f.tyuukinyu1.Text))
     End Sub
 
+    ''' <summary>A corporate company's ticked note 1 keeps choice 1 and its text when box 1 is passed.</summary>
+    <Fact>
+    Public Sub TickedNoteKeepsItsChoiceWhenItsBoxIsPassed()
+        kaisha()
+        kaidata.kfile = "KB"
+        datanyusen(3, 0)
+        Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
+        f.Show()
+        Application.DoEvents()
+        Yobu(f.Check1, "OnClick")
+        Yobu(f.kubunnyu1, "OnLostFocus")
+        Assert.Equal(1, ksnyusen.tyuukidata(1).sentakuban)
+        Assert.NotEqual("", Trim(f.tyuukinyu1.Text))
+    End Sub
+
     <Fact>
     Public Sub NotesAndEquityEntriesAreKeptInTheirFiles()
         Dim h1 As frmhendou1 = Tyuuki()
