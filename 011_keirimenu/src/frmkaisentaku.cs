@@ -266,7 +266,7 @@ public partial class frmkaisentaku
             case 1.0:
                 {
                     // With no menu open, the chosen company's files are copied into the work folder first;
-                    // an open menu's work folder holds what has been entered, and its menu comes forward.
+                    // an open menu's work folder holds what has been entered, and Activate brings its menu forward.
                     // datanyusen(4) must run before the kfile test below, since the choice between the
                     // personal and corporate menu reads kaidata after it.
                     if (Application.OpenForms["frmkeirimenu"] is null && Application.OpenForms["frmkojinmenu"] is null)
@@ -280,10 +280,12 @@ public partial class frmkaisentaku
                     if (Operators.CompareString(DataTeigi.kaidata.kfile, "ke", false) == 0)
                     {
                         MyProject.Forms.frmkojinmenu.Show();
+                        MyProject.Forms.frmkojinmenu.Activate();
                     }
                     else
                     {
                         MyProject.Forms.frmkeirimenu.Show();
+                        MyProject.Forms.frmkeirimenu.Activate();
                     }
 
                     break;
