@@ -20,12 +20,18 @@ Public Class PrnkesanTests
         Yobu(box, "OnLostFocus")
     End Sub
 
-    ''' <summary>frmkesan, note 1 ticked with method 2, then 次へ to the first equity page.</summary>
-    Private Function Tyuuki() As frmhendou1
-        kaisha()
+    ''' <summary>frmkesan shown, as the program starts it.</summary>
+    Private Shared Function Kesan() As frmkesan
         Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
         f.Show()
         Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>frmkesan, note 1 ticked with method 2, then 次へ to the first equity page.</summary>
+    Private Function Tyuuki() As frmhendou1
+        kaisha()
+        Dim f As frmkesan = Kesan()
         Yobu(f.Check1, "OnClick")
         Nyuryoku(f.kubunnyu1, "2")
         Assert.Equal("先入先出法による原価法", Trim(f.tyuukinyu1.Text))
@@ -50,9 +56,7 @@ Public Class PrnkesanTests
     <Fact>
     Public Sub BlankMethodBoxIsTakenAsZero()
         kaisha()
-        Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
-        f.Show()
-        Application.DoEvents()
+        Dim f As frmkesan = Kesan()
         Nyuryoku(f.kubunnyu1, "2")
         Nyuryoku(f.kubunnyu1, "")
         Assert.Equal(0, ksnyusen.tyuukidata(1).sentakuban)
@@ -65,9 +69,7 @@ Public Class PrnkesanTests
         kaisha()
         kaidata.kfile = "KB"
         datanyusen(3, 0)
-        Dim f As frmkesan = Global.prnkesan.My.MyProject.Forms.frmkesan
-        f.Show()
-        Application.DoEvents()
+        Dim f As frmkesan = Kesan()
         Yobu(f.Check1, "OnClick")
         Yobu(f.kubunnyu1, "OnLostFocus")
         Assert.Equal(1, ksnyusen.tyuukidata(1).sentakuban)
