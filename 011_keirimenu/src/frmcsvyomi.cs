@@ -51,7 +51,7 @@ namespace keirimenu
         {
             // With no menu open, the company folder is copied into the work folder first; bakkunyusen
             // copies the work folder's files out under their company-folder names.
-            if (Application.OpenForms["frmkeirimenu"] is null && Application.OpenForms["frmkojinmenu"] is null)
+            if (!frmkaisentaku.MenuOpen)
             {
                 DataTeigi.drvkakunin();
                 Snyusen.datanyusen(0);

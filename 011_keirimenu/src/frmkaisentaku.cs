@@ -248,6 +248,9 @@ public partial class frmkaisentaku
 
     private Label _Label3;
 
+    /// <summary>Whether the corporate or the personal menu is open, its company in the work folder.</summary>
+    internal static bool MenuOpen => Application.OpenForms["frmkeirimenu"] is not null || Application.OpenForms["frmkojinmenu"] is not null;
+
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining | System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
     private void Button1_Click(object sender, EventArgs e)
     {
@@ -269,7 +272,7 @@ public partial class frmkaisentaku
                     // an open menu's work folder holds what has been entered, and Activate brings its menu forward.
                     // datanyusen(4) must run before the kfile test below, since the choice between the
                     // personal and corporate menu reads kaidata after it.
-                    if (Application.OpenForms["frmkeirimenu"] is null && Application.OpenForms["frmkojinmenu"] is null)
+                    if (!MenuOpen)
                     {
                         DataTeigi.drvkakunin();
                         Snyusen.datanyusen(0);
