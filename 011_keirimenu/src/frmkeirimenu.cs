@@ -21,10 +21,11 @@ namespace keirimenu
             if (System.Diagnostics.Process.GetProcessesByName(System.Diagnostics.Process.GetCurrentProcess().ProcessName).Length > 1)
             {
                 // The duplicate check compares process names, so any other process with the same
-                // executable name also counts as a second instance. Close and Dispose do not
-                // return from Load, so the remaining steps below still run on the disposed form.
+                // executable name also counts as a second instance. After Close and Dispose,
+                // Load returns so that the remaining steps below do not run on the disposed form.
                 Close();
                 Dispose();
+                return;
             }
 
             // 現在画面の幅と高さを記憶する（変数：maewidth、maeheight）
