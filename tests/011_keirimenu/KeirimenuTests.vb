@@ -161,4 +161,28 @@ Public Class KeirimenuTests
         ClickAnswering(b.Button1)
         Assert.Equal("row", File.ReadAllText(Path.Combine(bak, "siwake.sui")))
     End Sub
+
+    ''' <summary>
+    ''' 経理メニュー while another process has this program's name: the menu closes in its Load,
+    ''' and the selection screen stays.
+    ''' </summary>
+    <Fact>
+    Public Sub MenuButtonWithAnotherProcessOfThisNameLeavesTheSelectionScreen()
+        Company("")
+        Dim name As String = Process.GetCurrentProcess().ProcessName
+        Dim twin As String = Path.Combine(Folder, name)
+        Process.Start("cp", "/bin/sleep """ & twin & """").WaitForExit()
+        Dim p As Process = Process.Start(twin, "60")
+        Do While Process.GetProcessesByName(name).Length < 2
+            Threading.Thread.Sleep(50)
+        Loop
+        Try
+            Dim f As frmkaisentaku = Menu()
+            f.Button1.PerformClick()
+            Assert.All(Application.OpenForms.OfType(Of frmkeirimenu)(), Sub(m) Assert.True(m.IsDisposed))
+            Assert.Same(f, Application.OpenForms.OfType(Of frmkaisentaku)().Single())
+        Finally
+            p.Kill()
+        End Try
+    End Sub
 End Class
