@@ -1,4 +1,0 @@
-Partial Class frmnensiwa
-    Inherits System.Windows.Forms.Form
-
-End Class
