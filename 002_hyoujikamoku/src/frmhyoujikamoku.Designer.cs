@@ -142,7 +142,7 @@ namespace hyoujikamoku
 			Button5.UseVisualStyleBackColor = true;
 			//Panel1
 			//
-			Panel1.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("224"), Conversions.ToInteger("224"), Conversions.ToInteger("224"));
+			Panel1.BackColor = System.Drawing.Color.FromArgb(224, 224, 224);
 			Panel1.Controls.Add(btnkakunin3);
 			Panel1.Controls.Add(btnkakunin2);
 			Panel1.Controls.Add(btnkakunin1);
@@ -156,7 +156,7 @@ namespace hyoujikamoku
 			Panel1.TabIndex = 3;
 			//btnkakunin3
 			//
-			btnkakunin3.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("128"), Conversions.ToInteger("255"), Conversions.ToInteger("128"));
+			btnkakunin3.BackColor = System.Drawing.Color.FromArgb(128, 255, 128);
 			Button _btnkakunin = btnkakunin3;
 			_btnkakunin.Location = new System.Drawing.Point(372, 183);
 			btnkakunin3.Name = "btnkakunin3";
@@ -167,7 +167,7 @@ namespace hyoujikamoku
 			btnkakunin3.UseVisualStyleBackColor = false;
 			//btnkakunin2
 			//
-			btnkakunin2.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("255"), Conversions.ToInteger("255"), Conversions.ToInteger("128"));
+			btnkakunin2.BackColor = System.Drawing.Color.FromArgb(255, 255, 128);
 			Button _btnkakunin1 = btnkakunin2;
 			_btnkakunin1.Location = new System.Drawing.Point(222, 183);
 			btnkakunin2.Name = "btnkakunin2";
@@ -178,7 +178,7 @@ namespace hyoujikamoku
 			btnkakunin2.UseVisualStyleBackColor = false;
 			//btnkakunin1
 			//
-			btnkakunin1.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("255"), Conversions.ToInteger("255"), Conversions.ToInteger("128"));
+			btnkakunin1.BackColor = System.Drawing.Color.FromArgb(255, 255, 128);
 			Button _btnkakunin2 = btnkakunin1;
 			_btnkakunin2.Location = new System.Drawing.Point(63, 183);
 			btnkakunin1.Name = "btnkakunin1";
@@ -189,7 +189,7 @@ namespace hyoujikamoku
 			btnkakunin1.UseVisualStyleBackColor = false;
 			//helphyouji
 			//
-			helphyouji.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("255"), Conversions.ToInteger("255"), Conversions.ToInteger("192"));
+			helphyouji.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
 			helphyouji.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label _helphyouji = helphyouji;
 			_helphyouji.Location = new System.Drawing.Point(45, 148);
@@ -240,9 +240,9 @@ namespace hyoujikamoku
 			FlowLayoutPanel1.TabIndex = 0;
 			//Label1
 			//
-			Label1.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label1.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label1.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label1.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label1 = Label1;
 			_label1.Location = new System.Drawing.Point(36, 0);
 			Label _MathObj23 = Label1;
@@ -255,9 +255,9 @@ namespace hyoujikamoku
 			Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label2
 			//
-			Label2.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label2.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label2.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label2.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label2 = Label2;
 			_label2.Location = new System.Drawing.Point(36, 24);
 			Label _MathObj25 = Label2;
@@ -270,9 +270,9 @@ namespace hyoujikamoku
 			Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label3
 			//
-			Label3.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label3.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label3.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label3.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label3 = Label3;
 			_label3.Location = new System.Drawing.Point(36, 48);
 			Label _MathObj27 = Label3;
@@ -285,9 +285,9 @@ namespace hyoujikamoku
 			Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label4
 			//
-			Label4.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label4.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label4.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label4.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label4 = Label4;
 			_label4.Location = new System.Drawing.Point(36, 72);
 			Label _MathObj29 = Label4;
@@ -300,9 +300,9 @@ namespace hyoujikamoku
 			Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label5
 			//
-			Label5.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label5.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label5.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label5.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label5 = Label5;
 			_label5.Location = new System.Drawing.Point(36, 96);
 			Label _MathObj31 = Label5;
@@ -375,9 +375,9 @@ namespace hyoujikamoku
 			Button10.UseVisualStyleBackColor = true;
 			//Label6
 			//
-			Label6.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label6.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label6.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label6.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label6 = Label6;
 			_label6.Location = new System.Drawing.Point(199, 0);
 			Label _MathObj47 = Label6;
@@ -390,9 +390,9 @@ namespace hyoujikamoku
 			Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label7
 			//
-			Label7.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label7.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label7.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label7.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label7 = Label7;
 			_label7.Location = new System.Drawing.Point(199, 24);
 			Label _MathObj49 = Label7;
@@ -405,9 +405,9 @@ namespace hyoujikamoku
 			Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label8
 			//
-			Label8.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label8.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label8.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label8.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label8 = Label8;
 			_label8.Location = new System.Drawing.Point(199, 48);
 			Label _MathObj51 = Label8;
@@ -420,9 +420,9 @@ namespace hyoujikamoku
 			Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label9
 			//
-			Label9.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label9.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label9.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label9.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label9 = Label9;
 			_label9.Location = new System.Drawing.Point(199, 72);
 			Label _MathObj53 = Label9;
@@ -435,9 +435,9 @@ namespace hyoujikamoku
 			Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label10
 			//
-			Label10.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label10.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label10.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label10.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label10 = Label10;
 			_label10.Location = new System.Drawing.Point(199, 96);
 			Label _MathObj55 = Label10;
@@ -510,9 +510,9 @@ namespace hyoujikamoku
 			Button15.UseVisualStyleBackColor = true;
 			//Label11
 			//
-			Label11.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label11.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label11.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label11.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label11 = Label11;
 			_label11.Location = new System.Drawing.Point(362, 0);
 			Label _MathObj67 = Label11;
@@ -525,9 +525,9 @@ namespace hyoujikamoku
 			Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label12
 			//
-			Label12.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label12.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label12.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label12.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label12 = Label12;
 			_label12.Location = new System.Drawing.Point(362, 24);
 			Label _MathObj69 = Label12;
@@ -540,9 +540,9 @@ namespace hyoujikamoku
 			Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label13
 			//
-			Label13.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label13.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label13.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label13.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label13 = Label13;
 			_label13.Location = new System.Drawing.Point(362, 48);
 			Label _MathObj71 = Label13;
@@ -555,9 +555,9 @@ namespace hyoujikamoku
 			Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label14
 			//
-			Label14.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label14.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label14.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label14.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label14 = Label14;
 			_label14.Location = new System.Drawing.Point(362, 72);
 			Label _MathObj73 = Label14;
@@ -570,9 +570,9 @@ namespace hyoujikamoku
 			Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Label15
 			//
-			Label15.BackColor = System.Drawing.Color.FromArgb(Conversions.ToInteger("192"), Conversions.ToInteger("255"), Conversions.ToInteger("255"));
+			Label15.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label15.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			Label15.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			Label _label15 = Label15;
 			_label15.Location = new System.Drawing.Point(362, 96);
 			Label _MathObj75 = Label15;
@@ -587,7 +587,7 @@ namespace hyoujikamoku
 			//
 			hyourabel.BackColor = System.Drawing.Color.Red;
 			hyourabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			hyourabel.Font = new System.Drawing.Font("ＭＳ 明朝", 11.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte("128"));
+			hyourabel.Font = new System.Drawing.Font("ＭＳ 明朝", 11.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			hyourabel.ForeColor = System.Drawing.Color.White;
 			Label _hyourabel = hyourabel;
 			_hyourabel.Location = new System.Drawing.Point(180, 26);

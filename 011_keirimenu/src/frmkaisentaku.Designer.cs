@@ -48,7 +48,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button1
         // 
         Button1.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button1.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button1.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button1.Location = new System.Drawing.Point(3, 3);
         Button1.Name = "Button1";
         Button1.Size = new System.Drawing.Size(429, 47);
@@ -73,7 +73,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button2
         // 
         Button2.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button2.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button2.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button2.Location = new System.Drawing.Point(3, 56);
         Button2.Name = "Button2";
         Button2.Size = new System.Drawing.Size(429, 47);
@@ -84,7 +84,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button3
         // 
         Button3.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button3.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button3.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button3.Location = new System.Drawing.Point(3, 109);
         Button3.Name = "Button3";
         Button3.Size = new System.Drawing.Size(429, 47);
@@ -95,7 +95,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button4
         // 
         Button4.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button4.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button4.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button4.Location = new System.Drawing.Point(3, 162);
         Button4.Name = "Button4";
         Button4.Size = new System.Drawing.Size(429, 47);
@@ -106,7 +106,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button5
         // 
         Button5.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button5.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button5.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button5.Location = new System.Drawing.Point(3, 215);
         Button5.Name = "Button5";
         Button5.Size = new System.Drawing.Size(429, 47);
@@ -117,7 +117,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button7
         // 
         Button7.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
-        Button7.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button7.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button7.Location = new System.Drawing.Point(3, 268);
         Button7.Name = "Button7";
         Button7.Size = new System.Drawing.Size(429, 47);
@@ -128,7 +128,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // Button6
         // 
         Button6.BackColor = System.Drawing.Color.FromArgb(192, 255, 192);
-        Button6.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Button6.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Button6.Location = new System.Drawing.Point(482, 119);
         Button6.Name = "Button6";
         Button6.Size = new System.Drawing.Size(189, 47);
@@ -140,7 +140,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // 
         Label1.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
         Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-        Label1.Font = new System.Drawing.Font("ＭＳ 明朝", 12f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Label1.Font = new System.Drawing.Font("ＭＳ 明朝", 12f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Label1.Location = new System.Drawing.Point(93, 28);
         Label1.Name = "Label1";
         Label1.Size = new System.Drawing.Size(321, 50);
@@ -152,7 +152,7 @@ public partial class frmkaisentaku : System.Windows.Forms.Form
         // 
         Label3.BackColor = System.Drawing.Color.White;
         Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-        Label3.Font = new System.Drawing.Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(128));
+        Label3.Font = new System.Drawing.Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
         Label3.ForeColor = System.Drawing.Color.Blue;
         Label3.Location = new System.Drawing.Point(452, 39);
         Label3.Name = "Label3";

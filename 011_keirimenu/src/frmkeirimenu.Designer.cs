@@ -145,7 +145,7 @@ namespace keirimenu
             // Button1
             // 
             Button1.BackColor = Color.FromArgb(255, 255, 192);
-            Button1.Font = new Font("HGP創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button1.Font = new Font("HGP創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button1.Location = new Point(3, 3);
             Button1.Name = "Button1";
             Button1.Size = new Size(200, 38);
@@ -156,7 +156,7 @@ namespace keirimenu
             // Button2
             // 
             Button2.BackColor = Color.FromArgb(255, 255, 192);
-            Button2.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button2.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button2.Location = new Point(209, 3);
             Button2.Name = "Button2";
             Button2.Size = new Size(200, 38);
@@ -167,7 +167,7 @@ namespace keirimenu
             // Button3
             // 
             Button3.BackColor = Color.FromArgb(255, 255, 192);
-            Button3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button3.Location = new Point(415, 3);
             Button3.Name = "Button3";
             Button3.Size = new Size(200, 38);
@@ -178,7 +178,7 @@ namespace keirimenu
             // Button4
             // 
             Button4.BackColor = Color.FromArgb(255, 255, 192);
-            Button4.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button4.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button4.Location = new Point(3, 47);
             Button4.Name = "Button4";
             Button4.Size = new Size(200, 38);
@@ -189,7 +189,7 @@ namespace keirimenu
             // Button5
             // 
             Button5.BackColor = Color.FromArgb(255, 255, 192);
-            Button5.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button5.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button5.Location = new Point(209, 47);
             Button5.Name = "Button5";
             Button5.Size = new Size(200, 38);
@@ -200,7 +200,7 @@ namespace keirimenu
             // Button6
             // 
             Button6.BackColor = Color.FromArgb(255, 255, 192);
-            Button6.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button6.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button6.Location = new Point(415, 47);
             Button6.Name = "Button6";
             Button6.Size = new Size(200, 38);
@@ -211,7 +211,7 @@ namespace keirimenu
             // Button7
             // 
             Button7.BackColor = Color.FromArgb(255, 255, 192);
-            Button7.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button7.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button7.Location = new Point(3, 91);
             Button7.Name = "Button7";
             Button7.Size = new Size(200, 38);
@@ -222,7 +222,7 @@ namespace keirimenu
             // Button8
             // 
             Button8.BackColor = Color.FromArgb(255, 255, 192);
-            Button8.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button8.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button8.Location = new Point(209, 91);
             Button8.Name = "Button8";
             Button8.Size = new Size(200, 38);
@@ -233,7 +233,7 @@ namespace keirimenu
             // Button9
             // 
             Button9.BackColor = Color.FromArgb(255, 255, 192);
-            Button9.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button9.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button9.Location = new Point(415, 91);
             Button9.Name = "Button9";
             Button9.Size = new Size(200, 38);
@@ -244,7 +244,7 @@ namespace keirimenu
             // Button10
             // 
             Button10.BackColor = Color.FromArgb(255, 255, 192);
-            Button10.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button10.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button10.Location = new Point(3, 135);
             Button10.Name = "Button10";
             Button10.Size = new Size(200, 38);
@@ -255,7 +255,7 @@ namespace keirimenu
             // Button11
             // 
             Button11.BackColor = Color.FromArgb(255, 255, 192);
-            Button11.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button11.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button11.Location = new Point(209, 135);
             Button11.Name = "Button11";
             Button11.Size = new Size(200, 38);
@@ -266,7 +266,7 @@ namespace keirimenu
             // Button12
             // 
             Button12.BackColor = Color.FromArgb(255, 255, 192);
-            Button12.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button12.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button12.Location = new Point(415, 135);
             Button12.Name = "Button12";
             Button12.Size = new Size(200, 38);
@@ -277,7 +277,7 @@ namespace keirimenu
             // Button13
             // 
             Button13.BackColor = Color.FromArgb(255, 255, 192);
-            Button13.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button13.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button13.Location = new Point(3, 179);
             Button13.Name = "Button13";
             Button13.Size = new Size(200, 38);
@@ -288,7 +288,7 @@ namespace keirimenu
             // Button14
             // 
             Button14.BackColor = Color.FromArgb(255, 255, 192);
-            Button14.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button14.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button14.Location = new Point(209, 179);
             Button14.Name = "Button14";
             Button14.Size = new Size(200, 38);
@@ -299,7 +299,7 @@ namespace keirimenu
             // Button15
             // 
             Button15.BackColor = Color.FromArgb(255, 255, 192);
-            Button15.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button15.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button15.Location = new Point(415, 179);
             Button15.Name = "Button15";
             Button15.Size = new Size(200, 38);
@@ -310,7 +310,7 @@ namespace keirimenu
             // Button16
             // 
             Button16.BackColor = Color.FromArgb(255, 255, 192);
-            Button16.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button16.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button16.Location = new Point(3, 223);
             Button16.Name = "Button16";
             Button16.Size = new Size(200, 38);
@@ -321,7 +321,7 @@ namespace keirimenu
             // Button17
             // 
             Button17.BackColor = Color.FromArgb(255, 255, 192);
-            Button17.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button17.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button17.Location = new Point(209, 223);
             Button17.Name = "Button17";
             Button17.Size = new Size(200, 38);
@@ -332,7 +332,7 @@ namespace keirimenu
             // Button18
             // 
             Button18.BackColor = Color.FromArgb(255, 255, 192);
-            Button18.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button18.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Button18.Location = new Point(415, 223);
             Button18.Name = "Button18";
             Button18.Size = new Size(200, 38);
@@ -353,7 +353,7 @@ namespace keirimenu
             // Label3
             // 
             Label3.BackColor = Color.FromArgb(128, 255, 128);
-            Label3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Label3.ForeColor = Color.Blue;
             Label3.Location = new Point(27, 14);
             Label3.Name = "Label3";
@@ -365,7 +365,7 @@ namespace keirimenu
             // Label1
             // 
             Label1.BackColor = Color.FromArgb(128, 255, 128);
-            Label1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 14.25f, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 14.25f, FontStyle.Bold, GraphicsUnit.Point, 128);
             Label1.Location = new Point(138, 8);
             Label1.Name = "Label1";
             Label1.Size = new Size(136, 34);
@@ -387,7 +387,7 @@ namespace keirimenu
             // 
             Label2.BackColor = Color.White;
             Label2.BorderStyle = BorderStyle.FixedSingle;
-            Label2.Font = new Font("ＭＳ 明朝", 9f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label2.Font = new Font("ＭＳ 明朝", 9f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Label2.Location = new Point(261, 349);
             Label2.Name = "Label2";
             Label2.Size = new Size(387, 27);

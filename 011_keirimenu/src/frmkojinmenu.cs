@@ -120,7 +120,7 @@ namespace keirimenu
             //Button1
             //
             Button1.BackColor = Color.FromArgb(255, 255, 192);
-            Button1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button1.Location = new Point(3, 3);
             Button1.Name = "Button1";
             Button1.Size = new Size(200, 38);
@@ -131,7 +131,7 @@ namespace keirimenu
             //Button2
             //
             Button2.BackColor = Color.FromArgb(255, 255, 192);
-            Button2.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button2.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button2.Location = new Point(209, 3);
             Button2.Name = "Button2";
             Button2.Size = new Size(200, 38);
@@ -142,7 +142,7 @@ namespace keirimenu
             //Button3
             //
             Button3.BackColor = Color.FromArgb(255, 255, 192);
-            Button3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button3.Location = new Point(415, 3);
             Button3.Name = "Button3";
             Button3.Size = new Size(200, 38);
@@ -153,7 +153,7 @@ namespace keirimenu
             //Button4
             //
             Button4.BackColor = Color.FromArgb(255, 255, 192);
-            Button4.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button4.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button4.Location = new Point(3, 47);
             Button4.Name = "Button4";
             Button4.Size = new Size(200, 38);
@@ -164,7 +164,7 @@ namespace keirimenu
             //Button5
             //
             Button5.BackColor = Color.FromArgb(255, 255, 192);
-            Button5.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button5.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button5.Location = new Point(209, 47);
             Button5.Name = "Button5";
             Button5.Size = new Size(200, 38);
@@ -175,7 +175,7 @@ namespace keirimenu
             //Button6
             //
             Button6.BackColor = Color.FromArgb(255, 255, 192);
-            Button6.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button6.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button6.Location = new Point(415, 47);
             Button6.Name = "Button6";
             Button6.Size = new Size(200, 38);
@@ -186,7 +186,7 @@ namespace keirimenu
             //Button7
             //
             Button7.BackColor = Color.FromArgb(255, 255, 192);
-            Button7.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button7.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button7.Location = new Point(3, 91);
             Button7.Name = "Button7";
             Button7.Size = new Size(200, 38);
@@ -197,7 +197,7 @@ namespace keirimenu
             //Button8
             //
             Button8.BackColor = Color.FromArgb(255, 255, 192);
-            Button8.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button8.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button8.Location = new Point(209, 91);
             Button8.Name = "Button8";
             Button8.Size = new Size(200, 38);
@@ -208,7 +208,7 @@ namespace keirimenu
             //Button9
             //
             Button9.BackColor = Color.FromArgb(255, 255, 192);
-            Button9.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button9.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button9.Location = new Point(415, 91);
             Button9.Name = "Button9";
             Button9.Size = new Size(200, 38);
@@ -219,7 +219,7 @@ namespace keirimenu
             //Button10
             //
             Button10.BackColor = Color.FromArgb(255, 255, 192);
-            Button10.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button10.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button10.Location = new Point(3, 135);
             Button10.Name = "Button10";
             Button10.Size = new Size(200, 38);
@@ -230,7 +230,7 @@ namespace keirimenu
             //Button11
             //
             Button11.BackColor = Color.FromArgb(255, 255, 192);
-            Button11.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button11.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button11.Location = new Point(209, 135);
             Button11.Name = "Button11";
             Button11.Size = new Size(200, 38);
@@ -241,7 +241,7 @@ namespace keirimenu
             //Button12
             //
             Button12.BackColor = Color.FromArgb(255, 255, 192);
-            Button12.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button12.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button12.Location = new Point(415, 135);
             Button12.Name = "Button12";
             Button12.Size = new Size(200, 38);
@@ -252,7 +252,7 @@ namespace keirimenu
             //Button13
             //
             Button13.BackColor = Color.FromArgb(255, 255, 192);
-            Button13.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button13.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button13.Location = new Point(3, 179);
             Button13.Name = "Button13";
             Button13.Size = new Size(200, 38);
@@ -263,7 +263,7 @@ namespace keirimenu
             //Button14
             //
             Button14.BackColor = Color.FromArgb(255, 255, 192);
-            Button14.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button14.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button14.Location = new Point(209, 179);
             Button14.Name = "Button14";
             Button14.Size = new Size(200, 38);
@@ -274,7 +274,7 @@ namespace keirimenu
             //Button15
             //
             Button15.BackColor = Color.FromArgb(255, 255, 192);
-            Button15.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button15.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button15.Location = new Point(415, 179);
             Button15.Name = "Button15";
             Button15.Size = new Size(200, 38);
@@ -285,7 +285,7 @@ namespace keirimenu
             //Button16
             //
             Button16.BackColor = Color.FromArgb(255, 255, 192);
-            Button16.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button16.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button16.Location = new Point(3, 223);
             Button16.Name = "Button16";
             Button16.Size = new Size(200, 38);
@@ -296,7 +296,7 @@ namespace keirimenu
             //Button17
             //
             Button17.BackColor = Color.FromArgb(255, 255, 192);
-            Button17.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button17.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button17.Location = new Point(209, 223);
             Button17.Name = "Button17";
             Button17.Size = new Size(200, 38);
@@ -307,7 +307,7 @@ namespace keirimenu
             //Button18
             //
             Button18.BackColor = Color.FromArgb(255, 255, 192);
-            Button18.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Button18.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 9.75f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Button18.Location = new Point(415, 223);
             Button18.Name = "Button18";
             Button18.Size = new Size(200, 38);
@@ -318,7 +318,7 @@ namespace keirimenu
             //Label1
             //
             Label1.BackColor = Color.FromArgb(128, 255, 128);
-            Label1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 14.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label1.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 14.25f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Label1.Location = new Point(138, 8);
             Label1.Name = "Label1";
             Label1.Size = new Size(181, 34);
@@ -329,7 +329,7 @@ namespace keirimenu
             //Label3
             //
             Label3.BackColor = Color.FromArgb(128, 255, 128);
-            Label3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label3.Font = new Font("HG創英角ﾎﾟｯﾌﾟ体", 12f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Label3.ForeColor = Color.Blue;
             Label3.Location = new Point(27, 14);
             Label3.Name = "Label3";
@@ -362,7 +362,7 @@ namespace keirimenu
             //
             Label2.BackColor = Color.White;
             Label2.BorderStyle = BorderStyle.FixedSingle;
-            Label2.Font = new Font("ＭＳ 明朝", 9f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(128));
+            Label2.Font = new Font("ＭＳ 明朝", 9f, FontStyle.Regular, GraphicsUnit.Point, 128);
             Label2.Location = new Point(163, 341);
             Label2.Name = "Label2";
             Label2.Size = new Size(387, 27);
