@@ -64,8 +64,8 @@ Public Class frmzanhyouji
                 kasikei = 0
             End If
             hi = siwake.hi
-            ' The same sides as Snyusen.3.vb: an amount counts when the account code is on that
-            ' side.
+            ' The same sides as Snyusen.JournalEntries.vb: an amount counts when the account code is
+            ' on that side.
             If siwake.karicode = suikamoku.kamokucode Then
                 karikei = karikei + siwake.karikingaku
                 karigoukei = karigoukei + siwake.karikingaku
