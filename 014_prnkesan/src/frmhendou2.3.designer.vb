@@ -1,4 +1,0 @@
-Partial Class frmhendou2
-    Inherits System.Windows.Forms.Form
-
-End Class
