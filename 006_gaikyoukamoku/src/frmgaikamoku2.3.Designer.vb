@@ -1,4 +1,0 @@
-Partial Class frmgaikamoku2
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmgaikamoku4
-    Inherits System.Windows.Forms.Form
-
-End Class
