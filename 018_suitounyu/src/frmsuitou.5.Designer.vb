@@ -1,4 +1,0 @@
-Partial Class frmsuitou
-    Inherits System.Windows.Forms.Form
-
-End Class
