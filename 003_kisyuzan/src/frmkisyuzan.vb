@@ -297,8 +297,8 @@ Public Class frmkisyuzan
     End Sub
    
     Private Sub frmkisyuzan_Load1(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim pr As String = Process.GetCurrentProcess().ProcessName
-        Dim ps() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessesByName(pr)
+        Dim processName As String = Process.GetCurrentProcess().ProcessName
+        Dim ps() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessesByName(processName)
         ' GetProcessesByName includes this process, so an upper bound above 0 means another copy
         ' with the same name is already running, and this copy ends.
         If UBound(ps) > 0 Then

@@ -381,12 +381,12 @@ Public Class frmzenkizan
     End Sub
 
     Private Sub frmzenkizan_Load1(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim Instance As String = Process.GetCurrentProcess.ProcessName
-        Dim obj() As Process = Process.GetProcessesByName(Instance)
+        Dim processName As String = Process.GetCurrentProcess.ProcessName
+        Dim processes() As Process = Process.GetProcessesByName(processName)
 
         ' GetProcessesByName includes this process, so an upper bound above 0 means another copy
         ' is already running, and End stops this one.
-        If UBound(obj) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End

@@ -374,16 +374,16 @@ Partial Public Class frmgaikyoutukibetu
 
 
     Private Sub frmgaikyoutukibetu_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim d As String
+        Dim processName As String
 
         'ClientSize.Heightでもとのフォームの大きさを取得
-        d = Diagnostics.Process.GetCurrentProcess.ProcessName
-        Dim p As System.Diagnostics.Process() = _
-        System.Diagnostics.Process.GetProcessesByName(d)
+        processName = Diagnostics.Process.GetCurrentProcess.ProcessName
+        Dim processes As System.Diagnostics.Process() = _
+        System.Diagnostics.Process.GetProcessesByName(processName)
         ' GetProcessesByName also returns this process, so an upper bound above 0 means at least
         ' one other copy of the program is running. This copy then closes itself and End stops it
         ' before any setup below runs.
-        If UBound(p) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End

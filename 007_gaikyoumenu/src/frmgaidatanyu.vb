@@ -100,11 +100,11 @@ Public Class frmgaidatanyu
 
     Private Sub frmgaidatanyu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '	２重起動の禁止
-        Dim myProcess As String = System.Diagnostics.Process.GetCurrentProcess.ProcessName
-        Dim myProcessCount As Process() = System.Diagnostics.Process.GetProcessesByName(myProcess)
+        Dim myProcessName As String = System.Diagnostics.Process.GetCurrentProcess.ProcessName
+        Dim myProcesses As Process() = System.Diagnostics.Process.GetProcessesByName(myProcessName)
         ' GetProcessesByName includes this process, so UBound is 0 when it runs alone. Anything
         ' above 0 means another copy is running, and End stops the whole application.
-        If UBound(myProcessCount) > 0 Then
+        If UBound(myProcesses) > 0 Then
             Me.Close()
             Me.Dispose()
             End

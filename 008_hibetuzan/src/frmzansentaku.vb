@@ -285,18 +285,18 @@ Public Class frmzansentaku
     End Sub
 
     Private Sub frmzansentaku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pname As String
-        Dim m As Process()
+        Dim processName As String
+        Dim processes As Process()
         Dim w_kaishibi As String
         Dim w_kimatubi As String
         Dim sizea As Size
 
 
-        pname = System.Diagnostics.Process.GetCurrentProcess.ProcessName
-        m = Process.GetProcessesByName(pname)
+        processName = System.Diagnostics.Process.GetCurrentProcess.ProcessName
+        processes = Process.GetProcessesByName(processName)
         ' GetProcessesByName also returns this process, so an upper bound above zero means another
         ' copy with the same process name is already running, and this one ends.
-        If UBound(m) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End

@@ -249,14 +249,14 @@ Public Class frmkeirifd
 
 
     Private Sub frmkeirifd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim s1 As String
-        Dim p1 As Process()
+        Dim processName As String
+        Dim processes As Process()
         kata = Val(Command())
-        s1 = Process.GetCurrentProcess.ProcessName
-        p1 = Process.GetProcessesByName(s1)
+        processName = Process.GetCurrentProcess.ProcessName
+        processes = Process.GetProcessesByName(processName)
         ' The list includes this process, so more than one entry means another copy is already
         ' running. In that case this one quits.
-        If UBound(p1) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End

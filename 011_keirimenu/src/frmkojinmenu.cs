@@ -1021,17 +1021,17 @@ namespace keirimenu
 
         private void frmkojinmenu_Load(object sender, EventArgs e)
         {
-            Process[] dir;
+            Process[] processes;
             // The check matches by process name only. Two copies of the program with the same
             // executable name count as the same program even if they are started from different
             // folders.
             string NowExecName = Process.GetCurrentProcess().ProcessName;
-            dir = Process.GetProcessesByName(NowExecName);
+            processes = Process.GetProcessesByName(NowExecName);
             // Information.UBound returns the highest index, not the count, so a value above zero
             // means at least two processes share this name. For example, two running copies give
             // an array of length 2 and UBound 1. The new copy then closes itself and returns
             // before any setup below runs, so only one menu stays open.
-            if (Information.UBound(dir, 1) > 0)
+            if (Information.UBound(processes, 1) > 0)
             {
                 // Close comes first so the form is shut down. Dispose then frees its controls, and
                 // the return keeps the sizing and data calls below from running on a form that is

@@ -310,11 +310,11 @@ Partial Public Class frmnensiwa
 
     Private Sub frmnensiwa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ProcessName As String = System.Diagnostics.Process.GetCurrentProcess.ProcessName
-        Dim isprs() As System.Diagnostics.Process
-        isprs = System.Diagnostics.Process.GetProcessesByName(ProcessName)
+        Dim processes() As System.Diagnostics.Process
+        processes = System.Diagnostics.Process.GetProcessesByName(ProcessName)
         ' GetProcessesByName includes this process, so an upper bound above 0 means another copy
         ' is already running, and this one ends.
-        If UBound(isprs) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End

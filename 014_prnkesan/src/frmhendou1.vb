@@ -129,12 +129,12 @@ Public Class frmhendou1
     Private Sub frmhendou1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim p As String = Process.GetCurrentProcess().ProcessName
-        Dim objPS() As Process = Process.GetProcessesByName(p)
+        Dim processName As String = Process.GetCurrentProcess().ProcessName
+        Dim processes() As Process = Process.GetProcessesByName(processName)
         ' UBound counts from zero, so a result above zero means at least two processes with this
         ' name, this one included. In that case this one closes and End stops the whole
         ' application.
-        If UBound(objPS) > 0 Then
+        If UBound(processes) > 0 Then
 
             Me.Close()
             Me.Dispose()

@@ -121,14 +121,14 @@ Partial Public Class frmhendou2
     Private Sub frmhendou2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ssize As Size
         Dim gsize As Size
-        Dim myProcess4() As Process
-        Dim selfname4 As String = System.Diagnostics.Process.GetCurrentProcess.ProcessName
+        Dim processes() As Process
+        Dim processName As String = System.Diagnostics.Process.GetCurrentProcess.ProcessName
 
-        myProcess4 = System.Diagnostics.Process.GetProcessesByName(selfname4)
+        processes = System.Diagnostics.Process.GetProcessesByName(processName)
 
         ' The process list includes this one, so an upper bound above 0 means a second copy of
         ' this program is already running.
-        If UBound(myProcess4) > 0 Then
+        If UBound(processes) > 0 Then
             ' End stops the whole application, not just this form, so no later Load step runs.
             Me.Close() : Me.Dispose() : End
         End If

@@ -317,11 +317,11 @@ Partial Public Class frmsuitou
     Private Sub frmsuitou_Load1(sender As Object, e As EventArgs) Handles MyBase.Load
         ' GetProcessesByName includes this process, so UBound > 0 means another copy is already
         ' running. The new copy then ends before any data is read.
-        Dim dddd As String = Process.GetCurrentProcess.ProcessName
-        Dim kakunin() As Process
-        kakunin = Process.GetProcessesByName(dddd)
+        Dim processName As String = Process.GetCurrentProcess.ProcessName
+        Dim processes() As Process
+        processes = Process.GetProcessesByName(processName)
         '複数起動チェック
-        If UBound(kakunin) > 0 Then
+        If UBound(processes) > 0 Then
             Me.Close()
             Me.Dispose()
             End
