@@ -119,13 +119,11 @@ namespace hyoujikamoku
 
 			// The size is read before maximizing so that kakudai can scale from the designed size
 			// to the maximized size.
-			var c = ClientSize;
-			DataTeigi.maeheight = c.Height;
-			DataTeigi.maewidth = c.Width;
+			DataTeigi.maeheight = ClientSize.Height;
+			DataTeigi.maewidth = ClientSize.Width;
 			WindowState = System.Windows.Forms.FormWindowState.Maximized;
-			var d = ClientSize;
-			DataTeigi.goheight = d.Height;
-			DataTeigi.gowidth = d.Width;
+			DataTeigi.goheight = ClientSize.Height;
+			DataTeigi.gowidth = ClientSize.Width;
 			Height = DataTeigi.goheight;
 			Width = DataTeigi.gowidth;
 			DataTeigi.kakudai(this, DataTeigi.maewidth, DataTeigi.maeheight, DataTeigi.gowidth, DataTeigi.goheight, 0f);

@@ -29,17 +29,15 @@ namespace keirimenu
             }
 
             // 現在画面の幅と高さを記憶する（変数：maewidth、maeheight）
-            Size size = ClientSize;
             // The size before maximizing and the size after it are both kept, so that kakudai can
             // scale the fonts by the ratio between them.
-            DataTeigi.maeheight = size.Height;
-            DataTeigi.maewidth = size.Width;
+            DataTeigi.maeheight = ClientSize.Height;
+            DataTeigi.maewidth = ClientSize.Width;
             // このフォームを最大にする
             WindowState = FormWindowState.Maximized;
             // 後画面の幅と高さを記憶する　（変数：gowidth、goheight）
-            Size argsize = ClientSize;
-            DataTeigi.goheight = argsize.Height;
-            DataTeigi.gowidth = argsize.Width;
+            DataTeigi.goheight = ClientSize.Height;
+            DataTeigi.gowidth = ClientSize.Width;
             // 現在画面を後画面と同じにしておく（お化け防止用）
             Height = DataTeigi.goheight;
             Width = DataTeigi.gowidth;

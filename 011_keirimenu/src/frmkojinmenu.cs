@@ -1041,24 +1041,18 @@ namespace keirimenu
                 return;
             }
 
-            {
-                // This captures the client size from the designer layout (734 x 410) before
-                // maximizing. It is the "before" size passed to DataTeigi.kakudai below.
-                var withBlock = ClientSize;
-                DataTeigi.maeheight = withBlock.Height;
-                DataTeigi.maewidth = withBlock.Width;
-            }
+            // This captures the client size from the designer layout (734 x 410) before
+            // maximizing. It is the "before" size passed to DataTeigi.kakudai below.
+            DataTeigi.maeheight = ClientSize.Height;
+            DataTeigi.maewidth = ClientSize.Width;
 
             // Maximizing must happen between the two size captures. Otherwise the "before" and
             // "after" sizes would be equal and the call to DataTeigi.kakudai would get no change.
             WindowState = FormWindowState.Maximized;
 
-            {
-                // This reads the client size again after maximizing, to get the "after" size.
-                var withBlock = ClientSize;
-                DataTeigi.goheight = withBlock.Height;
-                DataTeigi.gowidth = withBlock.Width;
-            }
+            // This reads the client size again after maximizing, to get the "after" size.
+            DataTeigi.goheight = ClientSize.Height;
+            DataTeigi.gowidth = ClientSize.Width;
 
             // Height and Width set the outer form size here, while the stored values are client
             // sizes, so these lines mix the two measures.
