@@ -82,61 +82,46 @@ namespace hyoujikamoku
 
 			//Button1
 			//
-			Button _button = Button1;
-			_button.Location = new System.Drawing.Point(0, 0);
-			Button _MathObj1 = Button1;
-			_MathObj1.Margin = new System.Windows.Forms.Padding(0);
+			Button1.Location = new System.Drawing.Point(0, 0);
+			Button1.Margin = new System.Windows.Forms.Padding(0);
 			Button1.Name = "Button1";
-			Button _MathObj2 = Button1;
-			_MathObj2.Size = new System.Drawing.Size(36, 24);
+			Button1.Size = new System.Drawing.Size(36, 24);
 			Button1.TabIndex = 0;
 			Button1.Text = "○";
 			Button1.UseVisualStyleBackColor = true;
 			//Button2
 			//
-			Button _button1 = Button2;
-			_button1.Location = new System.Drawing.Point(0, 24);
-			Button _MathObj4 = Button2;
-			_MathObj4.Margin = new System.Windows.Forms.Padding(0);
+			Button2.Location = new System.Drawing.Point(0, 24);
+			Button2.Margin = new System.Windows.Forms.Padding(0);
 			Button2.Name = "Button2";
-			Button _MathObj5 = Button2;
-			_MathObj5.Size = new System.Drawing.Size(36, 24);
+			Button2.Size = new System.Drawing.Size(36, 24);
 			Button2.TabIndex = 1;
 			Button2.Text = "○";
 			Button2.UseVisualStyleBackColor = true;
 			//Button3
 			//
-			Button _button2 = Button3;
-			_button2.Location = new System.Drawing.Point(0, 48);
-			Button _MathObj7 = Button3;
-			_MathObj7.Margin = new System.Windows.Forms.Padding(0);
+			Button3.Location = new System.Drawing.Point(0, 48);
+			Button3.Margin = new System.Windows.Forms.Padding(0);
 			Button3.Name = "Button3";
-			Button _MathObj8 = Button3;
-			_MathObj8.Size = new System.Drawing.Size(36, 24);
+			Button3.Size = new System.Drawing.Size(36, 24);
 			Button3.TabIndex = 2;
 			Button3.Text = "○";
 			Button3.UseVisualStyleBackColor = true;
 			//Button4
 			//
-			Button _button3 = Button4;
-			_button3.Location = new System.Drawing.Point(0, 72);
-			Button _MathObj10 = Button4;
-			_MathObj10.Margin = new System.Windows.Forms.Padding(0);
+			Button4.Location = new System.Drawing.Point(0, 72);
+			Button4.Margin = new System.Windows.Forms.Padding(0);
 			Button4.Name = "Button4";
-			Button _MathObj11 = Button4;
-			_MathObj11.Size = new System.Drawing.Size(36, 24);
+			Button4.Size = new System.Drawing.Size(36, 24);
 			Button4.TabIndex = 3;
 			Button4.Text = "○";
 			Button4.UseVisualStyleBackColor = true;
 			//Button5
 			//
-			Button _button4 = Button5;
-			_button4.Location = new System.Drawing.Point(0, 96);
-			Button _MathObj13 = Button5;
-			_MathObj13.Margin = new System.Windows.Forms.Padding(0);
+			Button5.Location = new System.Drawing.Point(0, 96);
+			Button5.Margin = new System.Windows.Forms.Padding(0);
 			Button5.Name = "Button5";
-			Button _MathObj14 = Button5;
-			_MathObj14.Size = new System.Drawing.Size(36, 24);
+			Button5.Size = new System.Drawing.Size(36, 24);
 			Button5.TabIndex = 4;
 			Button5.Text = "○";
 			Button5.UseVisualStyleBackColor = true;
@@ -148,42 +133,34 @@ namespace hyoujikamoku
 			Panel1.Controls.Add(btnkakunin1);
 			Panel1.Controls.Add(helphyouji);
 			Panel1.Controls.Add(FlowLayoutPanel1);
-			Panel _panel = Panel1;
-			_panel.Location = new System.Drawing.Point(60, 84);
+			Panel1.Location = new System.Drawing.Point(60, 84);
 			Panel1.Name = "Panel1";
-			Panel _MathObj16 = Panel1;
-			_MathObj16.Size = new System.Drawing.Size(616, 251);
+			Panel1.Size = new System.Drawing.Size(616, 251);
 			Panel1.TabIndex = 3;
 			//btnkakunin3
 			//
 			btnkakunin3.BackColor = System.Drawing.Color.FromArgb(128, 255, 128);
-			Button _btnkakunin = btnkakunin3;
-			_btnkakunin.Location = new System.Drawing.Point(372, 183);
+			btnkakunin3.Location = new System.Drawing.Point(372, 183);
 			btnkakunin3.Name = "btnkakunin3";
-			Button _MathObj17 = btnkakunin3;
-			_MathObj17.Size = new System.Drawing.Size(97, 28);
+			btnkakunin3.Size = new System.Drawing.Size(97, 28);
 			btnkakunin3.TabIndex = 5;
 			btnkakunin3.Text = "終了";
 			btnkakunin3.UseVisualStyleBackColor = false;
 			//btnkakunin2
 			//
 			btnkakunin2.BackColor = System.Drawing.Color.FromArgb(255, 255, 128);
-			Button _btnkakunin1 = btnkakunin2;
-			_btnkakunin1.Location = new System.Drawing.Point(222, 183);
+			btnkakunin2.Location = new System.Drawing.Point(222, 183);
 			btnkakunin2.Name = "btnkakunin2";
-			Button _MathObj18 = btnkakunin2;
-			_MathObj18.Size = new System.Drawing.Size(97, 28);
+			btnkakunin2.Size = new System.Drawing.Size(97, 28);
 			btnkakunin2.TabIndex = 4;
 			btnkakunin2.Text = "次・画面表示";
 			btnkakunin2.UseVisualStyleBackColor = false;
 			//btnkakunin1
 			//
 			btnkakunin1.BackColor = System.Drawing.Color.FromArgb(255, 255, 128);
-			Button _btnkakunin2 = btnkakunin1;
-			_btnkakunin2.Location = new System.Drawing.Point(63, 183);
+			btnkakunin1.Location = new System.Drawing.Point(63, 183);
 			btnkakunin1.Name = "btnkakunin1";
-			Button _MathObj19 = btnkakunin1;
-			_MathObj19.Size = new System.Drawing.Size(97, 28);
+			btnkakunin1.Size = new System.Drawing.Size(97, 28);
 			btnkakunin1.TabIndex = 3;
 			btnkakunin1.Text = "前・画面表示";
 			btnkakunin1.UseVisualStyleBackColor = false;
@@ -191,11 +168,9 @@ namespace hyoujikamoku
 			//
 			helphyouji.BackColor = System.Drawing.Color.FromArgb(255, 255, 192);
 			helphyouji.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			Label _helphyouji = helphyouji;
-			_helphyouji.Location = new System.Drawing.Point(45, 148);
+			helphyouji.Location = new System.Drawing.Point(45, 148);
 			helphyouji.Name = "helphyouji";
-			Label _MathObj20 = helphyouji;
-			_MathObj20.Size = new System.Drawing.Size(327, 23);
+			helphyouji.Size = new System.Drawing.Size(327, 23);
 			helphyouji.TabIndex = 2;
 			helphyouji.Text = "クリックで選択";
 			helphyouji.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
@@ -232,24 +207,19 @@ namespace hyoujikamoku
 			FlowLayoutPanel1.Controls.Add(Label14);
 			FlowLayoutPanel1.Controls.Add(Label15);
 			FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown;
-			FlowLayoutPanel _flowLayoutPanel1 = FlowLayoutPanel1;
-			_flowLayoutPanel1.Location = new System.Drawing.Point(46, 18);
+			FlowLayoutPanel1.Location = new System.Drawing.Point(46, 18);
 			FlowLayoutPanel1.Name = "FlowLayoutPanel1";
-			Panel _MathObj22 = FlowLayoutPanel1;
-			_MathObj22.Size = new System.Drawing.Size(500, 127);
+			FlowLayoutPanel1.Size = new System.Drawing.Size(500, 127);
 			FlowLayoutPanel1.TabIndex = 0;
 			//Label1
 			//
 			Label1.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label1.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label1 = Label1;
-			_label1.Location = new System.Drawing.Point(36, 0);
-			Label _MathObj23 = Label1;
-			_MathObj23.Margin = new System.Windows.Forms.Padding(0);
+			Label1.Location = new System.Drawing.Point(36, 0);
+			Label1.Margin = new System.Windows.Forms.Padding(0);
 			Label1.Name = "Label1";
-			Label _MathObj24 = Label1;
-			_MathObj24.Size = new System.Drawing.Size(127, 24);
+			Label1.Size = new System.Drawing.Size(127, 24);
 			Label1.TabIndex = 2;
 			Label1.Text = "現金";
 			Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -258,13 +228,10 @@ namespace hyoujikamoku
 			Label2.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label2.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label2 = Label2;
-			_label2.Location = new System.Drawing.Point(36, 24);
-			Label _MathObj25 = Label2;
-			_MathObj25.Margin = new System.Windows.Forms.Padding(0);
+			Label2.Location = new System.Drawing.Point(36, 24);
+			Label2.Margin = new System.Windows.Forms.Padding(0);
 			Label2.Name = "Label2";
-			Label _MathObj26 = Label2;
-			_MathObj26.Size = new System.Drawing.Size(127, 24);
+			Label2.Size = new System.Drawing.Size(127, 24);
 			Label2.TabIndex = 5;
 			Label2.Text = "現金";
 			Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -273,13 +240,10 @@ namespace hyoujikamoku
 			Label3.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label3.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label3 = Label3;
-			_label3.Location = new System.Drawing.Point(36, 48);
-			Label _MathObj27 = Label3;
-			_MathObj27.Margin = new System.Windows.Forms.Padding(0);
+			Label3.Location = new System.Drawing.Point(36, 48);
+			Label3.Margin = new System.Windows.Forms.Padding(0);
 			Label3.Name = "Label3";
-			Label _MathObj28 = Label3;
-			_MathObj28.Size = new System.Drawing.Size(127, 24);
+			Label3.Size = new System.Drawing.Size(127, 24);
 			Label3.TabIndex = 6;
 			Label3.Text = "現金";
 			Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -288,13 +252,10 @@ namespace hyoujikamoku
 			Label4.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label4.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label4 = Label4;
-			_label4.Location = new System.Drawing.Point(36, 72);
-			Label _MathObj29 = Label4;
-			_MathObj29.Margin = new System.Windows.Forms.Padding(0);
+			Label4.Location = new System.Drawing.Point(36, 72);
+			Label4.Margin = new System.Windows.Forms.Padding(0);
 			Label4.Name = "Label4";
-			Label _MathObj30 = Label4;
-			_MathObj30.Size = new System.Drawing.Size(127, 24);
+			Label4.Size = new System.Drawing.Size(127, 24);
 			Label4.TabIndex = 7;
 			Label4.Text = "現金";
 			Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -303,73 +264,55 @@ namespace hyoujikamoku
 			Label5.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label5.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label5 = Label5;
-			_label5.Location = new System.Drawing.Point(36, 96);
-			Label _MathObj31 = Label5;
-			_MathObj31.Margin = new System.Windows.Forms.Padding(0);
+			Label5.Location = new System.Drawing.Point(36, 96);
+			Label5.Margin = new System.Windows.Forms.Padding(0);
 			Label5.Name = "Label5";
-			Label _MathObj32 = Label5;
-			_MathObj32.Size = new System.Drawing.Size(127, 24);
+			Label5.Size = new System.Drawing.Size(127, 24);
 			Label5.TabIndex = 8;
 			Label5.Text = "現金";
 			Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Button6
 			//
-			Button _button5 = Button6;
-			_button5.Location = new System.Drawing.Point(163, 0);
-			Button _MathObj33 = Button6;
-			_MathObj33.Margin = new System.Windows.Forms.Padding(0);
+			Button6.Location = new System.Drawing.Point(163, 0);
+			Button6.Margin = new System.Windows.Forms.Padding(0);
 			Button6.Name = "Button6";
-			Button _MathObj34 = Button6;
-			_MathObj34.Size = new System.Drawing.Size(36, 24);
+			Button6.Size = new System.Drawing.Size(36, 24);
 			Button6.TabIndex = 9;
 			Button6.Text = "○";
 			Button6.UseVisualStyleBackColor = true;
 			//Button7
 			//
-			Button _button6 = Button7;
-			_button6.Location = new System.Drawing.Point(163, 24);
-			Button _MathObj36 = Button7;
-			_MathObj36.Margin = new System.Windows.Forms.Padding(0);
+			Button7.Location = new System.Drawing.Point(163, 24);
+			Button7.Margin = new System.Windows.Forms.Padding(0);
 			Button7.Name = "Button7";
-			Button _MathObj37 = Button7;
-			_MathObj37.Size = new System.Drawing.Size(36, 24);
+			Button7.Size = new System.Drawing.Size(36, 24);
 			Button7.TabIndex = 10;
 			Button7.Text = "○";
 			Button7.UseVisualStyleBackColor = true;
 			//Button8
 			//
-			Button _button7 = Button8;
-			_button7.Location = new System.Drawing.Point(163, 48);
-			Button _MathObj39 = Button8;
-			_MathObj39.Margin = new System.Windows.Forms.Padding(0);
+			Button8.Location = new System.Drawing.Point(163, 48);
+			Button8.Margin = new System.Windows.Forms.Padding(0);
 			Button8.Name = "Button8";
-			Button _MathObj40 = Button8;
-			_MathObj40.Size = new System.Drawing.Size(36, 24);
+			Button8.Size = new System.Drawing.Size(36, 24);
 			Button8.TabIndex = 11;
 			Button8.Text = "○";
 			Button8.UseVisualStyleBackColor = true;
 			//Button9
 			//
-			Button _button8 = Button9;
-			_button8.Location = new System.Drawing.Point(163, 72);
-			Button _MathObj42 = Button9;
-			_MathObj42.Margin = new System.Windows.Forms.Padding(0);
+			Button9.Location = new System.Drawing.Point(163, 72);
+			Button9.Margin = new System.Windows.Forms.Padding(0);
 			Button9.Name = "Button9";
-			Button _MathObj43 = Button9;
-			_MathObj43.Size = new System.Drawing.Size(36, 24);
+			Button9.Size = new System.Drawing.Size(36, 24);
 			Button9.TabIndex = 12;
 			Button9.Text = "○";
 			Button9.UseVisualStyleBackColor = true;
 			//Button10
 			//
-			Button _button9 = Button10;
-			_button9.Location = new System.Drawing.Point(163, 96);
-			Button _MathObj45 = Button10;
-			_MathObj45.Margin = new System.Windows.Forms.Padding(0);
+			Button10.Location = new System.Drawing.Point(163, 96);
+			Button10.Margin = new System.Windows.Forms.Padding(0);
 			Button10.Name = "Button10";
-			Button _MathObj46 = Button10;
-			_MathObj46.Size = new System.Drawing.Size(36, 24);
+			Button10.Size = new System.Drawing.Size(36, 24);
 			Button10.TabIndex = 13;
 			Button10.Text = "○";
 			Button10.UseVisualStyleBackColor = true;
@@ -378,13 +321,10 @@ namespace hyoujikamoku
 			Label6.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label6.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label6 = Label6;
-			_label6.Location = new System.Drawing.Point(199, 0);
-			Label _MathObj47 = Label6;
-			_MathObj47.Margin = new System.Windows.Forms.Padding(0);
+			Label6.Location = new System.Drawing.Point(199, 0);
+			Label6.Margin = new System.Windows.Forms.Padding(0);
 			Label6.Name = "Label6";
-			Label _MathObj48 = Label6;
-			_MathObj48.Size = new System.Drawing.Size(127, 24);
+			Label6.Size = new System.Drawing.Size(127, 24);
 			Label6.TabIndex = 14;
 			Label6.Text = "現金";
 			Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -393,13 +333,10 @@ namespace hyoujikamoku
 			Label7.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label7.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label7 = Label7;
-			_label7.Location = new System.Drawing.Point(199, 24);
-			Label _MathObj49 = Label7;
-			_MathObj49.Margin = new System.Windows.Forms.Padding(0);
+			Label7.Location = new System.Drawing.Point(199, 24);
+			Label7.Margin = new System.Windows.Forms.Padding(0);
 			Label7.Name = "Label7";
-			Label _MathObj50 = Label7;
-			_MathObj50.Size = new System.Drawing.Size(127, 24);
+			Label7.Size = new System.Drawing.Size(127, 24);
 			Label7.TabIndex = 15;
 			Label7.Text = "現金";
 			Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -408,13 +345,10 @@ namespace hyoujikamoku
 			Label8.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label8.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label8 = Label8;
-			_label8.Location = new System.Drawing.Point(199, 48);
-			Label _MathObj51 = Label8;
-			_MathObj51.Margin = new System.Windows.Forms.Padding(0);
+			Label8.Location = new System.Drawing.Point(199, 48);
+			Label8.Margin = new System.Windows.Forms.Padding(0);
 			Label8.Name = "Label8";
-			Label _MathObj52 = Label8;
-			_MathObj52.Size = new System.Drawing.Size(127, 24);
+			Label8.Size = new System.Drawing.Size(127, 24);
 			Label8.TabIndex = 16;
 			Label8.Text = "現金";
 			Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -423,13 +357,10 @@ namespace hyoujikamoku
 			Label9.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label9.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label9 = Label9;
-			_label9.Location = new System.Drawing.Point(199, 72);
-			Label _MathObj53 = Label9;
-			_MathObj53.Margin = new System.Windows.Forms.Padding(0);
+			Label9.Location = new System.Drawing.Point(199, 72);
+			Label9.Margin = new System.Windows.Forms.Padding(0);
 			Label9.Name = "Label9";
-			Label _MathObj54 = Label9;
-			_MathObj54.Size = new System.Drawing.Size(127, 24);
+			Label9.Size = new System.Drawing.Size(127, 24);
 			Label9.TabIndex = 17;
 			Label9.Text = "現金";
 			Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -438,73 +369,55 @@ namespace hyoujikamoku
 			Label10.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label10.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label10 = Label10;
-			_label10.Location = new System.Drawing.Point(199, 96);
-			Label _MathObj55 = Label10;
-			_MathObj55.Margin = new System.Windows.Forms.Padding(0);
+			Label10.Location = new System.Drawing.Point(199, 96);
+			Label10.Margin = new System.Windows.Forms.Padding(0);
 			Label10.Name = "Label10";
-			Label _MathObj56 = Label10;
-			_MathObj56.Size = new System.Drawing.Size(127, 24);
+			Label10.Size = new System.Drawing.Size(127, 24);
 			Label10.TabIndex = 18;
 			Label10.Text = "現金";
 			Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
 			//Button11
 			//
-			Button _button10 = Button11;
-			_button10.Location = new System.Drawing.Point(326, 0);
-			Button _MathObj57 = Button11;
-			_MathObj57.Margin = new System.Windows.Forms.Padding(0);
+			Button11.Location = new System.Drawing.Point(326, 0);
+			Button11.Margin = new System.Windows.Forms.Padding(0);
 			Button11.Name = "Button11";
-			Button _MathObj58 = Button11;
-			_MathObj58.Size = new System.Drawing.Size(36, 24);
+			Button11.Size = new System.Drawing.Size(36, 24);
 			Button11.TabIndex = 19;
 			Button11.Text = "○";
 			Button11.UseVisualStyleBackColor = true;
 			//Button12
 			//
-			Button _button11 = Button12;
-			_button11.Location = new System.Drawing.Point(326, 24);
-			Button _MathObj59 = Button12;
-			_MathObj59.Margin = new System.Windows.Forms.Padding(0);
+			Button12.Location = new System.Drawing.Point(326, 24);
+			Button12.Margin = new System.Windows.Forms.Padding(0);
 			Button12.Name = "Button12";
-			Button _MathObj60 = Button12;
-			_MathObj60.Size = new System.Drawing.Size(36, 24);
+			Button12.Size = new System.Drawing.Size(36, 24);
 			Button12.TabIndex = 20;
 			Button12.Text = "○";
 			Button12.UseVisualStyleBackColor = true;
 			//Button13
 			//
-			Button _button12 = Button13;
-			_button12.Location = new System.Drawing.Point(326, 48);
-			Button _MathObj61 = Button13;
-			_MathObj61.Margin = new System.Windows.Forms.Padding(0);
+			Button13.Location = new System.Drawing.Point(326, 48);
+			Button13.Margin = new System.Windows.Forms.Padding(0);
 			Button13.Name = "Button13";
-			Button _MathObj62 = Button13;
-			_MathObj62.Size = new System.Drawing.Size(36, 24);
+			Button13.Size = new System.Drawing.Size(36, 24);
 			Button13.TabIndex = 21;
 			Button13.Text = "○";
 			Button13.UseVisualStyleBackColor = true;
 			//Button14
 			//
-			Button _button13 = Button14;
-			_button13.Location = new System.Drawing.Point(326, 72);
-			Button _MathObj63 = Button14;
-			_MathObj63.Margin = new System.Windows.Forms.Padding(0);
+			Button14.Location = new System.Drawing.Point(326, 72);
+			Button14.Margin = new System.Windows.Forms.Padding(0);
 			Button14.Name = "Button14";
-			Button _MathObj64 = Button14;
-			_MathObj64.Size = new System.Drawing.Size(36, 24);
+			Button14.Size = new System.Drawing.Size(36, 24);
 			Button14.TabIndex = 22;
 			Button14.Text = "○";
 			Button14.UseVisualStyleBackColor = true;
 			//Button15
 			//
-			Button _button14 = Button15;
-			_button14.Location = new System.Drawing.Point(326, 96);
-			Button _MathObj65 = Button15;
-			_MathObj65.Margin = new System.Windows.Forms.Padding(0);
+			Button15.Location = new System.Drawing.Point(326, 96);
+			Button15.Margin = new System.Windows.Forms.Padding(0);
 			Button15.Name = "Button15";
-			Button _MathObj66 = Button15;
-			_MathObj66.Size = new System.Drawing.Size(36, 24);
+			Button15.Size = new System.Drawing.Size(36, 24);
 			Button15.TabIndex = 23;
 			Button15.Text = "○";
 			Button15.UseVisualStyleBackColor = true;
@@ -513,13 +426,10 @@ namespace hyoujikamoku
 			Label11.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label11.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label11 = Label11;
-			_label11.Location = new System.Drawing.Point(362, 0);
-			Label _MathObj67 = Label11;
-			_MathObj67.Margin = new System.Windows.Forms.Padding(0);
+			Label11.Location = new System.Drawing.Point(362, 0);
+			Label11.Margin = new System.Windows.Forms.Padding(0);
 			Label11.Name = "Label11";
-			Label _MathObj68 = Label11;
-			_MathObj68.Size = new System.Drawing.Size(127, 24);
+			Label11.Size = new System.Drawing.Size(127, 24);
 			Label11.TabIndex = 24;
 			Label11.Text = "現金";
 			Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -528,13 +438,10 @@ namespace hyoujikamoku
 			Label12.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label12.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label12 = Label12;
-			_label12.Location = new System.Drawing.Point(362, 24);
-			Label _MathObj69 = Label12;
-			_MathObj69.Margin = new System.Windows.Forms.Padding(0);
+			Label12.Location = new System.Drawing.Point(362, 24);
+			Label12.Margin = new System.Windows.Forms.Padding(0);
 			Label12.Name = "Label12";
-			Label _MathObj70 = Label12;
-			_MathObj70.Size = new System.Drawing.Size(127, 24);
+			Label12.Size = new System.Drawing.Size(127, 24);
 			Label12.TabIndex = 25;
 			Label12.Text = "現金";
 			Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -543,13 +450,10 @@ namespace hyoujikamoku
 			Label13.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label13.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label13 = Label13;
-			_label13.Location = new System.Drawing.Point(362, 48);
-			Label _MathObj71 = Label13;
-			_MathObj71.Margin = new System.Windows.Forms.Padding(0);
+			Label13.Location = new System.Drawing.Point(362, 48);
+			Label13.Margin = new System.Windows.Forms.Padding(0);
 			Label13.Name = "Label13";
-			Label _MathObj72 = Label13;
-			_MathObj72.Size = new System.Drawing.Size(127, 24);
+			Label13.Size = new System.Drawing.Size(127, 24);
 			Label13.TabIndex = 26;
 			Label13.Text = "現金";
 			Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -558,13 +462,10 @@ namespace hyoujikamoku
 			Label14.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label14.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label14 = Label14;
-			_label14.Location = new System.Drawing.Point(362, 72);
-			Label _MathObj73 = Label14;
-			_MathObj73.Margin = new System.Windows.Forms.Padding(0);
+			Label14.Location = new System.Drawing.Point(362, 72);
+			Label14.Margin = new System.Windows.Forms.Padding(0);
 			Label14.Name = "Label14";
-			Label _MathObj74 = Label14;
-			_MathObj74.Size = new System.Drawing.Size(127, 24);
+			Label14.Size = new System.Drawing.Size(127, 24);
 			Label14.TabIndex = 27;
 			Label14.Text = "現金";
 			Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -573,13 +474,10 @@ namespace hyoujikamoku
 			Label15.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			Label15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			Label15.Font = new System.Drawing.Font("ＭＳ 明朝", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
-			Label _label15 = Label15;
-			_label15.Location = new System.Drawing.Point(362, 96);
-			Label _MathObj75 = Label15;
-			_MathObj75.Margin = new System.Windows.Forms.Padding(0);
+			Label15.Location = new System.Drawing.Point(362, 96);
+			Label15.Margin = new System.Windows.Forms.Padding(0);
 			Label15.Name = "Label15";
-			Label _MathObj76 = Label15;
-			_MathObj76.Size = new System.Drawing.Size(127, 24);
+			Label15.Size = new System.Drawing.Size(127, 24);
 			Label15.TabIndex = 28;
 			Label15.Text = "現金";
 			Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft;
@@ -589,11 +487,9 @@ namespace hyoujikamoku
 			hyourabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			hyourabel.Font = new System.Drawing.Font("ＭＳ 明朝", 11.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 128);
 			hyourabel.ForeColor = System.Drawing.Color.White;
-			Label _hyourabel = hyourabel;
-			_hyourabel.Location = new System.Drawing.Point(180, 26);
+			hyourabel.Location = new System.Drawing.Point(180, 26);
 			hyourabel.Name = "hyourabel";
-			Label _MathObj77 = hyourabel;
-			_MathObj77.Size = new System.Drawing.Size(327, 43);
+			hyourabel.Size = new System.Drawing.Size(327, 43);
 			hyourabel.TabIndex = 4;
 			hyourabel.Text = "表示勘定科目の選択";
 			hyourabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
@@ -601,13 +497,11 @@ namespace hyoujikamoku
 			//
 			Textex2.Canma = true;
 			Textex2.hyozero = false;
-			CsmCtl.textex _Textex2 = Textex2;
-			_Textex2.Location = new System.Drawing.Point(718, 280);
+			Textex2.Location = new System.Drawing.Point(718, 280);
 			Textex2.Name = "Textex2";
 			Textex2.shoketa = 0;
 			Textex2.Shosu = false;
-			CsmCtl.textex _MathObj78 = Textex2;
-			_MathObj78.Size = new System.Drawing.Size(45, 14);
+			Textex2.Size = new System.Drawing.Size(45, 14);
 			Textex2.TabEnter = true;
 			Textex2.TabIndex = 5;
 			Textex2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right;
@@ -617,18 +511,15 @@ namespace hyoujikamoku
 			//Button16
 			//
 			Button16.BackColor = System.Drawing.Color.White;
-			Button _button16 = Button16;
-			_button16.Location = new System.Drawing.Point(579, 35);
+			Button16.Location = new System.Drawing.Point(579, 35);
 			Button16.Name = "Button16";
-			Button _MathObj79 = Button16;
-			_MathObj79.Size = new System.Drawing.Size(97, 28);
+			Button16.Size = new System.Drawing.Size(97, 28);
 			Button16.TabIndex = 6;
 			Button16.Text = "電子科目設定";
 			Button16.UseVisualStyleBackColor = false;
 			//Me
 			//
-			System.Drawing.SizeF MathObj80 = new System.Drawing.SizeF(6F, 12F);
-			AutoScaleDimensions = new System.Drawing.SizeF(MathObj80);
+			AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(822, 361);
 			this.Controls.Add(Button16);
