@@ -317,7 +317,6 @@ public partial class frmkaisentaku
                     catch (System.IO.FileNotFoundException ex)
                     {
                         ProjectData.SetProjectError(ex);
-                        var F1 = ex;
                         System.Windows.Forms.MessageBox.Show("起動ができません。", "エラー");
                         ProjectData.ClearProjectError();
                     }
@@ -335,7 +334,6 @@ public partial class frmkaisentaku
                     catch (System.IO.FileNotFoundException ex)
                     {
                         ProjectData.SetProjectError(ex);
-                        var F1 = ex;
                         System.Windows.Forms.MessageBox.Show("起動ができません。", "エラー");
                         ProjectData.ClearProjectError();
                     }
