@@ -505,6 +505,11 @@ Public Class frmzenkizan
                         Exit For
                     End If
                 Next
+                If flag = 0 Then
+                    suikamokumei.Text = ""
+                    Beep()
+                    Exit Select
+                End If
                 ' Accounts with hojoflag 1 go on to the sub-account field. Other accounts set the
                 ' sub-account to 0 and load their balances directly.
                 If senkamoku.hojoflag = 1 Then
@@ -594,6 +599,10 @@ Public Class frmzenkizan
                 End If
                 suikamokunyu.Focus()
             Case 3
+                If flag = 0 Then
+                    suikamokunyu.Focus()
+                    Exit Select
+                End If
                 ' Before writing, all 14 rows are stamped with the chosen account and sub-account,
                 ' and kingaku is reset to 0.
                 For ct = 0 To 13
