@@ -649,8 +649,10 @@ Module zenzanteigi
             fn = Sname & "\zen2hozan0.dum"
         End If
         FileOpen(1, fn, OpenMode.Random, , , Len(dummyhojozan))
-        ' Only these two fields are set before the write. The rest of dummyhojozan goes out as it
-        ' stands.
+        Call datashoki(7)
+        FileGet(1, dummyhojozan, senkamoku.hojono)
+        ' Only these two fields are set before the write. The rest of dummyhojozan goes out as
+        ' read from this record.
         dummyhojozan.karitukikei = hyouzan(0).karitukikei
         dummyhojozan.kasitukikei = hyouzan(0).kasitukikei
         FilePut(1, dummyhojozan, senkamoku.hojono)
@@ -669,6 +671,8 @@ Module zenzanteigi
                 fn = Sname & "\zen2hozan" & Trim(Str(kaisi)) & ".dum"
             End If
             FileOpen(1, fn, OpenMode.Random, , , Len(dummyhojozan))
+            Call datashoki(7)
+            FileGet(1, dummyhojozan, senkamoku.hojono)
             dummyhojozan.karitukikei = hyouzan(i).karitukikei
             dummyhojozan.kasitukikei = hyouzan(i).kasitukikei
             FilePut(1, dummyhojozan, senkamoku.hojono)
