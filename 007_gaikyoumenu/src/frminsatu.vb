@@ -706,6 +706,7 @@ Public Class frminsatu
                     ' a missing file throws.
                     img = System.Drawing.Image.FromFile("法人概況-新-1.bmp")
                     g.DrawImage(img, -7, -5)
+                    img.Dispose()
 
                     Call omoteprintdata(1, prngyou, movx, movy, sfont, sdrawformat, spen, sbrush, g)
 
@@ -714,6 +715,7 @@ Public Class frminsatu
                     Dim img As System.Drawing.Image
                     img = System.Drawing.Image.FromFile("法人概況-新-2.bmp")
                     g.DrawImage(img, -5, -2)
+                    img.Dispose()
 
                     Call uraprintdata(1, prngyou, movx, movy, sfont, sdrawformat, spen, sbrush, g)
 
