@@ -494,13 +494,12 @@ Module teigisisan
                 soneki4 = soneki4 - shoukei4
                 soneki5 = soneki5 - shoukei5
                 soneki2 = soneki2 + shoukei3 - shoukei2
-                ' At 117 the cost-of-sales totals take the seizou totals as they stand when this
-                ' call is made.
+                ' At 117 the cost-of-sales totals take group 117's own subtotals from shoukei.
                 If kamokuno = 117 Then
-                    urigenka1 = urigenka1 + seizou1
-                    urigenka4 = urigenka4 + seizou4
-                    urigenka5 = urigenka5 + seizou5
-                    urigenka2 = urigenka2 + seizou2 - seizou3
+                    urigenka1 = urigenka1 + shoukei1
+                    urigenka4 = urigenka4 + shoukei4
+                    urigenka5 = urigenka5 + shoukei5
+                    urigenka2 = urigenka2 + shoukei2 - shoukei3
                 End If
         End Select
     End Sub
