@@ -580,6 +580,7 @@ Module DataTeigi
                 siwake.karimei = CStr(Space(20))
                 siwake.karihojo = CInt(0)
                 siwake.karihojono = CInt(0)
+                siwake.karihojomei = CStr(Space(24))
                 siwake.karikingaku = CLng(0)
                 siwake.kasicode = CInt(0)
                 siwake.kasicodeno = CInt(0)
@@ -588,6 +589,7 @@ Module DataTeigi
                 siwake.kasimei = CStr(Space(20))
                 siwake.kasihojo = CInt(0)
                 siwake.kasihojono = CInt(0)
+                siwake.kasihojomei = CStr(Space(24))
                 siwake.kasikingaku = CLng(0)
                 siwake.aitesakino = CInt(0)
                 siwake.aitesaki = CStr(Space(24))
@@ -1206,7 +1208,7 @@ Module DataTeigi
                         ' because its first digit is 4.
                         sk4 = Mid(sk3, ins3 + 1, 1)
                         If Val(sk4) >= 5 Then
-                            ot = (Val(sv) + 1)
+                            ot = (Val(sv) + Math.Sign(in1))
                         Else
                             ot = Val(sv)
                         End If
@@ -1231,7 +1233,7 @@ Module DataTeigi
                         ' compares 0.45 with 0.5 and stays at 123.
                         sk4 = "0." & sk4
                         If Val(sk4) >= 0.5 Then
-                            ot = (Val(sv) + 1)
+                            ot = (Val(sv) + Math.Sign(in1))
                         Else
                             ot = Val(sv)
                         End If
@@ -1262,9 +1264,9 @@ Module DataTeigi
                     ins3 = InStr(sk3, ".")
                     If ins3 >= 1 Then
                         sv = Trim(Mid(sk3, 1, ins3 - 1))
-                        ' Any fraction, however small, adds one. 7.01 gives 8, while 7 stays 7
-                        ' through the Else branch.
-                        ot = (Val(sv) + 1)
+                        ' Any fraction, however small, adds one away from zero. 7.01 gives 8 and
+                        ' -7.01 gives -8, while 7 stays 7 through the Else branch.
+                        ot = (Val(sv) + Math.Sign(in1))
                     Else
                         ot = Val(sk3)
                     End If
@@ -1284,7 +1286,7 @@ Module DataTeigi
                         If Len(sk4) = 1 Then sk4 = sk4 & "0"
 
                         If Val(sk4) >= 51 Then
-                            ot = (Val(sv) + 1)
+                            ot = (Val(sv) + Math.Sign(in1))
                         Else
                             ot = Val(sv)
                         End If
