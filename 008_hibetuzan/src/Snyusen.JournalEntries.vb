@@ -28,9 +28,10 @@ Partial Module Snyusen
                         ' is read.
                         If DataTeigi.prndatano = DataTeigi.tukimax Then Exit Sub
                         DataTeigi.prndatano = DataTeigi.prndatano + 1
-                        ' The recursive call gets its own copy of b, so step 1 moving forward does
-                        ' not change prndatano.
+                        ' The recursive call gets its own copy of b, so prndatano is moved here to
+                        ' the flagged record that step 1 found.
                         siwakenyusen(1, DataTeigi.prndatano)
+                        If DataTeigi.siwake.flag = 1 Then DataTeigi.prndatano = DataTeigi.siwake.densort
                         DataTeigi.prngyou = DataTeigi.prngyou + 1
                         DataTeigi.karitoutal = DataTeigi.karitoutal + DataTeigi.siwake.karikingaku
                         DataTeigi.kasitoutal = DataTeigi.kasitoutal + DataTeigi.siwake.kasikingaku
@@ -284,12 +285,13 @@ Partial Module Snyusen
                 Case 51
                     hackhq = DataTeigi.Sname & "\tukidata.dum"
                     FileOpen(2, hackhq, OpenMode.Random, , , Len(DataTeigi.siwake))
-                    DataTeigi.kamokuzan(Pkamokuno, Phojono).karitukikei = 0
-                    DataTeigi.kamokuzan(Pkamokuno, Phojono).kasitukikei = 0
+                    For Phojono = 1 To 216
+                        DataTeigi.kamokuzan(DataTeigi.tuki, Phojono).karitukikei = 0
+                        DataTeigi.kamokuzan(DataTeigi.tuki, Phojono).kasitukikei = 0
+                    Next
                     Psheet = 1
-                    ' Do ... Loop Until runs the body once even when tukimax is 0, so record 1 is
-                    ' read in that case too.
-                    Do
+                    ' Do While tests first, so no record is read when tukimax is 0.
+                    Do While Psheet <= DataTeigi.tukimax
                         DataTeigi.datashoki(1)
                         FileGet(2, DataTeigi.siwake, Psheet)
                         If DataTeigi.siwake.karicodeno >= 1 Then
@@ -303,7 +305,7 @@ Partial Module Snyusen
                             DataTeigi.kamokuzan(DataTeigi.tuki, Phojono).kasitukikei = DataTeigi.kamokuzan(DataTeigi.tuki, Phojono).kasitukikei + DataTeigi.siwake.kasikingaku
                         End If
                         Psheet = Psheet + 1
-                    Loop Until Psheet > DataTeigi.tukimax
+                    Loop
                     FileClose(2)
                 Case 52
                     hackdq = DataTeigi.Sname & "\hojo.dum"
