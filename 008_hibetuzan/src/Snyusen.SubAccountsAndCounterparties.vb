@@ -197,6 +197,7 @@ Partial Module Snyusen
                 dummykamokuzan.kamokuno = senkamoku.kamokuno
                 ' The total belongs to the account as a whole, so it carries sub-account 0.
                 dummykamokuzan.hojono = 0  '241108
+                sortj = tuki
                 For hoji = 1 To kaidata.maxhojo
                     datashoki(7)
                     ' Only rows marked kakunin=1 for the selected account are added. The totals
@@ -220,11 +221,13 @@ Partial Module Snyusen
                 dummykamokuzan.hojono = 0  '241108
                 For hoji = 1 To kaidata.maxhojo
                     datashoki(7)
-                    If (hojozan(sortj, hoji).kamokuno = senkamoku.kamokuno _
-                      And hojozan(sortj, hoji).kakunin = 1) Then
-                        dummykamokuzan.karitukikei = dummykamokuzan.karitukikei + hojozan(sortj, hoji).karitukikei
-                        dummykamokuzan.kasitukikei = dummykamokuzan.kasitukikei + hojozan(sortj, hoji).kasitukikei
-                        dummykamokuzan.kingaku = dummykamokuzan.kingaku + hojozan(sortj, hoji).kingaku
+                    dummyhojozan.kakunin = 0
+                    FileGet(1, dummyhojozan, hoji)
+                    If (dummyhojozan.kamokuno = senkamoku.kamokuno _
+                      And dummyhojozan.kakunin = 1) Then
+                        dummykamokuzan.karitukikei = dummykamokuzan.karitukikei + dummyhojozan.karitukikei
+                        dummykamokuzan.kasitukikei = dummykamokuzan.kasitukikei + dummyhojozan.kasitukikei
+                        dummykamokuzan.kingaku = dummykamokuzan.kingaku + dummyhojozan.kingaku
                     End If
                 Next hoji
                 FileClose(1)
@@ -239,11 +242,13 @@ Partial Module Snyusen
                 dummykamokuzan.hojono = 0  '241108
                 For hoji = 1 To kaidata.maxhojo
                     datashoki(7)
-                    If (hojozan(sortj, hoji).kamokuno = senkamoku.kamokuno _
-                      And hojozan(sortj, hoji).kakunin = 1) Then
-                        dummykamokuzan.karitukikei = dummykamokuzan.karitukikei + hojozan(sortj, hoji).karitukikei
-                        dummykamokuzan.kasitukikei = dummykamokuzan.kasitukikei + hojozan(sortj, hoji).kasitukikei
-                        dummykamokuzan.kingaku = dummykamokuzan.kingaku + hojozan(sortj, hoji).kingaku
+                    dummyhojozan.kakunin = 0
+                    FileGet(1, dummyhojozan, hoji)
+                    If (dummyhojozan.kamokuno = senkamoku.kamokuno _
+                      And dummyhojozan.kakunin = 1) Then
+                        dummykamokuzan.karitukikei = dummykamokuzan.karitukikei + dummyhojozan.karitukikei
+                        dummykamokuzan.kasitukikei = dummykamokuzan.kasitukikei + dummyhojozan.kasitukikei
+                        dummykamokuzan.kingaku = dummykamokuzan.kingaku + dummyhojozan.kingaku
                     End If
                 Next hoji
                 FileClose(1)
@@ -332,6 +337,7 @@ Partial Module Snyusen
             If sr IsNot Nothing Then
                 sr.Close()
             End If
+            FileClose(1, 2, 3, 4)
         End Try
     End Sub
 End Module
