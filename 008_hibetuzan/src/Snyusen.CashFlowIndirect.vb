@@ -493,12 +493,7 @@ Partial Module Snyusen
         cashkoumoku(25).mei = "営業活動によるキャッシュフロー"
         cashkoumoku(25).kingaku = 0
         For hr = 21 To 24
-            For i = 1 To 216
-                If cashkamokuhen(i).senkamokuno = hr Then
-                    j = cashkamokuhen(i).kamokuno
-                    cashkoumoku(25).kingaku = cashkoumoku(25).kingaku + cashkoumoku(j).kingaku
-                End If
-            Next
+            cashkoumoku(25).kingaku = cashkoumoku(25).kingaku + cashkoumoku(hr).kingaku
         Next
 
         '投資活動によるキャッシュフロー
@@ -677,12 +672,7 @@ Partial Module Snyusen
         cashkoumoku(36).mei = "投資活動によるキャッシュフロー"
         cashkoumoku(36).kingaku = 0
         For hr = 26 To 35
-            For i = 1 To 216
-                If cashkamokuhen(i).senkamokuno = hr Then
-                    j = cashkamokuhen(i).kamokuno
-                    cashkoumoku(36).kingaku = cashkoumoku(36).kingaku + cashkoumoku(j).kingaku
-                End If
-            Next
+            cashkoumoku(36).kingaku = cashkoumoku(36).kingaku + cashkoumoku(hr).kingaku
         Next
 
         '財務活動によるキャッシュフロー
@@ -741,7 +731,7 @@ Partial Module Snyusen
             For i = 1 To 216
                 If cashkamokuhen(i).senkamokuno = hr Then
                     j = cashkamokuhen(i).kamokuno
-                    cashkoumoku(40).kingaku = cashkoumoku(40).kingaku + cashkamokudata(j).kisyukingaku - cashkamokudata(j).kimatukingaku
+                    cashkoumoku(40).kingaku = cashkoumoku(40).kingaku + cashkamokudata(j).kimatukingaku - cashkamokudata(j).kisyukingaku
                 End If
             Next
         Next
