@@ -110,24 +110,23 @@ Partial Module Snyusen
 
         FileClose(1)
 
-        ' Where the mapping sends row j to another row, that row's opening, debit, credit and
-        ' closing figures are moved onto row j and the source row is zeroed. The amount is then
+        ' Where the mapping sends row j to another row, row j's opening, debit, credit and
+        ' closing figures are moved onto that row and row j is zeroed. The amount is then
         ' counted once, and the total over all 216 rows stays the same. Example: row 3 mapped to
-        ' row 7 with openings 100 and 50 gives row 3 = 150 and row 7 = 0. Rows are taken in
-        ' ascending order, so if two rows name the same source, only the first one gets its
-        ' figures and the later one gets zeros.
+        ' row 7 with openings 100 and 50 gives row 7 = 150 and row 3 = 0. Rows are taken in
+        ' ascending order, and if two rows name the same row, both add their figures to it.
         For j = 1 To 216
             If cashkamokudata(j).kamokuno <> j Then
-                cashkamokudata(j).kisyukingaku = cashkamokudata(j).kisyukingaku + cashkamokudata(cashkamokudata(j).kamokuno).kisyukingaku
-                cashkamokudata(cashkamokudata(j).kamokuno).kisyukingaku = 0
+                cashkamokudata(cashkamokudata(j).kamokuno).kisyukingaku = cashkamokudata(cashkamokudata(j).kamokuno).kisyukingaku + cashkamokudata(j).kisyukingaku
+                cashkamokudata(j).kisyukingaku = 0
 
-                cashkamokudata(j).karitukikei = cashkamokudata(j).karitukikei + cashkamokudata(cashkamokudata(j).kamokuno).karitukikei
-                cashkamokudata(j).kasitukikei = cashkamokudata(j).kasitukikei + cashkamokudata(cashkamokudata(j).kamokuno).kasitukikei
-                cashkamokudata(cashkamokudata(j).kamokuno).karitukikei = 0
-                cashkamokudata(cashkamokudata(j).kamokuno).kasitukikei = 0
+                cashkamokudata(cashkamokudata(j).kamokuno).karitukikei = cashkamokudata(cashkamokudata(j).kamokuno).karitukikei + cashkamokudata(j).karitukikei
+                cashkamokudata(cashkamokudata(j).kamokuno).kasitukikei = cashkamokudata(cashkamokudata(j).kamokuno).kasitukikei + cashkamokudata(j).kasitukikei
+                cashkamokudata(j).karitukikei = 0
+                cashkamokudata(j).kasitukikei = 0
 
-                cashkamokudata(j).kimatukingaku = cashkamokudata(j).kimatukingaku + cashkamokudata(cashkamokudata(j).kamokuno).kimatukingaku
-                cashkamokudata(cashkamokudata(j).kamokuno).kimatukingaku = 0
+                cashkamokudata(cashkamokudata(j).kamokuno).kimatukingaku = cashkamokudata(cashkamokudata(j).kamokuno).kimatukingaku + cashkamokudata(j).kimatukingaku
+                cashkamokudata(j).kimatukingaku = 0
             End If
         Next j
 
