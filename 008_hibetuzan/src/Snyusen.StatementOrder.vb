@@ -50,7 +50,7 @@ Partial Module Snyusen
         Next
 
         FileClose(2)
-        denp = 127
+        denp = 126
         For k = 1 To 30
             For si = 127 To 159
                 msg = kamoku(si).kamokumei
