@@ -47,6 +47,7 @@ Module kzankeisan
             End Select
         Catch ex As IOException
             MessageBox.Show(ex.Message, "エラー")
+            FileClose(1)
 
         End Try
 
@@ -222,7 +223,7 @@ Module kzankeisan
     ''' </summary>
     Public Sub BatchWriteDummyAccountBalances()
         Dim kamokuzan1, touhozan As String
-        Dim kamokuno, hojokamokuno, startkai, kaijikai, struct, kaiidx, hojoidx As Integer
+        Dim kamokuno, hojokamokuno, startkai, kaijikai, struct As Integer
         Dim startkingaku As Long
         Try
             DriveRoot = "c:"
@@ -324,19 +325,19 @@ Module kzankeisan
 
             For hojokamokuno = 1 To kaidata.maxhojo
                 startkai = Val(Trim(Mid(kaidata.kaisihi, 3, 2)))
-                FileGet(1, hojozan, hojokamokuno)
-                If hojozan(kaiidx, hojoidx).kamokuno >= 105 Then
-                    hojozan(kaiidx, hojoidx).kingaku = 0
-                    hojozan(kaiidx, hojoidx).karitukikei = 0
-                    hojozan(kaiidx, hojoidx).kasitukikei = 0
+                FileGet(1, dummyhojozan, hojokamokuno)
+                If dummyhojozan.kamokuno >= 105 Then
+                    dummyhojozan.kingaku = 0
+                    dummyhojozan.karitukikei = 0
+                    dummyhojozan.kasitukikei = 0
                 End If
-                Select Case hojozan(kaiidx, hojoidx).kamokuno
+                Select Case dummyhojozan.kamokuno
                     Case 1 To 75, 110 To 195, 200 To 203, 208 To 211, 213 To 214
-                        hojozan(kaiidx, hojoidx).karitukikei = hojozan(kaiidx, hojoidx).kingaku
-                        hojozan(kaiidx, hojoidx).kasitukikei = 0
+                        dummyhojozan.karitukikei = dummyhojozan.kingaku
+                        dummyhojozan.kasitukikei = 0
                     Case Else
-                        hojozan(kaiidx, hojoidx).kasitukikei = hojozan(kaiidx, hojoidx).kingaku
-                        hojozan(kaiidx, hojoidx).karitukikei = 0
+                        dummyhojozan.kasitukikei = dummyhojozan.kingaku
+                        dummyhojozan.karitukikei = 0
                 End Select
 
                 FilePut(2, dummyhojozan, hojokamokuno)
@@ -344,12 +345,12 @@ Module kzankeisan
                 For kaijikai = 1 To 13
                     touhozan = Sname & "\touhozan" & Trim(Str(startkai)) & ".dum" '当期補助残高
                     FileOpen(3, touhozan, OpenMode.Random, , , Len(dummyhojozan))
-                    FileGet(3, hojozan, hojokamokuno)
-                    Select Case hojozan(kaiidx, hojoidx).kamokuno
+                    FileGet(3, dummyhojozan, hojokamokuno)
+                    Select Case dummyhojozan.kamokuno
                         Case 1 To 75, 110 To 195, 200 To 203, 208 To 211, 213 To 214
-                            hojozan(kaiidx, hojoidx).kingaku = maehojozan.kingaku + hojozan(kaiidx, hojoidx).karitukikei - hojozan(kaiidx, hojoidx).kasitukikei
+                            dummyhojozan.kingaku = maehojozan.kingaku + dummyhojozan.karitukikei - dummyhojozan.kasitukikei
                         Case Else
-                            hojozan(kaiidx, hojoidx).kingaku = maehojozan.kingaku - hojozan(kaiidx, hojoidx).karitukikei + hojozan(kaiidx, hojoidx).kasitukikei
+                            dummyhojozan.kingaku = maehojozan.kingaku - dummyhojozan.karitukikei + dummyhojozan.kasitukikei
                     End Select
                     FilePut(3, dummyhojozan, hojokamokuno)
                     FileClose(3)
@@ -373,6 +374,7 @@ Module kzankeisan
             FileClose(2)
         Catch ex As IOException
             MessageBox.Show(ex.Message, "エラー")
+            FileClose(1, 2, 3)
 
         End Try
     End Sub
@@ -384,7 +386,7 @@ Module kzankeisan
     ''' </summary>
     Public Sub BatchWriteDummySubAccountBalances()
         Dim kamokuzan1, touhozan As String
-        Dim kamokuno, hojokamokuno, startkai, kaijikai, kaiidx, hojoidx As Integer
+        Dim kamokuno, hojokamokuno, startkai, kaijikai As Integer
         Dim startkingaku As Long
         Dim struct As Integer
         Try
@@ -464,16 +466,17 @@ Module kzankeisan
             For hojokamokuno = 1 To kaidata.maxhojo
                 startkai = Val(Trim(Mid(kaidata.kaisihi, 3, 2)))
                 FileGet(1, dummyhojozan, hojokamokuno)
-                hojozan(kaiidx, hojoidx).kingaku = 0
-                hojozan(kaiidx, hojoidx).karitukikei = 0
-                hojozan(kaiidx, hojoidx).kasitukikei = 0
-                Select Case hojozan(kaiidx, hojoidx).kamokuno
+                dummyhojozan.karitukikei = 0
+                dummyhojozan.kasitukikei = 0
+                Select Case dummyhojozan.kamokuno
                     Case 1 To 75
-                        hojozan(kaiidx, hojoidx).karitukikei = hojozan(kaiidx, hojoidx).kingaku
-                        hojozan(kaiidx, hojoidx).kasitukikei = 0
+                        dummyhojozan.karitukikei = dummyhojozan.kingaku
+                        dummyhojozan.kasitukikei = 0
                     Case 76 To 104
-                        hojozan(kaiidx, hojoidx).kasitukikei = hojozan(kaiidx, hojoidx).kingaku
-                        hojozan(kaiidx, hojoidx).karitukikei = 0
+                        dummyhojozan.kasitukikei = dummyhojozan.kingaku
+                        dummyhojozan.karitukikei = 0
+                    Case Else
+                        dummyhojozan.kingaku = 0
                 End Select
 
                 FilePut(2, dummyhojozan, hojokamokuno)
@@ -481,12 +484,12 @@ Module kzankeisan
                 For kaijikai = 1 To 13
                     touhozan = Sname & "\touhozan" & Trim(Str(startkai)) & ".dum" '当期補助残高
                     FileOpen(3, touhozan, OpenMode.Random, , , Len(dummyhojozan))
-                    FileGet(3, hojozan, hojokamokuno)
-                    Select Case hojozan(kaiidx, hojoidx).kamokuno
+                    FileGet(3, dummyhojozan, hojokamokuno)
+                    Select Case dummyhojozan.kamokuno
                         Case 1 To 75, 110 To 195, 200 To 203, 211 To 216
-                            hojozan(kaiidx, hojoidx).kingaku = maehojozan.kingaku + hojozan(kaiidx, hojoidx).karitukikei - hojozan(kaiidx, hojoidx).kasitukikei
+                            dummyhojozan.kingaku = maehojozan.kingaku + dummyhojozan.karitukikei - dummyhojozan.kasitukikei
                         Case Else
-                            hojozan(kaiidx, hojoidx).kingaku = maehojozan.kingaku - hojozan(kaiidx, hojoidx).karitukikei + hojozan(kaiidx, hojoidx).kasitukikei
+                            dummyhojozan.kingaku = maehojozan.kingaku - dummyhojozan.karitukikei + dummyhojozan.kasitukikei
                     End Select
                     FilePut(3, dummyhojozan, hojokamokuno)
                     FileClose(3)
