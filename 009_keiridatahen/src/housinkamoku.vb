@@ -457,7 +457,7 @@ Module housinkamoku
         houkamoku(132).kamokucode = 736
         houkamoku(132).kamokumei = "法定福利費"
         houkamoku(133).kamokucode = 737
-        houkamoku(133).kamokumei = "福利福利費"
+        houkamoku(133).kamokumei = "福利厚生費"
 
         houkamoku(134).kamokucode = 741
         houkamoku(134).kamokumei = "外注加工費"
