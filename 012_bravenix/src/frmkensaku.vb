@@ -463,6 +463,7 @@ Public Class frmkensaku
                 ' code wins.
                 mojiretu = kskarikamoku.Text
                 Call datashoki(8)
+                flag = 0
                 For i = 1 To 216
                     If Val(mojiretu) = kamoku(i).kamokucode Then
                         senkarikamoku = kamoku(i)
@@ -662,7 +663,7 @@ Public Class frmkensaku
 
         Select Case e.KeyCode
             Case Keys.Left
-                If senkasikamoku.hojoflag = 1 Then
+                If senkarikamoku.hojoflag = 1 Then
                     kskarihojo.Focus()
                 Else
                     kskarikamoku.Focus()
@@ -903,7 +904,7 @@ Public Class frmkensaku
         moji = ""
         Select Case e.KeyCode
             Case Keys.Left
-                kskarishou.Focus()
+                kskarikamoku.Focus()
             Case Keys.PageUp, Keys.PageDown
                 Call hyousentaku(4, e.KeyCode)
             Case Keys.Enter
@@ -917,7 +918,7 @@ Public Class frmkensaku
                     kskarishoumei.Text = shouhizeikubun(ganten).hyoumei
 
                     senkarikamoku.shouhino = shouhibangou
-                    senkarikamoku.shouhimei = shouhimei
+                    senkarikamoku.shouhimei = shouhizeikubun(ganten).hyoumei
                     ganten = senkarikamoku.shouhino
                 End If
                 moji = kskarishou.Text
@@ -936,10 +937,9 @@ Public Class frmkensaku
     Private Sub kskasishou_GotFocus(sender As Object, e As System.EventArgs) Handles kskasishou.GotFocus
 
         Dim i As Integer
-        ' Without a confirmed credit account, focus jumps to the description number, passing over
-        ' the amounts and counterparty.
+        ' Without a confirmed credit account, focus moves on to the debit amount.
         If senkasikamoku.kakunin = 0 Then
-            kstekiyouban.Focus()
+            kskarikingaku.Focus()
             Exit Sub
         Else
             kamokuhyou.Visible = True
@@ -959,7 +959,7 @@ Public Class frmkensaku
 
         Select Case e.KeyCode
             Case Keys.Left
-                kskasishou.Focus()
+                kskasikamoku.Focus()
             Case Keys.PageUp, Keys.PageDown
                 Call hyousentaku(4, e.KeyCode)
             Case Keys.Enter
@@ -972,7 +972,7 @@ Public Class frmkensaku
                     shouhibangou = ganten
                     kskasishoumei.Text = shouhizeikubun(ganten).hyoumei
                     senkasikamoku.shouhino = shouhibangou
-                    senkasikamoku.shouhimei = shouhimei
+                    senkasikamoku.shouhimei = shouhizeikubun(ganten).hyoumei
                 End If
                 moji = kskasishou.Text
                 kssiwake.kasishouhino = Val(LTrim(moji))
