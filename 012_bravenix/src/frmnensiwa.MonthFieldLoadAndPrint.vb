@@ -166,8 +166,7 @@ Partial Public Class frmnensiwa
                             wktxt = tukinyu5.Text
                     End Select
                 End If
-                ' If the month is still 0 here, focus goes to Button2, but the Select below then
-                ' moves it on to the day field.
+                ' If the month is still 0 here, focus goes to Button2 and stays there.
                 If Val(wktxt) = 0 Then
                     Button2.Focus()
                 End If
@@ -185,20 +184,22 @@ Partial Public Class frmnensiwa
                     Case 6
                         tukinyu6.Text = wktxt
                 End Select
-                Select Case Val(tukino)
-                    Case 1
-                        hinyu1.Focus()
-                    Case 2
-                        hinyu2.Focus()
-                    Case 3
-                        hinyu3.Focus()
-                    Case 4
-                        hinyu4.Focus()
-                    Case 5
-                        hinyu5.Focus()
-                    Case 6
-                        hinyu6.Focus()
-                End Select
+                If Val(wktxt) <> 0 Then
+                    Select Case Val(tukino)
+                        Case 1
+                            hinyu1.Focus()
+                        Case 2
+                            hinyu2.Focus()
+                        Case 3
+                            hinyu3.Focus()
+                        Case 4
+                            hinyu4.Focus()
+                        Case 5
+                            hinyu5.Focus()
+                        Case 6
+                            hinyu6.Focus()
+                    End Select
+                End If
             Case Keys.F8
                 ' F8 opens the search form with focus on its month field.
                 frmkensaku.Show()
@@ -405,7 +406,8 @@ Partial Public Class frmnensiwa
         Dim result As DialogResult
         result = PrintDialog1.ShowDialog()
         If result = DialogResult.OK Then
-
+            CsmDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            CsmDocument1.DefaultPageSettings.Landscape = False
             CsmDocument1.Print()
         End If
         tukinyu1.Focus()
