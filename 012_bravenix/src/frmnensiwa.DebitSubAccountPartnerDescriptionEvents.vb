@@ -534,10 +534,10 @@ Partial Public Class frmnensiwa
         ' The list is filled from the kamokucode of the side that hyoujiflag picks. tekiyouno is
         ' then cleared before hyousentaku(2, 0).
         If hyoujiflag = (0) Then
-            lblkamo.Text = Mid(karikamomei1.Text, 1, 4)
+            lblkamo.Text = Mid(senkarikamoku.hyoukamomei, 1, 4)
             tekiyounyusen(1, Val(senkarikamoku.kamokucode), 0)
         Else
-            lblkamo.Text = Mid(kasikamomei1.Text, 1, 4)
+            lblkamo.Text = Mid(senkasikamoku.hyoukamomei, 1, 4)
             tekiyounyusen(1, Val(senkasikamoku.kamokucode), 0)
         End If
         tekiyouno = 0
