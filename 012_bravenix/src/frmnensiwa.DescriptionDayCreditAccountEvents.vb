@@ -125,6 +125,8 @@ Partial Public Class frmnensiwa
             Case Keys.F8
             Case Keys.Add
                 Select Case Val(name)
+                    Case 1
+                        hituyo = hinyu1.Text
                     Case 2
                         hituyo = hinyu2.Text
                     Case 3
@@ -136,9 +138,8 @@ Partial Public Class frmnensiwa
                     Case 6
                         hituyo = hinyu6.Text
                 End Select
-                ' For Add, a day of 0 or blank (Val("") is 0) is taken from the row above. The
-                ' first Select has no Case 1, so on row 1 hituyo stays "" and Add always goes to
-                ' Button2.
+                ' For Add, a day of 0 or blank (Val("") is 0) is taken from the row above. Row 1
+                ' has no row above, so its own day is used as entered.
                 If Val(hituyo) = 0 And Val(name) >= 2 Then
                     Select Case Val(name)
                         Case 2
@@ -397,21 +398,22 @@ Partial Public Class frmnensiwa
                         Case 6
                             karikingaku6.Focus()
                     End Select
+                Else
+                    Select Case Val(name)
+                        Case 1
+                            kasishou1.Focus()
+                        Case 2
+                            kasishou2.Focus()
+                        Case 3
+                            kasishou3.Focus()
+                        Case 4
+                            kasishou4.Focus()
+                        Case 5
+                            kasishou5.Focus()
+                        Case 6
+                            kasishou6.Focus()
+                    End Select
                 End If
-                Select Case Val(name)
-                    Case 1
-                        kasishou1.Focus()
-                    Case 2
-                        kasishou2.Focus()
-                    Case 3
-                        kasishou3.Focus()
-                    Case 4
-                        kasishou4.Focus()
-                    Case 5
-                        kasishou5.Focus()
-                    Case 6
-                        kasishou6.Focus()
-                End Select
             Case Keys.Enter
                 Select Case Val(name)
                     Case 1
