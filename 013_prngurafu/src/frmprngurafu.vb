@@ -467,8 +467,8 @@ Public Class frmprngurafu
         kamokuhyou.Visible = False
     End Sub
     ''' <summary>
-    ''' Draws the whole chart on one page, since HasMorePages is never set. It also rewrites
-    ''' teigigurafu.purasumax and mainasumax while scaling.
+    ''' Draws the whole chart on one page, since HasMorePages is never set. It adjusts
+    ''' teigigurafu.purasumax and mainasumax while scaling and puts them back at the end.
     ''' </summary>
     Private Sub CsmDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles CsmDocument1.PrintPage
         Dim g As Graphics = e.Graphics
@@ -512,6 +512,8 @@ Public Class frmprngurafu
         Dim rectx, recty As Single
         Dim stringX As Double
         Dim senx1, seny1, senx2, seny2 As Single
+        Dim w_purasumax As Long = teigigurafu.purasumax
+        Dim w_mainasumax As Long = teigigurafu.mainasumax
         CsmDocument1.hyouRectangle(11 + koteh, 10 + kotev, 279 + koteh, 195 + kotev, w_color, w_bold, w_koteh, w_kotev, pen, scolor, g)
         '表作成
         CsmDocument1.hyouRectangle(52 + koteh, 25 + kotev, 258 + koteh, 160 + kotev, w_color, w_bold, w_koteh, w_kotev, pen, scolor, g)
@@ -634,7 +636,7 @@ Public Class frmprngurafu
             If Len(tuki) = 1 Then
                 tuki = "0" + tuki
             End If
-            If Val(gengouhi) >= 31 Then
+            If Val(gengouhi) >= 30 Then
                 sintext = "至　平成" & gengouhi & "年" & nen & "月" & tuki & "日（決算修正）"
             Else
                 sintext = "至　令和" & gengouhi & "年" & nen & "月" & tuki & "日（決算修正）"
@@ -657,7 +659,7 @@ Public Class frmprngurafu
             If Len(tuki) = 1 Then
                 tuki = "0" + tuki
             End If
-            If Val(gengouhi) >= 31 Then
+            If Val(gengouhi) >= 30 Then
                 sintext = "至　平成" & gengouhi & "年" & nen & "月" & tuki & "日"
             Else
                 sintext = "至　令和" & gengouhi & "年" & nen & "月" & tuki & "日"
@@ -676,9 +678,10 @@ Public Class frmprngurafu
             If teigigurafu.mainasumax <= Val(Textex2.Value) Then
                 teigigurafu.mainasumax = Val(Textex2.Value)
             End If
-            ' Textex3 gives the number of steps and must not be 0: the Double quotient would then
-            ' be infinite or NaN and cannot be stored in the Long scale.
+            ' Textex3 gives the number of steps. An empty or zero entry takes the 6 steps of the
+            ' automatic scale, since the Long scale cannot hold an infinite or NaN quotient.
             saisu = Val(Textex3.Value)
+            If saisu = 0 Then saisu = 6
             scale = (teigigurafu.purasumax - teigigurafu.mainasumax) / saisu
         Else
             ' Automatic scale: a top not divisible by 5 becomes 6 times its fifth, rounded to a
@@ -1144,6 +1147,8 @@ Public Class frmprngurafu
         CsmDocument1.hyoujitext(23 + koteh, 180 + kotev, sintext, w_color, w_koteh, w_kotev, w_destfont, strFormat, 0, g)
         sintext = "前々期"
         CsmDocument1.hyoujitext(23 + koteh, 188 + kotev, sintext, w_color, w_koteh, w_kotev, w_destfont, strFormat, 0, g)
+        teigigurafu.purasumax = w_purasumax
+        teigigurafu.mainasumax = w_mainasumax
         strFormat.Dispose()
         pen.Dispose()
         scolor.Dispose()
@@ -1156,8 +1161,7 @@ Public Class frmprngurafu
         ' A new PrinterSettings each time, so the dialog starts from the default printer. Only the
         ' printer name and copy count are passed on to the document.
         Dim settings As New PrinterSettings
-        ' Data is read again for each job. A pass that skipped this would scale from limits
-        ' PrintPage had already adjusted.
+        ' Data is read again for each job.
         teigigurafu.gurahudatayomi()
         CsmDocument1.DefaultPageSettings.Landscape = True
         PrintDialog1.PrinterSettings = settings
