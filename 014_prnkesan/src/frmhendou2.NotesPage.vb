@@ -225,7 +225,7 @@ Partial Public Class frmhendou2
             ' follows.
             .setsuumoji(1, sdrawformat)
 
-            If tyuukidata(9).insatukakunin = True Or tyuukidata(14).insatukakunin = True Or tyuukidata(10).insatukakunin = True Then
+            If tyuukidata(9).insatukakunin = True Or tyuukidata(14).insatukakunin = True Or tyuukidata(10).insatukakunin = True Or tyuukidata(15).insatukakunin = True Or tyuukidata(11).insatukakunin = True Then
                 a1 = a1 + 1
                 prngyou = prngyou + 1
                 t = "（" & Str(a1) & "）" & "その他"
