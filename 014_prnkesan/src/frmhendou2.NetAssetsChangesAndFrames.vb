@@ -271,7 +271,7 @@ Partial Public Class frmhendou2
             ' rows.
             .hyouLine(60, myY, 228, myY, myf, h, lm, tm, spen, sbrush, g)
             myY = 70
-            .hyouLine(20, myY, 278, myY, myf, h, lm, tm, spen, sbrush, g)
+            .hyouLine(20, myY, 276, myY, myf, h, lm, tm, spen, sbrush, g)
             myY = 80
             .hyouLine(20, myY, 276, myY, myf, h, lm, tm, spen, sbrush, g)
             '線をセット
