@@ -172,11 +172,11 @@ Partial Public Class frmhendou2
 						' column and rules from 155–190 close the outer column.
 						linetop = 45 + teigikesan.prngyoukankaku * (DataTeigi.prngyou + 1)
 						c.hyouLine(120, linetop - keta, 155, linetop - keta, 0, 0, lm, tm, spen, sbrush, g)
-						If teigikesan.uriagegenka <> 0 Then
-							DataTeigi.prngyou = DataTeigi.prngyou + 1
-							fkmk = "【 売　上　原　価 】"
-							c.hyoujitext(32, 45 + teigikesan.prniti + DataTeigi.prngyou * teigikesan.prngyoukankaku, fkmk, 0, lm, tm, sfont, sdrawformat, 0, g)
-						End If
+					End If
+					If teigikesan.uriagegenka <> 0 Then
+						DataTeigi.prngyou = DataTeigi.prngyou + 1
+						fkmk = "【 売　上　原　価 】"
+						c.hyoujitext(32, 45 + teigikesan.prniti + DataTeigi.prngyou * teigikesan.prngyoukankaku, fkmk, 0, lm, tm, sfont, sdrawformat, 0, g)
 					End If
 
 				Case 116
