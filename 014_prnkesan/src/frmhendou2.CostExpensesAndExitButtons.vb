@@ -231,7 +231,7 @@ Partial Public Class frmhendou2
 
 
                                         moji = "＊＊＊小計＊＊＊"
-                                        Call .hyoujitext(140, (45 + prniti + prngyou * prngyoukankaku), moji, mode1, lm, tm, sfont, sdrawformat, 0, g)
+                                        Call .hyoujitext(40, (45 + prniti + prngyou * prngyoukankaku), moji, mode1, lm, tm, sfont, sdrawformat, 0, g)
                                         Call .hyoujinum(150, (45 + prniti + prngyou * prngyoukankaku), zaigoukei, mode1, 12, lm, tm, sfont, sdrawformat, 0, g)
 
                                     End If
