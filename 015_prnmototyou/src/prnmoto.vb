@@ -230,6 +230,8 @@ Module prnmoto
             tukimax = a
         Catch ex As IOException
             MessageBox.Show(ex.Message, "エラー")
+        Finally
+            FileClose(1, 2, 3, 4)
         End Try
     End Sub
 End Module
