@@ -819,12 +819,14 @@ Public Class frmshouhiprn
                 ' shouhyouiti fixes the row where wakuprn(2) draws the column heading, so it must
                 ' be set before the section's rows are printed.
                 shouhyouiti = prngyou
-                prnsiwa.shouhisyuukei.data1 = 0
-                prnsiwa.shouhisyuukei.data2 = 0
-                prnsiwa.shouhisyuukei.data3 = 0
-                prnsiwa.shouhisyuukei.data4 = 0
-                prnsiwa.shouhisyuukei.data5 = 0
-                flag = 0
+                If kamokuno = 0 Then
+                    prnsiwa.shouhisyuukei.data1 = 0
+                    prnsiwa.shouhisyuukei.data2 = 0
+                    prnsiwa.shouhisyuukei.data3 = 0
+                    prnsiwa.shouhisyuukei.data4 = 0
+                    prnsiwa.shouhisyuukei.data5 = 0
+                    flag = 0
+                End If
                 '仮払
                 Do
                     kamokuno += 1
@@ -836,6 +838,7 @@ Public Class frmshouhiprn
                         End If
                         prngyou = 1
                         e.HasMorePages = True
+                        Exit Do
                     Else
                         Call wakuprn(1, 0, lm, tm, sfont, sdrawformat, sdrawpen, sdrawbrush, g)
                         If prngyou >= 1 Then
@@ -849,6 +852,14 @@ Public Class frmshouhiprn
                         Exit Do
                     End If
                 Loop
+                ' A full page ends this call; the next call continues section 1 at the next account.
+                If e.HasMorePages Then
+                    sdrawformat.Dispose()
+                    sfont.Dispose()
+                    sdrawpen.Dispose()
+                    sdrawbrush.Dispose()
+                    Exit Sub
+                End If
                 ' kamokuno goes back to 0 so section 2 starts again at account 1.
                 If kamokuno = 216 Then
                     kamokuno = 0
@@ -903,12 +914,14 @@ Public Class frmshouhiprn
                     Next
                     ' Months run from tuki1 to tuki2 in fiscal order: after the closing month
                     ' (digits 3 and 4 of kimatuhi) comes 13, and after 12 comes 1. The loop exits
-                    ' only when ituki equals tuki2. Case order matters. tuki2 is tested first, so
+                    ' when ituki equals tuki2 or reaches 13. Case order matters. tuki2 is tested first, so
                     ' a range ending at the closing month stops there. The closing-month test
                     ' comes before 12, so a closing month of 12 goes on to 13. E.g. tuki1 10,
                     ' tuki2 13 and closing month 3 visit 10, 11, 12, 1, 2, 3, 13.
                     Select Case ituki
                         Case prnmoto.tuki2
+                            Exit Do
+                        Case 13
                             Exit Do
                         Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                             ituki = 13
@@ -980,6 +993,10 @@ Public Class frmshouhiprn
             End If
 
         End With
+        sdrawformat.Dispose()
+        sfont.Dispose()
+        sdrawpen.Dispose()
+        sdrawbrush.Dispose()
     End Sub
 
     Private Sub tukinyu1_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tukinyu1.LostFocus, tukinyu2.LostFocus
@@ -1056,6 +1073,8 @@ Public Class frmshouhiprn
                 Select Case ituki
                     Case prnmoto.tuki2
                         Exit Do
+                    Case 13
+                        Exit Do
                     Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                         ituki = 13
                     Case 12
@@ -1123,6 +1142,8 @@ Public Class frmshouhiprn
             Next
             Select Case ituki
                 Case prnmoto.tuki2
+                    Exit Do
+                Case 13
                     Exit Do
                 Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                     ituki = 13
