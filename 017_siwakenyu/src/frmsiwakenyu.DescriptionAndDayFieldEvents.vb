@@ -55,11 +55,11 @@ Partial Public Class frmsiwakenyu
         End If
 
         If hyoujiflag = 0 Then
-            ' Mid keeps at most the first four characters of the account name label.
-            lblkamo.Text = Mid(karikamomei1.Text, 1, 4)
+            ' Mid keeps at most the first four characters of the chosen account's name.
+            lblkamo.Text = Mid(senkarikamoku.hyoukamomei, 1, 4)
             tekiyounyusen(1, Val(senkarikamoku.kamokucode), 0)
         Else
-            lblkamo.Text = Mid(kasikamomei1.Text, 1, 4)
+            lblkamo.Text = Mid(senkasikamoku.hyoukamomei, 1, 4)
             tekiyounyusen(1, Val(senkasikamoku.kamokucode), 0)
         End If
 
