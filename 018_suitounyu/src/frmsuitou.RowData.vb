@@ -644,9 +644,10 @@ Partial Public Class frmsuitou
                 ' A row number of 0 leaves every counter unchanged and matches no row below, so
                 ' only the buffer assignment runs.
                 If i <> 0 Then
-                    ' The counter goes up by one, for example from 4 to 5. hyousiwake(i).densort
-                    ' keeps whatever siwake held, so the two can differ after this case.
-                    densortnum(i) = densortnum(i) + 1
+                    ' The counter is one more than the counter of the row before it, for example
+                    ' 5 when that row holds 4. hyousiwake(i).densort keeps whatever siwake held,
+                    ' so the two can differ after this case.
+                    densortnum(i) = densortnum(i - 1) + 1
                 End If
                 ' siwake is not reset in this case, so the buffer gets whatever siwake holds at
                 ' the time of the call.
