@@ -266,7 +266,7 @@ Partial Public Class frmsuitou
 
                 ' Plus copies the day from the current row. If that is empty and the row is 2–6,
                 ' it copies the day from the row above.
-                If Val(dataseq) = 1 Then copyminus = hinyu1.Text
+                copyminus = tboxmaezan.Text
 
 
                 If Val(copyminus) = 0 And Val(dataseq) >= 2 Then
