@@ -49,4 +49,64 @@ Public Class ZenkizanTests
         Assert.Equal(10L, CLng(Zan("zen2kamozan0.dum").karitukikei))
         Assert.Equal(140L, CLng(Zan("zen2kamozan13.dum").karitukikei))
     End Sub
+
+    <Fact>
+    Public Sub AnUnknownCodeAfterAnAccountWritesNothing()
+        Dim f As frmzenkizan = Hyouji()
+        f.Button1.PerformClick()
+        Kakikomi(f, 1000)
+        f.suikamokunyu.Text = "100"
+        Press(f.suikamokunyu, Keys.Enter)
+        Assert.Same(f.suikamokunyu, f.ActiveControl)
+        f.karinyu1.Text = "5"
+        Press(f.karinyu1, Keys.Enter)
+        f.Button3.PerformClick()
+        Assert.Equal(1000L, CLng(Zan("zen1kamozan0.dum").karitukikei))
+    End Sub
+
+    ''' <summary>
+    ''' Sub-account 1 of 111 holds last year's balance 100 * n in month file n. Writing its opening
+    ''' debit keeps each file's own balance.
+    ''' </summary>
+    <Fact>
+    Public Sub SubAccountRowsKeepEachMonthsOwnBalance()
+        Kaisha()
+        kamoku(1).hojoflag = 1
+        kamokunyusen(3, 0, 0)
+        kaidata.maxhojo = 1
+        datashoki(2)
+        AuxiliaryBuffer.kakunin = 1
+        AuxiliaryBuffer.hojono = 1
+        AuxiliaryBuffer.kamokuno = 1
+        AuxiliaryBuffer.kamokucode = 111
+        AuxiliaryBuffer.senkana = "ｱ"
+        AuxiliaryBuffer.mei = "SAFE A"
+        hojonyusen(2, 0, 0)
+        datanyusen(3, 0)
+        Dim r As New TGhojozan With {.kakunin = 1, .kamokuno = 1, .hojono = 1}
+        For n As Integer = 0 To 13
+            r.kingaku = 100 * n
+            FileOpen(9, "c:\kosumodum\zen1hozan" & n & ".dum", OpenMode.Random, , , Len(r))
+            FilePut(9, r, 1)
+            FileClose(9)
+        Next
+        Dim f As frmzenkizan = Global.zenkizan.My.MyProject.Forms.frmzenkizan
+        f.Show()
+        Application.DoEvents()
+        f.Button1.PerformClick()
+        f.suikamokunyu.Text = "111"
+        Press(f.suikamokunyu, Keys.Enter)
+        f.suihojonyu.Text = "1"
+        Press(f.suihojonyu, Keys.Enter)
+        f.karinyu1.Text = "700"
+        Press(f.karinyu1, Keys.Enter)
+        f.Button3.PerformClick()
+        For Each n As Integer In {5, 0}
+            FileOpen(9, "c:\kosumodum\zen1hozan" & n & ".dum", OpenMode.Random, , , Len(r))
+            FileGet(9, r, 1)
+            FileClose(9)
+            Assert.Equal(100L * n, r.kingaku)
+        Next
+        Assert.Equal(700L, r.karitukikei)
+    End Sub
 End Class

@@ -91,4 +91,40 @@ Public Class PrngurafuTests
         Kotaeru(f.Button1, Function() pc.Pages.Count)
         Assert.Equal(1, pc.Pages.Count)
     End Sub
+
+    Private Shared Function Png(ByVal b As Bitmap) As Byte()
+        Using m As New IO.MemoryStream
+            b.Save(m, Imaging.ImageFormat.Png)
+            Return m.ToArray()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The preview window's print button prints its document again without reading the data, so
+    ''' a second Print must draw the same page. Then 最大値を設定する with a top and the number of
+    ''' steps left at 0.
+    ''' </summary>
+    <Fact>
+    Public Sub ReprintDrawsTheSamePageAndAManualTopNeedsNoSteps()
+        kaisha()
+        Dim f As frmprngurafu = Global.prngurafu.My.MyProject.Forms.frmprngurafu
+        f.Show()
+        Application.DoEvents()
+        f.tukinyu.Text = "6"
+        Press(f.tukinyu, Keys.Enter)
+        f.kamokunyu1.Text = "111"
+        Press(f.kamokunyu1, Keys.Enter)
+        f.kamokunyu2.Text = "131"
+        Press(f.kamokunyu2, Keys.Enter)
+        Dim pc As New BitmapController
+        f.CsmDocument1.PrintController = pc
+        Kotaeru(f.Button1, Function() pc.Pages.Count)
+        f.CsmDocument1.Print()
+        Assert.Equal(Png(pc.Pages(0)), Png(pc.Pages(1)))
+
+        f.CheckBox1.Checked = True
+        f.Textex1.Value = "1000"
+        Kotaeru(f.Button1, Function() pc.Pages.Count)
+        Assert.Equal(3, pc.Pages.Count)
+    End Sub
 End Class
