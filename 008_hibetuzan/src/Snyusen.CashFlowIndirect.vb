@@ -108,25 +108,25 @@ Partial Module Snyusen
         Loop
         FileClose(1)
 
-        ' Moves the totals of row kamokuno into row i and clears row kamokuno, so each field's sum
-        ' over all 216 rows is unchanged. Rows are taken in ascending order. If row 5 points at 7
-        ' and row 7 points at 9, row 7 is folded into 5 before 9 is folded into 7, so 9's amounts
-        ' end up in row 7. kamokuno must be a valid index into cashkamokudata.
+        ' Moves the totals of row i into row kamokuno, which the lines below read, and clears row i,
+        ' so each field's sum over all 216 rows is unchanged. Rows are taken in ascending order. If
+        ' row 5 points at 7 and row 7 at 9, 5 is folded into 7 before 7 into 9, so 5's amounts end
+        ' up in row 9. kamokuno must be a valid index into cashkamokudata.
         For i = 1 To 216
             If cashkamokudata(i).kamokuno <> i Then
-                cashkamokudata(i).kisyukingaku = cashkamokudata(i).kisyukingaku + _
-                cashkamokudata(cashkamokudata(i).kamokuno).kisyukingaku
-                cashkamokudata(cashkamokudata(i).kamokuno).kisyukingaku = 0
+                cashkamokudata(cashkamokudata(i).kamokuno).kisyukingaku = _
+                cashkamokudata(cashkamokudata(i).kamokuno).kisyukingaku + cashkamokudata(i).kisyukingaku
+                cashkamokudata(i).kisyukingaku = 0
 
-                cashkamokudata(i).karitukikei = cashkamokudata(i).karitukikei + _
-                cashkamokudata(cashkamokudata(i).kamokuno).karitukikei
-                cashkamokudata(i).kasitukikei = cashkamokudata(i).kasitukikei + _
-                cashkamokudata(cashkamokudata(i).kamokuno).kasitukikei
-                cashkamokudata(cashkamokudata(i).kamokuno).karitukikei = 0
-                cashkamokudata(cashkamokudata(i).kamokuno).kasitukikei = 0
-                cashkamokudata(i).kimatukingaku = cashkamokudata(i).kimatukingaku + _
-                cashkamokudata(cashkamokudata(i).kamokuno).kimatukingaku
-                cashkamokudata(cashkamokudata(i).kamokuno).kimatukingaku = 0
+                cashkamokudata(cashkamokudata(i).kamokuno).karitukikei = _
+                cashkamokudata(cashkamokudata(i).kamokuno).karitukikei + cashkamokudata(i).karitukikei
+                cashkamokudata(cashkamokudata(i).kamokuno).kasitukikei = _
+                cashkamokudata(cashkamokudata(i).kamokuno).kasitukikei + cashkamokudata(i).kasitukikei
+                cashkamokudata(i).karitukikei = 0
+                cashkamokudata(i).kasitukikei = 0
+                cashkamokudata(cashkamokudata(i).kamokuno).kimatukingaku = _
+                cashkamokudata(cashkamokudata(i).kamokuno).kimatukingaku + cashkamokudata(i).kimatukingaku
+                cashkamokudata(i).kimatukingaku = 0
 
             End If
         Next
