@@ -429,16 +429,9 @@ Partial Module Snyusen
         cashkoumoku(21).mei = "小　　　計"
         cashkoumoku(21).kingaku = 0
 
-        ' The subtotal does not add items 1–4 directly. It adds the items whose numbers are the
-        ' kamokuno of mapping rows with group code 1–4, so the result depends on how the mapping
-        ' table is filled. Item 42 further down sums items 37–41 directly instead.
+        ' The subtotal adds items 1–4 directly, as item 42 further down sums items 37–41.
         For j = 1 To 4
-            For k = 1 To 216
-                If cashkamokuhen(k).senkamokuno = j Then
-                    kamokueda = cashkamokuhen(k).kamokuno
-                    cashkoumoku(21).kingaku = cashkoumoku(21).kingaku + cashkoumoku(kamokueda).kingaku
-                End If
-            Next k
+            cashkoumoku(21).kingaku = cashkoumoku(21).kingaku + cashkoumoku(j).kingaku
         Next j
 
 
@@ -495,15 +488,8 @@ Partial Module Snyusen
         cashkoumoku(25).mei = "営業活動によるキャッシュフロー"
         cashkoumoku(25).kingaku = 0
 
-        ' Groups &H15–&H18 (21–24) go through mapping rows, as the subtotal does, so the item
-        ' numbers come from kamokuno.
         For j = &H15 To &H18
-            For k = 1 To 216
-                If cashkamokuhen(k).senkamokuno = j Then
-                    kamokueda = cashkamokuhen(k).kamokuno
-                    cashkoumoku(25).kingaku = cashkoumoku(25).kingaku + cashkoumoku(kamokueda).kingaku
-                End If
-            Next k
+            cashkoumoku(25).kingaku = cashkoumoku(25).kingaku + cashkoumoku(j).kingaku
         Next j
 
         ' Ⅱ 投資活動によるキャッシュフロー
@@ -731,14 +717,8 @@ Partial Module Snyusen
         cashkoumoku(36).mei = "投資活動によるキャッシュフロー"
         cashkoumoku(36).kingaku = 0
 
-        ' Groups &H1A–&H23 (26–35) also go through mapping rows, as for items 21 and 25.
         For j = &H1A To &H23
-            For k = 1 To 216
-                If cashkamokuhen(k).senkamokuno = j Then
-                    kamokueda = cashkamokuhen(k).kamokuno
-                    cashkoumoku(36).kingaku = cashkoumoku(36).kingaku + cashkoumoku(kamokueda).kingaku
-                End If
-            Next k
+            cashkoumoku(36).kingaku = cashkoumoku(36).kingaku + cashkoumoku(j).kingaku
         Next j
 
         ' Ⅲ 財務活動によるキャッシュ・フロー
