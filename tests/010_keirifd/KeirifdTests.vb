@@ -116,7 +116,7 @@ Public Class KeirifdTests
         Array.Clear(kamoku, 0, kamoku.Length)
         shokikamoku(0)
         densikamokusettei()
-        For Each r As Integer() In {New Integer() {163, 195, 163}, New Integer() {127, 159, 128}, New Integer() {27, 95, 27}}
+        For Each r As Integer() In {New Integer() {163, 195, 163}, New Integer() {127, 159, 127}, New Integer() {27, 95, 27}}
             Dim mae As Integer = r(2) - 1
             For i As Integer = r(0) To r(1)
                 ' The numbered spare accounts (…１, …２, …３) are not in the lists.
