@@ -513,6 +513,7 @@ Module kzankeisan
             FileClose(2)
         Catch ex As IOException
             MessageBox.Show(ex.Message, "エラー")
+            FileClose(1, 2, 3)
 
         End Try
     End Sub
