@@ -562,6 +562,7 @@ Partial Public Class frmnensiwa
                 Do Until prndatano = tukimax
                     prndatano = prndatano + 1
                     siwakenyusen(1, prndatano)
+                    If siwake.flag = 1 Then prndatano = siwake.densort
                     pitch = pitch + 1
                     hyoujisiwa(pitch, gy, sy, Font, StringFormat, g)
                     ' A page holds at most 23 entries.
