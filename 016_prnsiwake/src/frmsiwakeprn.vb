@@ -172,6 +172,7 @@ Public Class frmsiwakeprn
             Do Until prndatano >= tukimax
                 prndatano = prndatano + 1
                 siwakenyusen(1, prndatano)
+                If siwake.flag = 1 Then prndatano = siwake.densort
                 pitch = pitch + 1
                 hyoujisiwa(pitch, lm, tm, sfont, sdrawformat, g)
                 If pitch = 23 Then Exit Do
