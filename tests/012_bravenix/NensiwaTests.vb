@@ -119,6 +119,21 @@ Public Class NensiwaTests
         Assert.Equal(6000L, kasitoutal)
     End Sub
 
+    ''' <summary>An entry deleted with F4 leaves its record flagged 9 in the list the print walks.</summary>
+    <Fact>
+    Public Sub PrintAfterADeletionPrintsEachEntryOnce()
+        Dim f As frmnensiwa = Hyouji()
+        For i As Integer = 1 To 3
+            Gyou(f, 4 + i, "111", Nothing, "411", Nothing, 1000 * i, "売上")
+        Next
+        f.tukinyu1.Focus()
+        Press(f.tukinyu1, Keys.F4)
+        Assert.Equal(9, Kiroku(1).flag)
+        Insatu(f, f.Button1)
+        Assert.Equal(5000L, karitoutal)
+        Assert.Equal(5000L, kasitoutal)
+    End Sub
+
     <Fact>
     Public Sub TaxPrintListsOnlyClasses7And17()
         Dim f As frmnensiwa = Hyouji()
