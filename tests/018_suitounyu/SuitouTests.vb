@@ -99,6 +99,21 @@ Public Class SuitouTests
     End Sub
 
     <Fact>
+    Public Sub PlusKeepsTheDayTypedInTheRowAndFillsABlankOneFromAbove()
+        Dim f As frmsuitou = Hiraku()
+        Tuki(f, 4)
+        Gyou(f, 1, "10", "612", "5000", "")
+        K(f, "hinyu2").Text = "12"
+        Press(K(f, "hinyu2"), Keys.Add)
+        Assert.Equal("12", K(f, "hinyu2").Text)
+        Gyou(f, 2, "", "852", "", "2000")
+        Press(K(f, "hinyu3"), Keys.Add)
+        Assert.Equal("12", K(f, "hinyu3").Text)
+        Assert.True(K(f, "karikamoku3").Focused)
+        Assert.Equal(12, Kiroku(2).hi)
+    End Sub
+
+    <Fact>
     Public Sub UnknownAccountBeepsAndZeroGoesToTheEndButton()
         Dim f As frmsuitou = Hiraku()
         K(f, "tukinyu").Focus()
