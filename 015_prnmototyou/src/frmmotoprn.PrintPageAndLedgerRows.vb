@@ -537,11 +537,13 @@ operationb0:
 operationb1:
                     Loop
                     ' FileClose is reached only through Exit Do. The Catch handles IOException
-                    ' alone and shows its message.
+                    ' alone and shows its message; Finally closes the file after it too.
                     FileClose(7)
                 End If
             Catch ex As IOException
                 MessageBox.Show(ex.Message, "エラー")
+            Finally
+                FileClose(7)
             End Try
         End With
     End Sub
