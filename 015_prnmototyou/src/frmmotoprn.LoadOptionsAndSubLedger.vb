@@ -633,6 +633,8 @@ Partial Public Class frmmotoprn
             End If
         Catch excpt As System.IO.IOException
             MessageBox.Show(excpt.Message, "エラー")
+        Finally
+            FileClose(7)
         End Try
     End Sub
 #End Region
