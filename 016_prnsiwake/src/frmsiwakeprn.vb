@@ -115,7 +115,7 @@ Public Class frmsiwakeprn
             tuki = prnmoto.tuki2
         End If
         prndatano = 0
-        Do While tukimax = 0 And tuki <> prnmoto.tuki2
+        Do While tukimax = 0 And tuki <> prnmoto.tuki2 And tuki <> 13
             tukisusumu()
         Loop
         pageno = 1
@@ -189,7 +189,7 @@ Public Class frmsiwakeprn
                 .hyoujinum(164, 36 + pitch * 10, karitoutal, prnj, 12, lm, tm, sfont, sdrawformat, 0, g)
                 .hyoujinum(193, 36 + pitch * 10, kasitoutal, prnj, 12, lm, tm, sfont, sdrawformat, 0, g)
                 e.HasMorePages = False
-                Do While tuki <> prnmoto.tuki2
+                Do While tuki <> prnmoto.tuki2 And tuki <> 13
                     tukisusumu()
                     If tukimax >= 1 Then
                         e.HasMorePages = True
