@@ -128,6 +128,31 @@ Public Class SiwakeprnTests
         Assert.True(Migihasi(f.Button7, f.CsmDocument1) > 400)
     End Sub
 
+    ''' <summary>
+    ''' Sales of 1100 at 10% on 23 accounts: 22 rows fill the first page of the sales section, the
+    ''' 23rd goes on a second page, and the section's tax total still holds all 23.
+    ''' </summary>
+    <Fact>
+    Public Sub TaxListSalesSectionGoesOnToASecondPage()
+        Kaisha()
+        Dim uri As New List(Of Integer())
+        For Each i As Integer In Enumerable.Range(1, 216).Where(Function(n) n <> 47 AndAlso n <> 90 AndAlso kamoku(n).kamokucode <> 0 AndAlso kamoku(n).kamokucode <> 111).Take(23)
+            uri.Add({4, 1, 111, kamoku(i).kamokucode, 1100, 0, 0, 7})
+        Next
+        kaidata.maxsuisiwake = Kiroku("suisiwake", uri.ToArray())
+        datanyusen(3, 0)
+        Dim f As frmsiwakeprn = Hiraku(4, 4)
+        f.Button5.PerformClick()
+        Dim s As frmshouhiprn = Global.prnsiwake.My.MyProject.Forms.frmshouhiprn
+        s.Button3.PerformClick()
+        Dim pages As Integer = 0
+        AddHandler s.CsmDocument1.PrintPage, Sub() pages += 1
+        s.CsmDocument1.PrintController = New Drawing.Printing.PreviewPrintController
+        Kotaeru(s.Button9)
+        Assert.Equal(2, pages)
+        Assert.Equal(2300L, prnsiwa.sasihikisyouhizei)
+    End Sub
+
     <Fact>
     Public Sub TaxListOpensFromTheJournalFormAndPrintsItsCategories()
         Kaisha()
