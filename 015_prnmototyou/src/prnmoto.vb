@@ -46,7 +46,7 @@ Module prnmoto
             dummytuki = tuki1
             Do
                 prndatakakunin()
-                If hanteiflag = 0 Or dummytuki = tuki2 Then Exit Do
+                If hanteiflag = 0 Or dummytuki = tuki2 Or dummytuki = 13 Then Exit Do
                 Select Case dummytuki
                     Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                         dummytuki = 13
