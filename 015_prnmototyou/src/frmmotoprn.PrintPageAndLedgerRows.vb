@@ -84,7 +84,7 @@ Partial Public Class frmmotoprn
                             DataTeigi.tukimax = 0 : DataTeigi.prndatano = 0 : Exit Do
                         End If
                         Select Case DataTeigi.dummytuki
-                            Case tuki2
+                            Case tuki2, 13
                                 If DataTeigi.prndatano < DataTeigi.tukimax Then Exit Select
                                 DataTeigi.tukimax = 0 : DataTeigi.prndatano = 0 : Exit Do
                             ' Month stepping rule: the closing month (digits 3-4 of kimatuhi) is
@@ -105,7 +105,7 @@ Partial Public Class frmmotoprn
                             If DataTeigi.flag = 5 And DataTeigi.prngyou >= gyousuu Then Exit Do
                             '5はデータ無しの判定
                             Exit Do
-                        ElseIf DataTeigi.dummytuki = tuki2 Then
+                        ElseIf DataTeigi.dummytuki = tuki2 Or DataTeigi.dummytuki = 13 Then
                             DataTeigi.flag = 6 : Exit Do
                             '6は次の日付データが無し　休みの判定
                         End If
@@ -114,7 +114,7 @@ Partial Public Class frmmotoprn
 
                 If DataTeigi.prndatano >= DataTeigi.tukimax Then
                     Select Case DataTeigi.dummytuki
-                        Case tuki2
+                        Case tuki2, 13
                             If DataTeigi.prndatano < DataTeigi.tukimax Then Exit Select
                             Exit Do
                         ' Same month step as the search loop above. Every copy of this Select must
@@ -254,7 +254,7 @@ Partial Public Class frmmotoprn
                         If DataTeigi.hanteiflag = 0 Then
                             DataTeigi.tukimax = 0 : DataTeigi.prndatano = 0
                             Exit Do
-                        ElseIf DataTeigi.dummytuki = tuki2 Then
+                        ElseIf DataTeigi.dummytuki = tuki2 Or DataTeigi.dummytuki = 13 Then
                             Exit Do
                         End If
                     Loop
@@ -263,7 +263,7 @@ Partial Public Class frmmotoprn
                 Case Else
                     ' When the last month is done at the last account or sub-account, this is the
                     ' last page. Otherwise it moves on to the next one and resets pageno.
-                    If DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And prnsaigo(kubun) And _
+                    If DataTeigi.prndatano >= DataTeigi.tukimax And (DataTeigi.dummytuki = tuki2 Or DataTeigi.dummytuki = 13) And prnsaigo(kubun) And _
                             (DataTeigi.flag = 0 Or DataTeigi.flag = 9) Then
                         wakuprn1(DataTeigi.prngyou, lm, tm, F0, F1, P1, s2, g)
                         If urainsatuflag = 1 Then
@@ -272,7 +272,7 @@ Partial Public Class frmmotoprn
                             urainsatuflag = 1
                         End If
                         e.HasMorePages = False
-                    ElseIf DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 And Not prnsaigo(kubun) And _
+                    ElseIf DataTeigi.prndatano >= DataTeigi.tukimax And (DataTeigi.dummytuki = tuki2 Or DataTeigi.dummytuki = 13) And Not prnsaigo(kubun) And _
                             DataTeigi.flag <> 0 Then
                         wakuprn1(DataTeigi.prngyou, lm, tm, F0, F1, P1, s2, g)
                         If urainsatuflag = 1 Then
@@ -482,10 +482,10 @@ Partial Public Class frmmotoprn
                             If gyousuu = 38 Then .setfont(sfont, 7, 0, 0, 0)
                             .hyoujinum(134 - uuu, (wakugyoukan1 + (DataTeigi.prngyou * gyoukan)), DataTeigi.karitoutal, insatuno, 12, lm, tm, sfont, sdrawformat, 0, g)
                             .hyoujinum(164 - uuu, (wakugyoukan1 + (DataTeigi.prngyou * gyoukan)), DataTeigi.kasitoutal, insatuno, 12, lm, tm, sfont, sdrawformat, 0, g)
-                            ' A total for the last month, tuki2, with no entries left ends the
+                            ' A total for the last month, tuki2 or 13, with no entries left ends the
                             ' sub-account. Flag 10 lets PrintPage finish or move on to the next
                             ' sub-account.
-                            If DataTeigi.prndatano >= DataTeigi.tukimax And DataTeigi.dummytuki = tuki2 Then
+                            If DataTeigi.prndatano >= DataTeigi.tukimax And (DataTeigi.dummytuki = tuki2 Or DataTeigi.dummytuki = 13) Then
                                 DataTeigi.flag = 10
                                 '決算修正で抜ける　終わり
                                 Exit Do
