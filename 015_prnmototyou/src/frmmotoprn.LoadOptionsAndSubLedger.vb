@@ -572,9 +572,9 @@ Partial Public Class frmmotoprn
                         CsmDocument2.hyoujinum(164 - uraseikyuu, wakugyoukan1 + (prngyou * gyoukan), kasitoutal, hyoujimode, 12, lm, tm, sfont, sdrawformat, 0, g)
 
                         ' The run is finished only when every record is read and the month is
-                        ' tuki2. Otherwise the loop leaves with flag 1, 2 or 7 for the caller to
-                        ' act on.
-                        If prndatano >= tukimax And dummytuki = tuki2 Then
+                        ' tuki2 or 13. Otherwise the loop leaves with flag 1, 2 or 7 for the caller
+                        ' to act on.
+                        If prndatano >= tukimax And (dummytuki = tuki2 Or dummytuki = 13) Then
                             flag = 10
                             Exit Do
                         Else
