@@ -136,4 +136,16 @@ Public Class MototyouTests
         Assert.Equal(38, gyousuu)
         Assert.Equal(3000L, maezandata)
     End Sub
+
+    <Fact>
+    Public Sub StartMonth13AndEndMonth4PrintMonth13AndEnd()
+        Kaisha({4, 1, 111, 0, 612, 0, 1000}, {13, 2, 111, 0, 612, 0, 2000}, {13, 3, 852, 0, 111, 0, 500})
+        Dim f As frmmotoprn = Hiraku()
+        f.Button1.PerformClick()
+        Hani(f, 13, 4, 111, 618)
+        ' The month walk ends at 13 as at the end month: month 13 of 111 and of 612, nothing more.
+        Assert.Equal(2, Insatu(f.Button7, f.CsmDocument1))
+        Assert.Equal(3000L, maezandata)
+        Assert.Equal(2000L, kasitoutal)
+    End Sub
 End Class
