@@ -67,13 +67,13 @@ Partial Public Class frmsuitou
     Private Sub hinyu1_GotFocus1(sender As Object, e As System.EventArgs) Handles hinyu1.GotFocus, _
         hinyu2.GotFocus, hinyu3.GotFocus, hinyu4.GotFocus, hinyu5.GotFocus, hinyu6.GotFocus
 
-        Dim tboxmaezan As TextBox
+        Dim tBox As TextBox
         Dim dataseq As String
 
-        tboxmaezan = CType(sender, TextBox)
+        tBox = CType(sender, TextBox)
         ' The row number comes from the control name, so "hinyu3" gives 3. Renaming a control
         ' breaks the row mapping.
-        dataseq = Trim(tboxmaezan.Name.Replace("hinyu", ""))
+        dataseq = Trim(tBox.Name.Replace("hinyu", ""))
 
         DataTeigi.datashoki(8)
         rangaihelp(1, 1, Val(dataseq))
@@ -88,13 +88,13 @@ Partial Public Class frmsuitou
     Private Sub hinyu1_KeyDown1(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles hinyu1.KeyDown, _
         hinyu2.KeyDown, hinyu3.KeyDown, hinyu4.KeyDown, hinyu5.KeyDown, hinyu6.KeyDown
 
-        Dim tboxmaezan As TextBox
+        Dim tBox As TextBox
         Dim dataseq As String
         Dim copyminus As String = ""
         Dim i As Integer
 
-        tboxmaezan = CType(sender, TextBox)
-        dataseq = Trim(tboxmaezan.Name.Replace("hinyu", ""))
+        tBox = CType(sender, TextBox)
+        dataseq = Trim(tBox.Name.Replace("hinyu", ""))
 
         Select Case e.KeyCode
 
@@ -266,7 +266,7 @@ Partial Public Class frmsuitou
 
                 ' Plus copies the day from the current row. If that is empty and the row is 2–6,
                 ' it copies the day from the row above.
-                copyminus = tboxmaezan.Text
+                copyminus = tBox.Text
 
 
                 If Val(copyminus) = 0 And Val(dataseq) >= 2 Then
@@ -370,12 +370,12 @@ Partial Public Class frmsuitou
     Private Sub hinyu1_LostFocus1(sender As Object, e As System.EventArgs) Handles hinyu1.LostFocus, _
         hinyu2.LostFocus, hinyu3.LostFocus, hinyu4.LostFocus, hinyu5.LostFocus, hinyu6.LostFocus
 
-        Dim tboxmaezan As TextBox
+        Dim tBox As TextBox
         Dim dataseq As String
         Dim inputdata As String = ""
 
-        tboxmaezan = CType(sender, TextBox)
-        dataseq = Trim(tboxmaezan.Name.Replace("hinyu", ""))
+        tBox = CType(sender, TextBox)
+        dataseq = Trim(tBox.Name.Replace("hinyu", ""))
 
 
         Select Case Val(dataseq)
