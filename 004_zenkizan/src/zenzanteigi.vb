@@ -649,7 +649,6 @@ Module zenzanteigi
             fn = Sname & "\zen2hozan0.dum"
         End If
         FileOpen(1, fn, OpenMode.Random, , , Len(dummyhojozan))
-        Call datashoki(7)
         FileGet(1, dummyhojozan, senkamoku.hojono)
         ' Only these two fields are set before the write. The rest of dummyhojozan goes out as
         ' read from this record.
@@ -671,7 +670,6 @@ Module zenzanteigi
                 fn = Sname & "\zen2hozan" & Trim(Str(kaisi)) & ".dum"
             End If
             FileOpen(1, fn, OpenMode.Random, , , Len(dummyhojozan))
-            Call datashoki(7)
             FileGet(1, dummyhojozan, senkamoku.hojono)
             dummyhojozan.karitukikei = hyouzan(i).karitukikei
             dummyhojozan.kasitukikei = hyouzan(i).kasitukikei
