@@ -919,9 +919,7 @@ Public Class frmshouhiprn
                     ' comes before 12, so a closing month of 12 goes on to 13. E.g. tuki1 10,
                     ' tuki2 13 and closing month 3 visit 10, 11, 12, 1, 2, 3, 13.
                     Select Case ituki
-                        Case prnmoto.tuki2
-                            Exit Do
-                        Case 13
+                        Case prnmoto.tuki2, 13
                             Exit Do
                         Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                             ituki = 13
@@ -1071,9 +1069,7 @@ Public Class frmshouhiprn
                     prnsiwa.goukeishokamoku(J1).zeinukikingaku = prnsiwa.goukeishokamoku(J1).zeinukikingaku + prnsiwa.shokamoku(J1).zeinukikingaku
                 Next
                 Select Case ituki
-                    Case prnmoto.tuki2
-                        Exit Do
-                    Case 13
+                    Case prnmoto.tuki2, 13
                         Exit Do
                     Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                         ituki = 13
@@ -1141,9 +1137,7 @@ Public Class frmshouhiprn
                 prnsiwa.goukeishokamoku(J1).zeinukikingaku = prnsiwa.goukeishokamoku(J1).zeinukikingaku + prnsiwa.shokamoku(J1).zeinukikingaku
             Next
             Select Case ituki
-                Case prnmoto.tuki2
-                    Exit Do
-                Case 13
+                Case prnmoto.tuki2, 13
                     Exit Do
                 Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
                     ituki = 13
