@@ -26,4 +26,21 @@ Public MustInherit Class ShinkiKaisha
         datanyusen(8, 0)
         datanyusen(0, 0)
     End Sub
+
+    ''' <summary>The new company, with sub-account 1 (SAFE A) under account 111.</summary>
+    Protected Sub HojoKaisha()
+        Kaisha()
+        kamoku(1).hojoflag = 1
+        kamokunyusen(3, 0, 0)
+        kaidata.maxhojo = 1
+        datashoki(2)
+        AuxiliaryBuffer.kakunin = 1
+        AuxiliaryBuffer.hojono = 1
+        AuxiliaryBuffer.kamokuno = 1
+        AuxiliaryBuffer.kamokucode = 111
+        AuxiliaryBuffer.senkana = "ｱ"
+        AuxiliaryBuffer.mei = "SAFE A"
+        hojonyusen(2, 0, 0)
+        datanyusen(3, 0)
+    End Sub
 End Class

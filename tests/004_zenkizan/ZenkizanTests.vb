@@ -70,19 +70,7 @@ Public Class ZenkizanTests
     ''' </summary>
     <Fact>
     Public Sub SubAccountRowsKeepEachMonthsOwnBalance()
-        Kaisha()
-        kamoku(1).hojoflag = 1
-        kamokunyusen(3, 0, 0)
-        kaidata.maxhojo = 1
-        datashoki(2)
-        AuxiliaryBuffer.kakunin = 1
-        AuxiliaryBuffer.hojono = 1
-        AuxiliaryBuffer.kamokuno = 1
-        AuxiliaryBuffer.kamokucode = 111
-        AuxiliaryBuffer.senkana = "ｱ"
-        AuxiliaryBuffer.mei = "SAFE A"
-        hojonyusen(2, 0, 0)
-        datanyusen(3, 0)
+        HojoKaisha()
         Dim r As New TGhojozan With {.kakunin = 1, .kamokuno = 1, .hojono = 1}
         For n As Integer = 0 To 13
             r.kingaku = 100 * n

@@ -27,19 +27,7 @@ Public Class HojoSuitouTests
 
     <Fact>
     Public Sub SubAccountOpensTheNextMonthAtItsCloseAfterAMonthChange()
-        Kaisha()
-        kamoku(1).hojoflag = 1
-        kamokunyusen(3, 0, 0)
-        kaidata.maxhojo = 1
-        datashoki(2)
-        AuxiliaryBuffer.kakunin = 1
-        AuxiliaryBuffer.hojono = 1
-        AuxiliaryBuffer.kamokuno = 1
-        AuxiliaryBuffer.kamokucode = 111
-        AuxiliaryBuffer.senkana = "ｱ"
-        AuxiliaryBuffer.mei = "SAFE B"
-        hojonyusen(2, 0, 0)
-        datanyusen(3, 0)
+        HojoKaisha()
         Dim f As New frmsuitou
         f.Show()
         f.Activate()
