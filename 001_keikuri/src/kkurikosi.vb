@@ -187,10 +187,10 @@ ERR1:
                 If Len(dummyhi) = 1 Then
                     dummyhi = "0" + dummyhi
                 End If
-                ' A February close gets day 29 when (year − 16) is divisible by 4, and 28
-                ' otherwise.
+                ' A February close gets day 29 when (year + 2) is divisible by 4, as in 令和 2
+                ' and 6 (2020 and 2024), and 28 otherwise.
                 If Val(kurituki) = 2 Then
-                    If (Val(dummynen) - 16) Mod 4 = 0 Then
+                    If (Val(dummynen) + 2) Mod 4 = 0 Then
                         dummyhi = "29"
                     Else
                         dummyhi = "28"

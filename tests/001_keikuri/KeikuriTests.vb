@@ -8,7 +8,7 @@ Public Class KeikuriTests
     ''' opening cash 1000 against 200 on account <paramref name="futai"/> and 800 capital (96), and
     ''' one sale (105) of 500 in cash in May. Then keikuri runs as the menu starts it.
     ''' </summary>
-    Private Sub Kurikosi(ByVal kfile As String, ByVal futai As Integer, ByVal arg As String)
+    Private Sub Kurikosi(ByVal kfile As String, ByVal futai As Integer, ByVal arg As String, Optional ByVal kimatuhi As String = "250331")
         Fname = "c:\Ginkeiri\25keiri\R2503テスト"
         IO.Directory.CreateDirectory(C(Fname))
         FileOpen(1, "c:\Ginkeiri\kedatabasho.txt", OpenMode.Output)
@@ -18,7 +18,7 @@ Public Class KeikuriTests
         kaidata.kfile = kfile
         kaidata.shogo = "株式会社テスト"
         kaidata.kaisihi = "240401"
-        kaidata.kimatuhi = "250331"
+        kaidata.kimatuhi = kimatuhi
         kaidata.kisuu = 1
         kaidata.maxsuisiwake = 1
         datanyusen(3, 0)
@@ -84,6 +84,16 @@ Public Class KeikuriTests
         Assert.Equal(216, Zan(216).kamokuno)
         Assert.Equal(500, Zan(216).kingaku)
         Assert.Equal(500, Zan(216).kasitukikei)
+    End Sub
+
+    <Fact>
+    Public Sub AFebruaryCloseIntoALeapYearEndsOnThe29th()
+        Kurikosi("KB", 104, "3", "050228")
+        FileOpen(9, "c:\Ginkeiri\R06keiri\R0602テスト\kshogo.kei", OpenMode.Random, , , Len(kaidata))
+        FileGet(9, kaidata, 1)
+        FileClose(9)
+        Assert.Equal("050301", kaidata.kaisihi)
+        Assert.Equal("060229", kaidata.kimatuhi)
     End Sub
 
     <Fact>
