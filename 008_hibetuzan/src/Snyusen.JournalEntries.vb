@@ -318,7 +318,7 @@ Partial Module Snyusen
                         DataTeigi.dummyhojozan.kingaku = 0
                         DataTeigi.dummyhojozan.hojono = Psheet
                         DataTeigi.dummyhojozan.kamokuno = DataTeigi.AuxiliaryBuffer.kamokuno
-                        DataTeigi.hojozan(Pkamokuno, Phojono) = DataTeigi.dummyhojozan
+                        DataTeigi.hojozan(DataTeigi.tuki, Psheet) = DataTeigi.dummyhojozan
                     Next
                     FileClose(5)
                 Case 53
