@@ -556,12 +556,17 @@ Public Class frmkisyuzan
             Case Keys.Enter
                 hojostr = hojonyu.Value
                 DataTeigi.hojorenban = Val(hojostr)
-                ' Zero or an empty entry loads nothing. hyouhojo maps the typed list number to the
-                ' hojozan index through its hojono.
-                If DataTeigi.hojorenban >= 1 Then
+                ' Only 1 to hojomax index this account's list; hyouhojo past hojomax holds an
+                ' earlier list. Any other number, as zero or an empty entry, loads nothing and
+                ' clears the name, and the amounts go to the unused hojozan(0, 0). hyouhojo maps the
+                ' typed list number to the hojozan index through its hojono.
+                If DataTeigi.hojorenban >= 1 And DataTeigi.hojorenban <= DataTeigi.hojomax Then
                     sehojomei.Text = DataTeigi.hyouhojo(DataTeigi.hojorenban).mei
                     hojokarinyu.Text = DataTeigi.hojozan(0, DataTeigi.hyouhojo(DataTeigi.hojorenban).hojono).karitukikei
                     hojokasinyu.Text = DataTeigi.hojozan(0, DataTeigi.hyouhojo(DataTeigi.hojorenban).hojono).kasitukikei
+                Else
+                    DataTeigi.hojorenban = 0
+                    sehojomei.Text = ""
                 End If
         End Select
 

@@ -59,4 +59,38 @@ Public Class HojoKisyuzanTests
         Next
         f.Button1.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' SAFE A and SAFE B under 111, KAKE A under 411. After 111's list of two, 411's list has one
+    ''' entry, so list number 2 is past it: it neither shows nor edits SAFE B.
+    ''' </summary>
+    <Fact>
+    Public Sub ListNumberPastTheSubAccountsListEditsNoOtherSubAccount()
+        Kaisha()
+        kaidata.maxhojo = 3
+        For i As Integer = 1 To 3
+            datashoki(2)
+            AuxiliaryBuffer.kakunin = 1
+            AuxiliaryBuffer.hojono = i
+            AuxiliaryBuffer.kamokuno = If(i < 3, 1, 96)
+            AuxiliaryBuffer.kamokucode = If(i < 3, 111, 411)
+            AuxiliaryBuffer.senkana = "ｱ"
+            AuxiliaryBuffer.mei = {"SAFE A", "SAFE B", "KAKE A"}(i - 1)
+            hojonyusen(2, 0, 0)
+        Next
+        datanyusen(3, 0)
+        Dim f As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
+        f.Show()
+        Application.DoEvents()
+        f.hojokamonyu.Focus()
+        Nyuryoku(f, "hojokamonyu", "111")
+        Nyuryoku(f, "hojonyu", "2")
+        Assert.Equal("SAFE B", Trim(f.sehojomei.Text))
+        f.hojokamonyu.Focus()
+        Nyuryoku(f, "hojokamonyu", "411")
+        Nyuryoku(f, "hojonyu", "2")
+        Assert.NotEqual("SAFE B", Trim(f.sehojomei.Text))
+        Nyuryoku(f, "hojokarinyu", "5000")
+        Assert.Equal(0L, CLng(hojozan(0, 2).karitukikei))
+    End Sub
 End Class
