@@ -85,12 +85,14 @@ Module gaikamokugamen
     ''' Enter in a code box of page gaikoumokuno (pages 2 and 4): a code found in kamoku puts that
     ''' account into the box's slot (Tag 1 boxes gaikamoku1, Tag 2 boxes gaikamoku2) and its name
     ''' into the box's label in kamo, an empty box clears both, and an unknown code changes nothing.
+    ''' A box past the page's items (pages 2 and 4 leave them blank) has no slot and takes nothing.
     ''' </summary>
     Sub gaikamokunyu(ByVal txt As TextBox, ByVal kamo As Control)
         Dim t As Integer = Val(txt.Tag)
         Dim bango As Integer = Val(txt.Name.Replace("karakamokunyu", "").Replace("madekamokunyu", ""))
         Dim slot() As AccountRecord = If(t = 1, gaikamoku1, gaikamoku2)
         Dim no As Integer = hajime(gaikoumokuno) * 3 + bango
+        If bango > (hajime(gaikoumokuno + 1) - hajime(gaikoumokuno)) * 3 Then Exit Sub
         If txt.Text = "" Then
             '何も選択しない場合入力は全てクリアされる
             slot(no).kakunin = 0

@@ -83,4 +83,37 @@ Public Class GaikyoukamokuTests
         gaikyounyusen(2, 0)
         Assert.Equal(741, gaikamoku1(29).kamokucode)
     End Sub
+
+    ''' <summary>
+    ''' Page 2 has 6 items (18 slots) and page 4 has 4 (12 slots); the boxes past them stand blank
+    ''' and Enter walks into them. Enter there touches no other page's slot.
+    ''' </summary>
+    <Fact>
+    Public Sub BoxesPastThePageItemsTakeNoCode()
+        Company()
+        Dim p1 As frmgaikamoku1 = gaikyoukamoku.My.MyProject.Forms.frmgaikamoku1
+        p1.Show()
+        Application.DoEvents()
+        Dim kara46 As Integer = gaikamoku1(46).kamokucode
+        Dim made46 As Integer = gaikamoku2(46).kamokucode
+        Assert.NotEqual(0, kara46)
+
+        p1.Button2.PerformClick()
+        Dim p2 As frmgaikamoku2 = Application.OpenForms.OfType(Of frmgaikamoku2)().Single()
+        Assert.Equal("", p2.karakamokunyu19.Text)
+        Press(p2.karakamokunyu19, Keys.Enter)
+        p2.madekamokunyu19.Text = "741"
+        Press(p2.madekamokunyu19, Keys.Enter)
+        Assert.Equal(kara46, gaikamoku1(46).kamokucode)
+        Assert.Equal(made46, gaikamoku2(46).kamokucode)
+        Assert.Equal("", Trim(p2.madesekamokumei19.Text))
+
+        p2.Button2.PerformClick()
+        Application.OpenForms.OfType(Of frmgaikamoku3)().Single().Button2.PerformClick()
+        Dim p4 As frmgaikamoku4 = Application.OpenForms.OfType(Of frmgaikamoku4)().Single()
+        p4.karakamokunyu13.Text = "741"
+        Press(p4.karakamokunyu13, Keys.Enter)
+        Press(p4.madekamokunyu13, Keys.Enter)
+        Assert.Equal("", Trim(p4.karasekamokumei13.Text))
+    End Sub
 End Class
