@@ -232,10 +232,11 @@ Module gaikyouteigi
                 Next
                 FileClose(1)
 
-                ' This reads five fixed-length month-name records into gaitukimei(1) to
-                ' gaitukimei(5).
+                ' This reads five month-name records into gaitukimei(1) to gaitukimei(5). Each
+                ' record is 12 bytes: the 2-byte length FilePut writes before a String, then up to
+                ' 10 bytes of name. Len(dummygaitukimei) is 0, which FileOpen refuses.
                 filnam = Sname + "\gaikyumei.dum"
-                FileOpen(1, filnam, OpenMode.Random, , , Len(dummygaitukimei))
+                FileOpen(1, filnam, OpenMode.Random, , , 12)
 
                 For i = 1 To 5
                     FileGet(1, dummygaitukimei, i)
@@ -265,7 +266,7 @@ Module gaikyouteigi
                 FileClose(1)
 
                 filnam = Sname + "\gaikyumei.dum"
-                FileOpen(1, filnam, OpenMode.Random, , , Len(dummygaitukimei))
+                FileOpen(1, filnam, OpenMode.Random, , , 12)
 
                 For i = 1 To 5
                     dummygaitukimei = gaitukimei(i)

@@ -99,6 +99,26 @@ Public Class GaikyoumenuTests
         Assert.Equal("36", d.suukei.Value)
     End Sub
 
+    ''' <summary>
+    ''' The month names that 月別売上高の科目設定 saves with its mapping go into the company folder
+    ''' with the backup and come back after the restore at the next start.
+    ''' </summary>
+    <Fact>
+    Public Sub MonthNamesAreBackedUpAndRestored()
+        Fname = Path.Combine(Folder, "co")
+        Directory.CreateDirectory(Fname)
+        gaitukimei(1) = "商品"
+        gaitukimei(5) = "製品売上"
+        gaikyounyusen(5, 0)
+        gaikyounyusen(11, 0)
+        File.Delete(C("c:\kosumodum\gaikyumei.dum"))
+        Array.Clear(gaitukimei, 0, gaitukimei.Length)
+        gaikyounyusen(10, 0)
+        gaikyounyusen(4, 0)
+        Assert.Equal("商品", gaitukimei(1))
+        Assert.Equal("製品売上", gaitukimei(5))
+    End Sub
+
     ''' <summary>The first PDF the PDF printer writes after since.</summary>
     Private Shared Function PdfFile(ByVal since As Date) As String
         Dim folders() As String = {Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf"}
