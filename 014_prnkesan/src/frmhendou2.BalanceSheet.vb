@@ -94,7 +94,8 @@ Partial Public Class frmhendou2
                         End If
                     Case 75
                         ' Index 75 closes the asset side. Its row count is kept in maxprngyou, and
-                        ' counting restarts for the right column from 4 fixed rows.
+                        ' counting restarts for the right column from 4 fixed rows: the left's 3
+                        ' and the 株主資本 header, which prints on every sheet.
                         teigikesan.maxprngyou = DataTeigi.prngyou
                         DataTeigi.prngyou = 0
                         DataTeigi.prngyou = DataTeigi.prngyou + 4
@@ -118,20 +119,28 @@ Partial Public Class frmhendou2
                         If teigikesan.kasityuukei4 <> 0 Then
                             DataTeigi.prngyou = DataTeigi.prngyou + 1
                         End If
+                    Case 98
+                        If teigikesan.kasityuukei5 + teigikesan.riekijunbin <> 0 Then
+                            DataTeigi.prngyou = DataTeigi.prngyou + 1
+                        End If
                     Case 99
                         If teigikesan.kasityuukei5 <> 0 Then
                             DataTeigi.prngyou = DataTeigi.prngyou + 1
                         End If
-                    Case 100
-                        If teigikesan.kasityuukei6 <> 0 Then
+                    Case 101
+                        If teigikesan.kasityuukei7 <> 0 Then
                             DataTeigi.prngyou = DataTeigi.prngyou + 1
                         End If
                 End Select
 
             Next
-            ' The carried-forward earnings row prints at index 100 but is counted here. Only the
-            ' total count matters, not where it is added.
+            ' The carried-forward earnings row prints at index 100 but is counted here, and the
+            ' net-assets total prints after the loop. Only the total count matters, not where it
+            ' is added.
             If teigikesan.misyobunrieki <> 0 Then
+                DataTeigi.prngyou = DataTeigi.prngyou + 1
+            End If
+            If teigikesan.kasigoukei2 <> 0 Then
                 DataTeigi.prngyou = DataTeigi.prngyou + 1
             End If
 

@@ -129,6 +129,41 @@ Public Class PrnkesanTests
         Assert.Equal(80000L, teigikesan.kasigoukei1)
     End Sub
 
+    ''' <summary>
+    ''' A year closed with 利益準備金 10,000 and その他有価証券評価差額金 50,000: the right column runs
+    ''' 負債の部 (rows 0 to 4), a blank row, 純資産の部 and 株主資本, 資本金, 利益剰余金, 利益準備金, その他利益剰余金,
+    ''' 繰越利益剰余金, 評価・換算差額等, その他有価証券評価差額金 and 純資産合計 on row 15. The grand totals
+    ''' leave it the two blank rows that the asset column's last row gets, on row 18.
+    ''' </summary>
+    <Fact>
+    Public Sub BalanceSheetTotalsStayBelowEveryNetAssetsRow()
+        kaisha()
+        siwakeire(13, 64, 50000, 102)
+        siwakeire(13, 216, 10000, 99)
+        datanyusen(3, 0)
+        Kesan().Button1.PerformClick()
+        Application.DoEvents()
+        Global.prnkesan.My.MyProject.Forms.frmhendou1.Button2.PerformClick()
+        Application.DoEvents()
+        Dim h2 As frmhendou2 = Global.prnkesan.My.MyProject.Forms.frmhendou2
+        h2.CsmDocument1.PrintController = New BitmapController
+        Dim goukeigyou As Integer = 0
+        AddHandler h2.CsmDocument1.PrintPage, Sub()
+                                                   If ksnyusen.insatuyousi = 2 Then goukeigyou = teigikesan.maxprngyou
+                                               End Sub
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        h2.Button1.PerformClick()
+        t.Stop()
+        Assert.Equal(50000L, teigikesan.kasityuukei7)
+        Assert.Equal(18, goukeigyou)
+    End Sub
+
     <Fact>
     Public Sub MissingFilesReadAsZerosAndRecordsRoundTrip()
         ksnyusen.tyuukidata(18).kingaku = 7
