@@ -15,13 +15,15 @@ Partial Public Class frmsiwakenyu
                         Call hojonyusen(1, siwake.karicode, 0)
                         ' The search runs from index 1 to hojomax, so slot 0 of hyouhojo is never
                         ' compared. It runs only after hojonyusen has been called with the debit
-                        ' account code.
+                        ' account code. AuxiliaryBuffer is emptied first, sortno too.
+                        datashoki(2)
+                        AuxiliaryBuffer.sortno = 0
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.karihojono Then
                                 AuxiliaryBuffer = hyouhojo(i)
                                 ' The first match wins, so a duplicate hojono later in the table
-                                ' is never reached. If no entry matches, dummyhojo is not reset
-                                ' and keeps what it held before, and the row is filled from that.
+                                ' is never reached. If no entry matches (a sub-account deleted in
+                                ' tourokunyu), the row shows no sub-account.
                                 Exit For
                             End If
                         Next
@@ -141,6 +143,8 @@ Partial Public Class frmsiwakenyu
                         ' and siwake.kasihojono. It behaves the same way on a duplicate match or
                         ' no match.
                         Call hojonyusen(1, siwake.kasicode, 0)
+                        datashoki(2)
+                        AuxiliaryBuffer.sortno = 0
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.kasihojono Then
                                 AuxiliaryBuffer = hyouhojo(i)
