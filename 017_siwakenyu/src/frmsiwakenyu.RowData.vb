@@ -549,9 +549,10 @@ Partial Public Class frmsiwakenyu
                 Next
 
                 ' Redraws rows 2 to 6 from the shifted records. A slot counts as filled only when
-                ' its flag is 1. With any other flag the slot is reset through case 11 instead of
-                ' being shown. Once this loop ends, siwake holds the record of slot 6, so a caller
-                ' cannot rely on what siwake held before the call.
+                ' its flag is 1. With any other flag the slot is reset through case 11 and its row
+                ' blanked through case 99, as the caller redraws row 1 only. Once this loop ends,
+                ' siwake holds the record of slot 6, so a caller cannot rely on what siwake held
+                ' before the call.
                 For i = 2 To 6
 
                     siwake = hyousiwake(i)
@@ -566,6 +567,7 @@ Partial Public Class frmsiwakenyu
                     Else
 
                         Call dataokikae(11, i)
+                        Call dataokikae(99, i)
 
                     End If
 
@@ -585,8 +587,8 @@ Partial Public Class frmsiwakenyu
 
                 Next
 
-                ' Redraws all six rows with the same rule as case 6: flag 1 is shown, anything
-                ' else is reset through case 11. siwake is left holding the record of slot 6.
+                ' Redraws all six rows: flag 1 is shown, anything else is reset through case 11
+                ' only, as the callers redraw rows 1 to 6 next. siwake is left holding slot 6.
                 For i = 1 To 6
 
                     siwake = hyousiwake(i)
@@ -1070,8 +1072,8 @@ Partial Public Class frmsiwakenyu
                 Next
 
             ' Resets the record of row b to the empty record. The row's screen fields are not
-            ' cleared here; case 99 does that. When called from cases 6 and 7, a row whose flag is
-            ' not 1 keeps whatever it last showed.
+            ' cleared here; case 99 does that. When called from case 7, a row whose flag is not 1
+            ' keeps whatever it last showed until the callers of case 7 redraw rows 1 to 6.
             Case 11
 
                 i = b

@@ -180,4 +180,21 @@ Public Class SiwakenyuTests
         Assert.Equal({"", "", "", ""}, {Trim(f.karihojomei1.Text), f.karihojo1.Text, Trim(f.kasihojomei1.Text), f.kasihojo1.Text})
     End Sub
 
+    <Fact>
+    Public Sub UpInRowOneBlanksARowThatReceivesAnEmptyRecord()
+        Dim f As frmsiwakenyu = Hiraku()
+        Tuki(f, 4)
+        Shiwake(f, 1, "5")
+        Shiwake(f, 2, "6")
+        ' The month opens with entry 2 in row 1; the user clicks row 4 and enters entry 3 there.
+        Tuki(f, 4)
+        f.hinyu4.Focus()
+        Application.DoEvents()
+        Shiwake(f, 4, "7")
+        f.hinyu1.Focus()
+        Application.DoEvents()
+        Press(f.hinyu1, Keys.Up)
+        Assert.Equal({"5", "6", "", "", "7"}, {f.hinyu1.Text, f.hinyu2.Text, f.hinyu3.Text, f.hinyu4.Text, f.hinyu5.Text})
+        Assert.Equal("", f.tekiyoumei4.Text)
+    End Sub
 End Class
