@@ -418,11 +418,11 @@ Partial Public Class frmmotoprn
                 If flag = 1 Then
                     If wno = 1 Then
                         kamokumei1.Text = senkamoku.hyoukamomei
-                        ' Choosing a start account also resets the end account to the same
-                        ' account.
+                        ' An empty or smaller end account is replaced by the start account, so
+                        ' the range never runs backwards.
                         prnkamoku1 = senkamoku
-                        prnkamoku2 = senkamoku
                         If Val(kamokunyu2.Value) = 0 Or Val(kamokunyu1.Value) > Val(kamokunyu2.Value) Then
+                            prnkamoku2 = senkamoku
                             kamokunyu2.Text = kamokunyu1.Text
                             kamokumei2.Text = senkamoku.hyoukamomei
                         End If
