@@ -408,11 +408,11 @@ Partial Public Class frmmotoprn
                 Next
 
                 ' An unknown code beeps and falls back to kamoku(1), whose code is written into
-                ' kamokunyu1.
+                ' the field that was entered.
                 If flag = 0 Then
                     Beep()
                     senkamoku = kamoku(1)
-                    kamokunyu1.Text = senkamoku.kamokucode
+                    SENDOBJ.Text = senkamoku.kamokucode
                     flag = 1
                 End If
                 If flag = 1 Then
@@ -431,7 +431,8 @@ Partial Public Class frmmotoprn
                         prnkamoku2 = senkamoku
                         If Val(kamokunyu1.Value) > Val(kamokunyu2.Value) Then
                             kamokunyu2.Text = kamokunyu1.Text
-                            kamokumei2.Text = senkamoku.hyoukamomei
+                            kamokumei2.Text = prnkamoku1.hyoukamomei
+                            prnkamoku2 = prnkamoku1
                         End If
                     End If
                 Else

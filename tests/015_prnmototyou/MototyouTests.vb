@@ -148,4 +148,38 @@ Public Class MototyouTests
         Assert.Equal(3000L, maezandata)
         Assert.Equal(2000L, kasitoutal)
     End Sub
+
+    ''' <summary>Types a code into an account field and presses Enter on it.</summary>
+    Private Shared Sub Nyuryoku(ByVal t As TextBox, ByVal code As Integer)
+        t.Focus()
+        t.Text = code
+        Press(t, Keys.Enter)
+    End Sub
+
+    <Fact>
+    Public Sub AccountRangePrintsWhatTheFieldsShow()
+        Kaisha({4, 1, 111, 0, 612, 0, 1000}, {5, 2, 852, 0, 111, 0, 500})
+        Dim f As frmmotoprn = Hiraku()
+        f.Button1.PerformClick()
+        Hani(f, 4, 6, 111, 852)
+        Assert.Equal(3, Insatu(f.Button7, f.CsmDocument1))
+        ' A new start below the shown end keeps that end: 612 and 852.
+        Nyuryoku(f.kamokunyu1, 612)
+        Assert.Equal("852", f.kamokunyu2.Text)
+        Assert.Equal(2, Insatu(f.Button7, f.CsmDocument1))
+        ' An end below the start becomes the start, in the field, its name and the range: 612 alone
+        ' (a range that runs backwards prints one page too, the one that says nothing is due).
+        Nyuryoku(f.kamokunyu2, 111)
+        Assert.Equal("612", f.kamokunyu2.Text)
+        Assert.Equal(f.kamokumei1.Text, f.kamokumei2.Text)
+        Assert.Equal(1, Insatu(f.Button7, f.CsmDocument1))
+        Assert.Equal(1000L, kasitoutal)
+        ' An unknown end code falls back to 111 in the end field, and so to the start; the start field
+        ' keeps 612.
+        Nyuryoku(f.kamokunyu2, 500)
+        Assert.Equal("612", f.kamokunyu1.Text)
+        Assert.Equal("612", f.kamokunyu2.Text)
+        Assert.Equal(1, Insatu(f.Button7, f.CsmDocument1))
+        Assert.Equal(1000L, kasitoutal)
+    End Sub
 End Class
