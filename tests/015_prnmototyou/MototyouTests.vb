@@ -173,13 +173,13 @@ Public Class MototyouTests
         Assert.Equal("612", f.kamokunyu2.Text)
         Assert.Equal(f.kamokumei1.Text, f.kamokumei2.Text)
         Assert.Equal(1, Insatu(f.Button7, f.CsmDocument1))
-        Assert.Equal(1000L, kasitoutal)
+        Assert.Equal(1000L, maezandata)
         ' An unknown end code falls back to 111 in the end field, and so to the start; the start field
         ' keeps 612.
         Nyuryoku(f.kamokunyu2, 500)
         Assert.Equal("612", f.kamokunyu1.Text)
         Assert.Equal("612", f.kamokunyu2.Text)
         Assert.Equal(1, Insatu(f.Button7, f.CsmDocument1))
-        Assert.Equal(1000L, kasitoutal)
+        Assert.Equal(1000L, maezandata)
     End Sub
 End Class
