@@ -604,6 +604,7 @@ Module DataTeigi
             Case 11
             Case 2 '補助科目
                 AuxiliaryBuffer.kakunin = CInt(0)
+                AuxiliaryBuffer.sortno = CInt(0)
                 AuxiliaryBuffer.hojono = CInt(0)
                 AuxiliaryBuffer.hojo = CInt(0)
                 AuxiliaryBuffer.kamokuno = CInt(0)

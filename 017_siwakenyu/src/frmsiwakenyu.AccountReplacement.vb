@@ -15,9 +15,8 @@ Partial Public Class frmsiwakenyu
                         Call hojonyusen(1, siwake.karicode, 0)
                         ' The search runs from index 1 to hojomax, so slot 0 of hyouhojo is never
                         ' compared. It runs only after hojonyusen has been called with the debit
-                        ' account code. AuxiliaryBuffer is emptied first, sortno too.
+                        ' account code. AuxiliaryBuffer is emptied first.
                         datashoki(2)
-                        AuxiliaryBuffer.sortno = 0
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.karihojono Then
                                 AuxiliaryBuffer = hyouhojo(i)
@@ -144,7 +143,6 @@ Partial Public Class frmsiwakenyu
                         ' no match.
                         Call hojonyusen(1, siwake.kasicode, 0)
                         datashoki(2)
-                        AuxiliaryBuffer.sortno = 0
                         For i = 1 To hojomax
                             If hyouhojo(i).hojono = siwake.kasihojono Then
                                 AuxiliaryBuffer = hyouhojo(i)
