@@ -71,6 +71,18 @@ Public MustInherit Class WorkFolder
         Press(c, Keys.Enter)
     End Sub
 
+    ''' <summary>Writes sub-account hojono under the account code as tourokunyu does (kakunin 9: deleted).</summary>
+    Protected Shared Sub HojoTouroku(ByVal hojono As Integer, ByVal code As Integer, ByVal mei As String, ByVal kakunin As Integer)
+        datashoki(2)
+        AuxiliaryBuffer.kakunin = kakunin
+        AuxiliaryBuffer.hojono = hojono
+        AuxiliaryBuffer.kamokucode = code
+        AuxiliaryBuffer.senkana = "ｱ"
+        AuxiliaryBuffer.mei = mei
+        AuxiliaryBuffer.hyouhomei = mei
+        hojonyusen(2, 0, 0)
+    End Sub
+
     ''' <summary>
     ''' Runs this class's test method in a second test runner on this working folder (named in
     ''' KKT_CHILD), for a program step that ends the process; fails when that run fails.

@@ -144,18 +144,6 @@ Public Class SiwakenyuTests
         Assert.Equal(1, kaidata.maxaitesaki)
     End Sub
 
-    ''' <summary>Writes sub-account hojono under the account code as tourokunyu does (kakunin 9: deleted).</summary>
-    Private Shared Sub Hojo(ByVal hojono As Integer, ByVal code As Integer, ByVal mei As String, ByVal kakunin As Integer)
-        datashoki(2)
-        AuxiliaryBuffer.kakunin = kakunin
-        AuxiliaryBuffer.hojono = hojono
-        AuxiliaryBuffer.kamokucode = code
-        AuxiliaryBuffer.senkana = "ｱ"
-        AuxiliaryBuffer.mei = mei
-        AuxiliaryBuffer.hyouhomei = mei
-        hojonyusen(2, 0, 0)
-    End Sub
-
     <Fact>
     Public Sub EntryWhoseSubAccountsWereDeletedShowsNoSubAccount()
         Dim f As frmsiwakenyu = Hiraku()
@@ -163,17 +151,17 @@ Public Class SiwakenyuTests
             If {111, 852}.Contains(kamoku(i).kamokucode) Then kamoku(i).hojoflag = 1
         Next
         kaidata.maxhojo = 4
-        Hojo(1, 852, "A", 1)
-        Hojo(2, 852, "B", 1)
-        Hojo(3, 111, "C", 1)
-        Hojo(4, 111, "D", 1)
+        HojoTouroku(1, 852, "A", 1)
+        HojoTouroku(2, 852, "B", 1)
+        HojoTouroku(3, 111, "C", 1)
+        HojoTouroku(4, 111, "D", 1)
         hojonyusen(0, 0, 0)
         Tuki(f, 4)
         Gyou(f, 1, "", "hinyu", "5", "karikamoku", "852", "karihojo", "2", "kasikamoku", "111", "kasihojo", "2", "karikingaku", "1000", "tekiyoumei", "ボールペン")
         Assert.Equal({2, 4}, {Kiroku(1).karihojono, Kiroku(1).kasihojono})
         ' B and D are deleted in tourokunyu; the entry keeps their numbers.
-        Hojo(2, 852, "B", 9)
-        Hojo(4, 111, "D", 9)
+        HojoTouroku(2, 852, "B", 9)
+        HojoTouroku(4, 111, "D", 9)
         hojonyusen(0, 0, 0)
         Tuki(f, 4)
         Assert.Equal("852", f.karikamoku1.Text)
