@@ -129,8 +129,9 @@ Partial Public Class frmnensiwa
                         Call hojonyusen(1, DataTeigi.siwake.karicode, 0)
                         Dim i As Integer
                         ' The scan covers entries 1 to hojomax and stops at the first hojono equal
-                        ' to karihojono. When no entry matches, this loop leaves AuxiliaryBuffer as it
-                        ' was, and the row is filled from whatever it already held.
+                        ' to karihojono. AuxiliaryBuffer is emptied first, so when no entry matches
+                        ' (a sub-account deleted in tourokunyu) the row shows no sub-account.
+                        DataTeigi.datashoki(2)
                         For i = 1 To DataTeigi.hojomax
                             If DataTeigi.hyouhojo(i).hojono = DataTeigi.siwake.karihojono Then
                                 DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(i)
@@ -245,6 +246,7 @@ Partial Public Class frmnensiwa
                         ' kasihojono for the match.
                         Call hojonyusen(1, DataTeigi.siwake.kasicode, 0)
                         Dim i As Integer
+                        DataTeigi.datashoki(2)
                         For i = 1 To DataTeigi.hojomax
                             If DataTeigi.hyouhojo(i).hojono = DataTeigi.siwake.kasihojono Then
                                 DataTeigi.AuxiliaryBuffer = DataTeigi.hyouhojo(i)

@@ -168,4 +168,31 @@ Public Class NensiwaTests
         Press(f.tukinyu6, Keys.F4)
         Assert.Equal(1, Kiroku(7).flag)
     End Sub
+
+    <Fact>
+    Public Sub EntryWhoseSubAccountWasDeletedShowsNoSubAccount()
+        Kaisha()
+        For i As Integer = 1 To 216
+            If kamoku(i).kamokucode = 852 Then kamoku(i).hojoflag = 1
+        Next
+        kamokunyusen(3, 0, 0)
+        kaidata.maxhojo = 2
+        HojoTouroku(1, 852, "A", 1)
+        HojoTouroku(2, 852, "B", 1)
+        datanyusen(3, 0)
+        Dim f As frmnensiwa = Global.bravenix.My.MyProject.Forms.frmnensiwa
+        f.Show()
+        Application.DoEvents()
+        Nyuryoku(f, "tukinyu", "4", "hinyu", "10", "karikamoku", "852", "karihojo", "2", "kasikamoku", "111", "karikingaku", "1000", "kasikingaku", "1000", "tekiyoumei", "X")
+        For i As Integer = 2 To 7
+            Gyou(f, 4, "111", Nothing, "411", Nothing, 100 * i, "売上")
+        Next
+        ' B is deleted in tourokunyu; the entry keeps its number. Up on row 1 pages back to it.
+        HojoTouroku(2, 852, "B", 9)
+        hojonyusen(0, 0, 0)
+        f.tukinyu1.Focus()
+        Press(f.tukinyu1, Keys.Up)
+        Press(f.tukinyu1, Keys.Up)
+        Assert.Equal({"852", "", ""}, {f.karikamoku1.Text, f.karihojo1.Text, Trim(f.karihojomei1.Text)})
+    End Sub
 End Class
