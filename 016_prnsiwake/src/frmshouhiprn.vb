@@ -1021,88 +1021,11 @@ Public Class frmshouhiprn
     End Sub
 
     ''' <summary>
-    ''' Builds the section-1 totals for the whole month range before printing. It also resets the
-    ''' page state so PrintPage starts at section 1, account 1, row 0.
+    ''' Builds the section-1 totals for the whole month range at the start of every print and
+    ''' preview (the preview's own print button lays the pages out again). It also resets the page
+    ''' state so PrintPage starts at section 1, account 1, row 0.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
-        CsmDocument1.DefaultPageSettings.Landscape = False
-        ' The dialog gets fresh settings, and only the printer name and copy count are copied back
-        ' to the document.
-        PrintDialog1.PrinterSettings = New System.Drawing.Printing.PrinterSettings()
-
-        Dim dlgresult As DialogResult = PrintDialog1.ShowDialog()
-        If (dlgresult = DialogResult.OK) Then
-            CsmDocument1.PrinterSettings.PrinterName = PrintDialog1.PrinterSettings.PrinterName
-            CsmDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-            prnsiwa.prnsentaku = 1
-
-            For jj As Integer = 1 To 216
-                prnsiwa.goukeishokamoku(jj).kakunin = 0
-                prnsiwa.goukeishokamoku(jj).toutal = 0
-                prnsiwa.goukeishokamoku(jj).shodata1 = 0
-                prnsiwa.goukeishokamoku(jj).shodata2 = 0
-                prnsiwa.goukeishokamoku(jj).shodata3 = 0
-                prnsiwa.goukeishokamoku(jj).shouhigaku = 0
-                prnsiwa.goukeishokamoku(jj).zeinukikingaku = 0
-            Next
-            prnsiwa.shouhisyuukei.data1 = 0
-            prnsiwa.shouhisyuukei.data2 = 0
-            prnsiwa.shouhisyuukei.data3 = 0
-            prnsiwa.shouhisyuukei.data4 = 0
-            prnsiwa.shouhisyuukei.data5 = 0
-            Dim ituki As Integer
-            ituki = prnmoto.tuki1
-            prnsiwa.sasihikisyouhizei = 0
-            prngyou = 0
-            pageno = 1
-            shoprnflag = 0
-            ' Month walk with pflag 1; see the same loop in PrintPage for the month order.
-            Do
-                dummytuki1 = ituki
-
-                ' 金額集計
-                Call shouhidatakeisan(1, dummytuki1)
-                ' 仮払・仮受集計　("仮払=1,仮受=2）
-                Call syuukei(1)
-                For J1 As Integer = 1 To 216
-                    prnsiwa.goukeishokamoku(J1).shouhigaku = prnsiwa.goukeishokamoku(J1).shouhigaku + prnsiwa.shokamoku(J1).shouhigaku
-                    prnsiwa.goukeishokamoku(J1).zeinukikingaku = prnsiwa.goukeishokamoku(J1).zeinukikingaku + prnsiwa.shokamoku(J1).zeinukikingaku
-                Next
-                Select Case ituki
-                    Case prnmoto.tuki2, 13
-                        Exit Do
-                    Case Val(Trim(Mid(kaidata.kimatuhi, 3, 2)))
-                        ituki = 13
-                    Case 12
-                        ituki = 1
-                    Case Else
-                        ituki = ituki + 1
-                End Select
-            Loop
-
-            prndatano = 0
-
-            kamokuno = 0
-            CsmDocument1.Print()
-
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' The form is hidden, not closed, so its fields keep their values for the next time it is
-    ''' shown.
-    ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Me.Visible = False
-        frmsiwakeprn.Show()
-    End Sub
-
-
-    ''' <summary>
-    ''' Same preparation as Button7. The preview dialog runs PrintPage itself, so the state must be
-    ''' reset here before every preview.
-    ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub CsmDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles CsmDocument1.BeginPrint
         prnsiwa.prnsentaku = 1
 
         For jj As Integer = 1 To 216
@@ -1125,6 +1048,7 @@ Public Class frmshouhiprn
         prngyou = 0
         pageno = 1
         shoprnflag = 0
+        ' Month walk with pflag 1; see the same loop in PrintPage for the month order.
         Do
             dummytuki1 = ituki
 
@@ -1151,6 +1075,37 @@ Public Class frmshouhiprn
         prndatano = 0
 
         kamokuno = 0
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
+        CsmDocument1.DefaultPageSettings.Landscape = False
+        ' The dialog gets fresh settings, and only the printer name and copy count are copied back
+        ' to the document.
+        PrintDialog1.PrinterSettings = New System.Drawing.Printing.PrinterSettings()
+
+        Dim dlgresult As DialogResult = PrintDialog1.ShowDialog()
+        If (dlgresult = DialogResult.OK) Then
+            CsmDocument1.PrinterSettings.PrinterName = PrintDialog1.PrinterSettings.PrinterName
+            CsmDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+            CsmDocument1.Print()
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The form is hidden, not closed, so its fields keep their values for the next time it is
+    ''' shown.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Me.Visible = False
+        frmsiwakeprn.Show()
+    End Sub
+
+
+    ''' <summary>
+    ''' The preview dialog runs PrintPage itself; BeginPrint sets the state up before it does.
+    ''' </summary>
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         CsmDocument1.DefaultPageSettings.Landscape = False
         PrintPreviewDialog1.Document = CsmDocument1
 

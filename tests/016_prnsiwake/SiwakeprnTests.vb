@@ -130,7 +130,8 @@ Public Class SiwakeprnTests
 
     ''' <summary>
     ''' Sales of 1100 at 10% on 23 accounts: 22 rows fill the first page of the sales section, the
-    ''' 23rd goes on a second page, and the section's tax total still holds all 23.
+    ''' 23rd goes on a second page, and the section's tax total still holds all 23, also when the
+    ''' preview is printed.
     ''' </summary>
     <Fact>
     Public Sub TaxListSalesSectionGoesOnToASecondPage()
@@ -146,9 +147,15 @@ Public Class SiwakeprnTests
         Dim s As frmshouhiprn = Global.prnsiwake.My.MyProject.Forms.frmshouhiprn
         s.Button3.PerformClick()
         Dim pages As Integer = 0
+        AddHandler s.CsmDocument1.BeginPrint, Sub() pages = 0
         AddHandler s.CsmDocument1.PrintPage, Sub() pages += 1
         s.CsmDocument1.PrintController = New Drawing.Printing.PreviewPrintController
         Kotaeru(s.Button9)
+        Assert.Equal(2, pages)
+        Assert.Equal(2300L, prnsiwa.sasihikisyouhizei)
+        ' The preview window's print button prints the document again, from its first page.
+        s.CsmDocument1.PrintController = New Drawing.Printing.PreviewPrintController
+        s.CsmDocument1.Print()
         Assert.Equal(2, pages)
         Assert.Equal(2300L, prnsiwa.sasihikisyouhizei)
     End Sub
