@@ -91,9 +91,9 @@ Partial Module Snyusen
     End Sub
     Public Sub bakkunyusen()
         Dim ix As Integer
-        ' A failed copy (a file that the work folder lacks) is skipped and the next one is copied;
-        ' no error reaches the caller.
-        On Error Resume Next
+        ' A file that the work folder lacks is skipped and the next one is copied; any other failed
+        ' copy (the backup folder gone or full) stops the backup and reaches the caller.
+        On Error GoTo HIRO
         ' Target names do not follow the source names, for example densiwake.dum becomes
         ' siwake.den, so a restore must use this same mapping.
         FileCopy(Sname & "\kshogo.dum", Bakkudrv & "\kshogo.kei")
@@ -133,7 +133,8 @@ Partial Module Snyusen
         FileCopy(Sname & "\kyupass.dum", Bakkudrv & "\kyupass.kei")
         Exit Sub
 HIRO:
-        Exit Sub
+        If Err.Number = 53 Then Resume Next
+        Err.Raise(Err.Number, , Err.Description)
     End Sub
     Public Sub taimake()
         Dim zen As String

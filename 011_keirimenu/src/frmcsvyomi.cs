@@ -57,7 +57,15 @@ namespace keirimenu
                 Snyusen.datanyusen(0);
             }
             DataTeigi.Bakkudrv = Label2.Text;
-            Snyusen.bakkunyusen();
+            try
+            {
+                Snyusen.bakkunyusen();
+            }
+            catch (Exception ex)
+            {
+                MessageBox.Show(ex.Message, "エラー");
+                return;
+            }
             MessageBox.Show("バックアップが終了しました。", "データのバックアップ");
             Close();
             Dispose();

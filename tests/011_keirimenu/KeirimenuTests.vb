@@ -131,10 +131,13 @@ Public Class KeirimenuTests
             File.WriteAllText(Path.Combine(co, n), n)
         Next
         Dim bak As String = Path.Combine(Folder, "bak")
-        Directory.CreateDirectory(bak)
         Menu().Button3.PerformClick()
         Dim f As frmcsvyomi = Application.OpenForms.OfType(Of frmcsvyomi)().Single()
+        ' A folder that is gone is reported, and the form stays for another choice.
         f.Label2.Text = bak
+        Assert.Equal("エラー", ClickAnswering(f.Button1))
+        Assert.False(f.IsDisposed)
+        Directory.CreateDirectory(bak)
         Assert.Equal("データのバックアップ", ClickAnswering(f.Button1))
         Assert.True(f.IsDisposed)
         Assert.Equal(File.ReadAllBytes(Path.Combine(co, "kshogo.kei")), File.ReadAllBytes(Path.Combine(bak, "kshogo.kei")))
