@@ -83,6 +83,19 @@ Public MustInherit Class WorkFolder
         hojonyusen(2, 0, 0)
     End Sub
 
+    ''' <summary>Clicks b and answers OK to the first modal window it opens (a print dialog).</summary>
+    Protected Shared Sub OshiteKotaeru(ByVal b As Button)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        b.PerformClick()
+        t.Stop()
+    End Sub
+
     ''' <summary>
     ''' Runs this class's test method in a second test runner on this working folder (named in
     ''' KKT_CHILD), for a program step that ends the process; fails when that run fails.

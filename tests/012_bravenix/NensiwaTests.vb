@@ -60,15 +60,7 @@ Public Class NensiwaTests
     Private Shared Function Insatu(ByVal f As frmnensiwa, ByVal b As Button) As BitmapController
         Dim pc As New BitmapController
         f.CsmDocument1.PrintController = pc
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        b.PerformClick()
-        t.Stop()
+        OshiteKotaeru(b)
         Return pc
     End Function
 

@@ -113,15 +113,7 @@ Public Class PrnkesanTests
         Dim h2 As frmhendou2 = Global.prnkesan.My.MyProject.Forms.frmhendou2
         Dim pc As New BitmapController
         h2.CsmDocument1.PrintController = pc
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        h2.Button1.PerformClick()
-        t.Stop()
+        OshiteKotaeru(h2.Button1)
         ' Cover, balance sheet, profit and loss, 販管費, 製造原価, equity changes, notes.
         Assert.Equal(7, pc.Pages.Count)
         Assert.Equal(1210000L, teigikesan.karigoukei4)
@@ -151,15 +143,7 @@ Public Class PrnkesanTests
         AddHandler h2.CsmDocument1.PrintPage, Sub()
                                                    If ksnyusen.insatuyousi = 2 Then goukeigyou = teigikesan.maxprngyou
                                                End Sub
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        h2.Button1.PerformClick()
-        t.Stop()
+        OshiteKotaeru(h2.Button1)
         Assert.Equal(50000L, teigikesan.kasityuukei7)
         Assert.Equal(18, goukeigyou)
     End Sub

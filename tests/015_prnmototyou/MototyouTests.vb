@@ -73,15 +73,7 @@ Public Class MototyouTests
         AddHandler doc.BeginPrint, Sub() n = 0
         AddHandler doc.PrintPage, Sub() n += 1
         doc.PrintController = New Drawing.Printing.PreviewPrintController
-        Dim t As New Timer With {.Interval = 500}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If d.Modal Then t.Stop() : d.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        b.PerformClick()
-        t.Stop()
+        OshiteKotaeru(b)
         Return n
     End Function
 
