@@ -68,16 +68,9 @@ Public Class HojoKisyuzanTests
     Public Sub ListNumberPastTheSubAccountsListEditsNoOtherSubAccount()
         Kaisha()
         kaidata.maxhojo = 3
-        For i As Integer = 1 To 3
-            datashoki(2)
-            AuxiliaryBuffer.kakunin = 1
-            AuxiliaryBuffer.hojono = i
-            AuxiliaryBuffer.kamokuno = If(i < 3, 1, 96)
-            AuxiliaryBuffer.kamokucode = If(i < 3, 111, 411)
-            AuxiliaryBuffer.senkana = "ｱ"
-            AuxiliaryBuffer.mei = {"SAFE A", "SAFE B", "KAKE A"}(i - 1)
-            hojonyusen(2, 0, 0)
-        Next
+        HojoTouroku(1, 111, "SAFE A", 1)
+        HojoTouroku(2, 111, "SAFE B", 1)
+        HojoTouroku(3, 411, "KAKE A", 1)
         datanyusen(3, 0)
         Dim f As frmkisyuzan = Global.kisyuzan.My.MyProject.Forms.frmkisyuzan
         f.Show()
